@@ -1,0 +1,173 @@
+Namespace UniversalConfigTool
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class Alertas
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(Alertas))
+        Me.CommandClose = New System.Windows.Forms.Button()
+        Me.CommandDel = New System.Windows.Forms.Button()
+        Me.TextWin = New System.Windows.Forms.RichTextBox()
+        Me.PanelContenedorFormulario = New System.Windows.Forms.Panel()
+        Me.BarraTituloVentana = New System.Windows.Forms.Panel()
+        Me.TituloVentana = New System.Windows.Forms.Label()
+        Me.BtnCerrar = New System.Windows.Forms.Button()
+        Me.PanelContenedorFormulario.SuspendLayout()
+        Me.BarraTituloVentana.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'CommandClose
+        '
+        Me.CommandClose.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.CommandClose.BackgroundImage = CType(resources.GetObject("CommandClose.BackgroundImage"), System.Drawing.Image)
+        Me.CommandClose.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.CommandClose.DialogResult = System.Windows.Forms.DialogResult.Cancel
+        Me.CommandClose.FlatAppearance.BorderColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.CommandClose.FlatAppearance.BorderSize = 0
+        Me.CommandClose.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.CommandClose.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.CommandClose.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CommandClose.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CommandClose.Location = New System.Drawing.Point(757, 406)
+        Me.CommandClose.Name = "CommandClose"
+        Me.CommandClose.Size = New System.Drawing.Size(94, 47)
+        Me.CommandClose.TabIndex = 0
+        Me.CommandClose.Text = "Cerrar"
+        Me.CommandClose.UseVisualStyleBackColor = False
+        '
+        'CommandDel
+        '
+        Me.CommandDel.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.CommandDel.BackgroundImage = CType(resources.GetObject("CommandDel.BackgroundImage"), System.Drawing.Image)
+        Me.CommandDel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.CommandDel.FlatAppearance.BorderSize = 0
+        Me.CommandDel.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.CommandDel.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.CommandDel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.CommandDel.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.CommandDel.Location = New System.Drawing.Point(757, 480)
+        Me.CommandDel.Name = "CommandDel"
+        Me.CommandDel.Size = New System.Drawing.Size(94, 47)
+        Me.CommandDel.TabIndex = 1
+        Me.CommandDel.Text = "Borrar"
+        Me.CommandDel.UseVisualStyleBackColor = False
+        '
+        'TextWin
+        '
+        Me.TextWin.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.TextWin.BorderStyle = System.Windows.Forms.BorderStyle.None
+        Me.TextWin.Cursor = System.Windows.Forms.Cursors.Default
+        Me.TextWin.Font = New System.Drawing.Font("Segoe UI Semilight", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TextWin.Location = New System.Drawing.Point(1, 25)
+        Me.TextWin.Name = "TextWin"
+        Me.TextWin.ReadOnly = True
+        Me.TextWin.ScrollBars = System.Windows.Forms.RichTextBoxScrollBars.Vertical
+        Me.TextWin.Size = New System.Drawing.Size(738, 530)
+        Me.TextWin.TabIndex = 2
+        Me.TextWin.Text = ""
+        '
+        'PanelContenedorFormulario
+        '
+        Me.PanelContenedorFormulario.BackColor = System.Drawing.Color.FromArgb(CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer))
+        Me.PanelContenedorFormulario.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PanelContenedorFormulario.Controls.Add(Me.BarraTituloVentana)
+        Me.PanelContenedorFormulario.Controls.Add(Me.TextWin)
+        Me.PanelContenedorFormulario.Controls.Add(Me.CommandDel)
+        Me.PanelContenedorFormulario.Controls.Add(Me.CommandClose)
+        Me.PanelContenedorFormulario.Dock = System.Windows.Forms.DockStyle.Fill
+        Me.PanelContenedorFormulario.Location = New System.Drawing.Point(0, 0)
+        Me.PanelContenedorFormulario.Name = "PanelContenedorFormulario"
+        Me.PanelContenedorFormulario.Size = New System.Drawing.Size(868, 557)
+        Me.PanelContenedorFormulario.TabIndex = 11
+        '
+        'BarraTituloVentana
+        '
+        Me.BarraTituloVentana.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.BarraTituloVentana.BackgroundImage = CType(resources.GetObject("BarraTituloVentana.BackgroundImage"), System.Drawing.Image)
+        Me.BarraTituloVentana.Controls.Add(Me.TituloVentana)
+        Me.BarraTituloVentana.Controls.Add(Me.BtnCerrar)
+        Me.BarraTituloVentana.Dock = System.Windows.Forms.DockStyle.Top
+        Me.BarraTituloVentana.Location = New System.Drawing.Point(0, 0)
+        Me.BarraTituloVentana.Name = "BarraTituloVentana"
+        Me.BarraTituloVentana.Size = New System.Drawing.Size(866, 25)
+        Me.BarraTituloVentana.TabIndex = 10
+        '
+        'TituloVentana
+        '
+        Me.TituloVentana.BackColor = System.Drawing.Color.Transparent
+        Me.TituloVentana.Font = New System.Drawing.Font("Segoe UI Semilight", 11.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.TituloVentana.ForeColor = System.Drawing.Color.White
+        Me.TituloVentana.Location = New System.Drawing.Point(341, 2)
+        Me.TituloVentana.Name = "TituloVentana"
+        Me.TituloVentana.Size = New System.Drawing.Size(156, 20)
+        Me.TituloVentana.TabIndex = 29
+        Me.TituloVentana.Text = "Alertas"
+        Me.TituloVentana.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'BtnCerrar
+        '
+        Me.BtnCerrar.BackColor = System.Drawing.Color.Transparent
+        Me.BtnCerrar.FlatAppearance.BorderSize = 0
+        Me.BtnCerrar.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.BtnCerrar.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.BtnCerrar.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.BtnCerrar.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.BtnCerrar.ForeColor = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.BtnCerrar.Image = CType(resources.GetObject("BtnCerrar.Image"), System.Drawing.Image)
+        Me.BtnCerrar.Location = New System.Drawing.Point(841, 1)
+        Me.BtnCerrar.Margin = New System.Windows.Forms.Padding(0)
+        Me.BtnCerrar.Name = "BtnCerrar"
+        Me.BtnCerrar.Size = New System.Drawing.Size(24, 24)
+        Me.BtnCerrar.TabIndex = 28
+        Me.BtnCerrar.UseVisualStyleBackColor = False
+        '
+        'Alertas
+        '
+        Me.AcceptButton = Me.CommandClose
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(7.0!, 15.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer), CType(CType(51, Byte), Integer))
+        Me.CancelButton = Me.CommandClose
+        Me.ClientSize = New System.Drawing.Size(868, 557)
+        Me.Controls.Add(Me.PanelContenedorFormulario)
+        Me.Font = New System.Drawing.Font("Segoe UI Semibold", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Icon = CType(resources.GetObject("$this.Icon"), System.Drawing.Icon)
+        Me.MaximizeBox = False
+        Me.Name = "Alertas"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.CenterScreen
+        Me.Text = "Alertas"
+        Me.PanelContenedorFormulario.ResumeLayout(False)
+        Me.BarraTituloVentana.ResumeLayout(False)
+        Me.ResumeLayout(False)
+
+    End Sub
+    Friend WithEvents CommandClose As System.Windows.Forms.Button
+    Friend WithEvents CommandDel As System.Windows.Forms.Button
+    Friend WithEvents TextWin As System.Windows.Forms.RichTextBox
+    Friend WithEvents PanelContenedorFormulario As System.Windows.Forms.Panel
+    Friend WithEvents BarraTituloVentana As System.Windows.Forms.Panel
+    Friend WithEvents TituloVentana As System.Windows.Forms.Label
+    Friend WithEvents BtnCerrar As System.Windows.Forms.Button
+End Class
+End Namespace

@@ -1,0 +1,570 @@
+Namespace UniversalConfigTool
+<Global.Microsoft.VisualBasic.CompilerServices.DesignerGenerated()> _
+Partial Class TestN200Plus
+    Inherits System.Windows.Forms.Form
+
+    'Form reemplaza a Dispose para limpiar la lista de componentes.
+    <System.Diagnostics.DebuggerNonUserCode()> _
+    Protected Overrides Sub Dispose(ByVal disposing As Boolean)
+        Try
+            If disposing AndAlso components IsNot Nothing Then
+                components.Dispose()
+            End If
+        Finally
+            MyBase.Dispose(disposing)
+        End Try
+    End Sub
+
+    'Requerido por el Diseñador de Windows Forms
+    Private components As System.ComponentModel.IContainer
+
+    'NOTA: el Diseñador de Windows Forms necesita el siguiente procedimiento
+    'Se puede modificar usando el Diseñador de Windows Forms.  
+    'No lo modifique con el editor de código.
+    <System.Diagnostics.DebuggerStepThrough()> _
+    Private Sub InitializeComponent()
+        Me.components = New System.ComponentModel.Container()
+        Dim resources As System.ComponentModel.ComponentResourceManager = New System.ComponentModel.ComponentResourceManager(GetType(TestN200Plus))
+        Me.BackgroundWorkerComms = New System.ComponentModel.BackgroundWorker()
+        Me.Timer1 = New System.Windows.Forms.Timer(Me.components)
+        Me.LabelAlias = New System.Windows.Forms.Label()
+        Me.ComboBoxModel = New System.Windows.Forms.ComboBox()
+        Me.LabelStatID = New System.Windows.Forms.Label()
+        Me.DigitSerial = New System.Windows.Forms.Label()
+        Me.Frame3 = New System.Windows.Forms.GroupBox()
+        Me.ButtonCancel = New System.Windows.Forms.Button()
+        Me.Button1 = New System.Windows.Forms.Button()
+        Me._Label_DIG_Name_0 = New System.Windows.Forms.Label()
+        Me._Label_DIG_Name_1 = New System.Windows.Forms.Label()
+        Me._Label_DIG_Name_2 = New System.Windows.Forms.Label()
+        Me._Label_DIG_Name_3 = New System.Windows.Forms.Label()
+        Me._Led_D_0 = New System.Windows.Forms.Panel()
+        Me._Led_D_1 = New System.Windows.Forms.Panel()
+        Me._Led_D_2 = New System.Windows.Forms.Panel()
+        Me._Led_D_3 = New System.Windows.Forms.Panel()
+        Me.CheckTestMODBUS = New UniversalConfigTool.CustomCheckBox()
+        Me.CheckTestPress = New UniversalConfigTool.CustomCheckBox()
+        Me.CheckNOk = New UniversalConfigTool.CustomCheckBox()
+        Me.CheckOk = New UniversalConfigTool.CustomCheckBox()
+        Me.Display = New System.Windows.Forms.Label()
+        Me.CustomCheckBoxCymeto = New UniversalConfigTool.CustomCheckBox()
+        Me.CheckBoxTestAI = New UniversalConfigTool.CustomCheckBox()
+        Me.Check2 = New UniversalConfigTool.CustomCheckBox()
+        Me.Check1 = New UniversalConfigTool.CustomCheckBox()
+        Me.DigitVin = New System.Windows.Forms.Label()
+        Me.ProgressBar1 = New System.Windows.Forms.ProgressBar()
+        Me.Label5 = New System.Windows.Forms.Label()
+        Me.Label4 = New System.Windows.Forms.Label()
+        Me.Label3 = New System.Windows.Forms.Label()
+        Me.LabelTest = New System.Windows.Forms.Label()
+        Me.Command1 = New System.Windows.Forms.Button()
+        Me.Command2 = New System.Windows.Forms.Button()
+        Me.Titulo = New System.Windows.Forms.Label()
+        Me.PatronLedApagado = New System.Windows.Forms.Panel()
+        Me.PatronLedEncendido = New System.Windows.Forms.Panel()
+        Me.Frame3.SuspendLayout()
+        Me.SuspendLayout()
+        '
+        'BackgroundWorkerComms
+        '
+        Me.BackgroundWorkerComms.WorkerReportsProgress = True
+        '
+        'Timer1
+        '
+        Me.Timer1.Interval = 1000
+        '
+        'LabelAlias
+        '
+        Me.LabelAlias.Location = New System.Drawing.Point(422, 62)
+        Me.LabelAlias.Name = "LabelAlias"
+        Me.LabelAlias.Size = New System.Drawing.Size(272, 16)
+        Me.LabelAlias.TabIndex = 33
+        '
+        'ComboBoxModel
+        '
+        Me.ComboBoxModel.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.ComboBoxModel.DropDownStyle = System.Windows.Forms.ComboBoxStyle.DropDownList
+        Me.ComboBoxModel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ComboBoxModel.ForeColor = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.ComboBoxModel.FormattingEnabled = True
+        Me.ComboBoxModel.Location = New System.Drawing.Point(422, 27)
+        Me.ComboBoxModel.Name = "ComboBoxModel"
+        Me.ComboBoxModel.Size = New System.Drawing.Size(272, 21)
+        Me.ComboBoxModel.TabIndex = 32
+        '
+        'LabelStatID
+        '
+        Me.LabelStatID.Location = New System.Drawing.Point(159, 30)
+        Me.LabelStatID.Name = "LabelStatID"
+        Me.LabelStatID.Size = New System.Drawing.Size(111, 16)
+        Me.LabelStatID.TabIndex = 31
+        Me.LabelStatID.Text = "Preparado"
+        '
+        'DigitSerial
+        '
+        Me.DigitSerial.BackColor = System.Drawing.Color.Black
+        Me.DigitSerial.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DigitSerial.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DigitSerial.Font = New System.Drawing.Font("Segoe UI Semibold", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DigitSerial.ForeColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.DigitSerial.Location = New System.Drawing.Point(207, 138)
+        Me.DigitSerial.Name = "DigitSerial"
+        Me.DigitSerial.Size = New System.Drawing.Size(157, 28)
+        Me.DigitSerial.TabIndex = 28
+        Me.DigitSerial.Text = "0"
+        Me.DigitSerial.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'Frame3
+        '
+        Me.Frame3.BackColor = System.Drawing.Color.Transparent
+        Me.Frame3.Controls.Add(Me.ButtonCancel)
+        Me.Frame3.Controls.Add(Me.Button1)
+        Me.Frame3.Controls.Add(Me._Label_DIG_Name_0)
+        Me.Frame3.Controls.Add(Me._Label_DIG_Name_1)
+        Me.Frame3.Controls.Add(Me._Label_DIG_Name_2)
+        Me.Frame3.Controls.Add(Me._Label_DIG_Name_3)
+        Me.Frame3.Controls.Add(Me._Led_D_0)
+        Me.Frame3.Controls.Add(Me._Led_D_1)
+        Me.Frame3.Controls.Add(Me._Led_D_2)
+        Me.Frame3.Controls.Add(Me._Led_D_3)
+        Me.Frame3.Controls.Add(Me.CheckTestMODBUS)
+        Me.Frame3.Controls.Add(Me.CheckTestPress)
+        Me.Frame3.Controls.Add(Me.CheckNOk)
+        Me.Frame3.Controls.Add(Me.CheckOk)
+        Me.Frame3.Controls.Add(Me.Display)
+        Me.Frame3.Controls.Add(Me.CustomCheckBoxCymeto)
+        Me.Frame3.Controls.Add(Me.CheckBoxTestAI)
+        Me.Frame3.Controls.Add(Me.Check2)
+        Me.Frame3.Controls.Add(Me.LabelAlias)
+        Me.Frame3.Controls.Add(Me.ComboBoxModel)
+        Me.Frame3.Controls.Add(Me.LabelStatID)
+        Me.Frame3.Controls.Add(Me.Check1)
+        Me.Frame3.Controls.Add(Me.DigitSerial)
+        Me.Frame3.Controls.Add(Me.DigitVin)
+        Me.Frame3.Controls.Add(Me.ProgressBar1)
+        Me.Frame3.Controls.Add(Me.Label5)
+        Me.Frame3.Controls.Add(Me.Label4)
+        Me.Frame3.Controls.Add(Me.Label3)
+        Me.Frame3.Controls.Add(Me.LabelTest)
+        Me.Frame3.Controls.Add(Me.Command1)
+        Me.Frame3.Controls.Add(Me.Command2)
+        Me.Frame3.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Frame3.ForeColor = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.Frame3.Location = New System.Drawing.Point(198, 121)
+        Me.Frame3.Name = "Frame3"
+        Me.Frame3.Size = New System.Drawing.Size(795, 241)
+        Me.Frame3.TabIndex = 3
+        Me.Frame3.TabStop = False
+        Me.Frame3.Text = "Test"
+        '
+        'ButtonCancel
+        '
+        Me.ButtonCancel.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.ButtonCancel.BackgroundImage = CType(resources.GetObject("ButtonCancel.BackgroundImage"), System.Drawing.Image)
+        Me.ButtonCancel.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.ButtonCancel.FlatAppearance.BorderSize = 0
+        Me.ButtonCancel.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.ButtonCancel.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.ButtonCancel.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.ButtonCancel.Location = New System.Drawing.Point(19, 136)
+        Me.ButtonCancel.Name = "ButtonCancel"
+        Me.ButtonCancel.Size = New System.Drawing.Size(113, 38)
+        Me.ButtonCancel.TabIndex = 128
+        Me.ButtonCancel.Text = "Cancelar"
+        Me.ButtonCancel.UseVisualStyleBackColor = False
+        Me.ButtonCancel.Visible = False
+        '
+        'Button1
+        '
+        Me.Button1.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.Button1.BackgroundImage = CType(resources.GetObject("Button1.BackgroundImage"), System.Drawing.Image)
+        Me.Button1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Button1.FlatAppearance.BorderSize = 0
+        Me.Button1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Button1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Button1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Button1.Location = New System.Drawing.Point(19, 189)
+        Me.Button1.Name = "Button1"
+        Me.Button1.Size = New System.Drawing.Size(113, 38)
+        Me.Button1.TabIndex = 127
+        Me.Button1.Text = "THOR-7"
+        Me.Button1.UseVisualStyleBackColor = False
+        '
+        '_Label_DIG_Name_0
+        '
+        Me._Label_DIG_Name_0.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label_DIG_Name_0.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label_DIG_Name_0.Location = New System.Drawing.Point(667, 86)
+        Me._Label_DIG_Name_0.Name = "_Label_DIG_Name_0"
+        Me._Label_DIG_Name_0.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label_DIG_Name_0.Size = New System.Drawing.Size(61, 17)
+        Me._Label_DIG_Name_0.TabIndex = 126
+        Me._Label_DIG_Name_0.Text = "DIGITAL 0:"
+        Me._Label_DIG_Name_0.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_Label_DIG_Name_1
+        '
+        Me._Label_DIG_Name_1.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label_DIG_Name_1.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label_DIG_Name_1.Location = New System.Drawing.Point(667, 102)
+        Me._Label_DIG_Name_1.Name = "_Label_DIG_Name_1"
+        Me._Label_DIG_Name_1.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label_DIG_Name_1.Size = New System.Drawing.Size(61, 17)
+        Me._Label_DIG_Name_1.TabIndex = 125
+        Me._Label_DIG_Name_1.Text = "DIGITAL 1:"
+        Me._Label_DIG_Name_1.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_Label_DIG_Name_2
+        '
+        Me._Label_DIG_Name_2.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label_DIG_Name_2.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label_DIG_Name_2.Location = New System.Drawing.Point(667, 118)
+        Me._Label_DIG_Name_2.Name = "_Label_DIG_Name_2"
+        Me._Label_DIG_Name_2.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label_DIG_Name_2.Size = New System.Drawing.Size(61, 17)
+        Me._Label_DIG_Name_2.TabIndex = 124
+        Me._Label_DIG_Name_2.Text = "DIGITAL 2:"
+        Me._Label_DIG_Name_2.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_Label_DIG_Name_3
+        '
+        Me._Label_DIG_Name_3.Cursor = System.Windows.Forms.Cursors.Default
+        Me._Label_DIG_Name_3.Font = New System.Drawing.Font("Segoe UI", 9.0!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me._Label_DIG_Name_3.Location = New System.Drawing.Point(667, 134)
+        Me._Label_DIG_Name_3.Name = "_Label_DIG_Name_3"
+        Me._Label_DIG_Name_3.RightToLeft = System.Windows.Forms.RightToLeft.No
+        Me._Label_DIG_Name_3.Size = New System.Drawing.Size(61, 17)
+        Me._Label_DIG_Name_3.TabIndex = 123
+        Me._Label_DIG_Name_3.Text = "DIGITAL 3:"
+        Me._Label_DIG_Name_3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        '_Led_D_0
+        '
+        Me._Led_D_0.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me._Led_D_0.Location = New System.Drawing.Point(743, 89)
+        Me._Led_D_0.Name = "_Led_D_0"
+        Me._Led_D_0.Size = New System.Drawing.Size(10, 8)
+        Me._Led_D_0.TabIndex = 119
+        '
+        '_Led_D_1
+        '
+        Me._Led_D_1.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me._Led_D_1.Location = New System.Drawing.Point(743, 105)
+        Me._Led_D_1.Name = "_Led_D_1"
+        Me._Led_D_1.Size = New System.Drawing.Size(10, 8)
+        Me._Led_D_1.TabIndex = 120
+        '
+        '_Led_D_2
+        '
+        Me._Led_D_2.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me._Led_D_2.Location = New System.Drawing.Point(743, 121)
+        Me._Led_D_2.Name = "_Led_D_2"
+        Me._Led_D_2.Size = New System.Drawing.Size(10, 8)
+        Me._Led_D_2.TabIndex = 121
+        '
+        '_Led_D_3
+        '
+        Me._Led_D_3.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me._Led_D_3.Location = New System.Drawing.Point(743, 137)
+        Me._Led_D_3.Name = "_Led_D_3"
+        Me._Led_D_3.Size = New System.Drawing.Size(10, 8)
+        Me._Led_D_3.TabIndex = 122
+        '
+        'CheckTestMODBUS
+        '
+        Me.CheckTestMODBUS.AutoSize = True
+        Me.CheckTestMODBUS.BackColor = System.Drawing.Color.Transparent
+        Me.CheckTestMODBUS.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CheckTestMODBUS.FillImage = Nothing
+        Me.CheckTestMODBUS.Location = New System.Drawing.Point(541, 136)
+        Me.CheckTestMODBUS.Name = "CheckTestMODBUS"
+        Me.CheckTestMODBUS.Size = New System.Drawing.Size(97, 17)
+        Me.CheckTestMODBUS.TabIndex = 44
+        Me.CheckTestMODBUS.Text = "Leer MODBUS"
+        Me.CheckTestMODBUS.UseVisualStyleBackColor = True
+        '
+        'CheckTestPress
+        '
+        Me.CheckTestPress.AutoSize = True
+        Me.CheckTestPress.BackColor = System.Drawing.Color.Transparent
+        Me.CheckTestPress.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CheckTestPress.FillImage = Nothing
+        Me.CheckTestPress.Location = New System.Drawing.Point(422, 138)
+        Me.CheckTestPress.Name = "CheckTestPress"
+        Me.CheckTestPress.Size = New System.Drawing.Size(88, 17)
+        Me.CheckTestPress.TabIndex = 43
+        Me.CheckTestPress.Text = "Leer presion"
+        Me.CheckTestPress.UseVisualStyleBackColor = True
+        '
+        'CheckNOk
+        '
+        Me.CheckNOk.AutoSize = True
+        Me.CheckNOk.BackColor = System.Drawing.Color.Transparent
+        Me.CheckNOk.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CheckNOk.FillImage = Nothing
+        Me.CheckNOk.Location = New System.Drawing.Point(537, 210)
+        Me.CheckNOk.Name = "CheckNOk"
+        Me.CheckNOk.Size = New System.Drawing.Size(49, 17)
+        Me.CheckNOk.TabIndex = 42
+        Me.CheckNOk.Text = "NOK"
+        Me.CheckNOk.UseVisualStyleBackColor = True
+        '
+        'CheckOk
+        '
+        Me.CheckOk.AutoSize = True
+        Me.CheckOk.BackColor = System.Drawing.Color.Transparent
+        Me.CheckOk.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CheckOk.FillImage = Nothing
+        Me.CheckOk.Location = New System.Drawing.Point(467, 210)
+        Me.CheckOk.Name = "CheckOk"
+        Me.CheckOk.Size = New System.Drawing.Size(41, 17)
+        Me.CheckOk.TabIndex = 41
+        Me.CheckOk.Text = "OK"
+        Me.CheckOk.UseVisualStyleBackColor = True
+        '
+        'Display
+        '
+        Me.Display.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.Display.Font = New System.Drawing.Font("Segoe UI Semibold", 24.0!)
+        Me.Display.Location = New System.Drawing.Point(422, 160)
+        Me.Display.Name = "Display"
+        Me.Display.Size = New System.Drawing.Size(184, 47)
+        Me.Display.TabIndex = 39
+        Me.Display.Text = "0"
+        Me.Display.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'CustomCheckBoxCymeto
+        '
+        Me.CustomCheckBoxCymeto.AutoSize = True
+        Me.CustomCheckBoxCymeto.BackColor = System.Drawing.Color.Transparent
+        Me.CustomCheckBoxCymeto.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CustomCheckBoxCymeto.FillImage = Nothing
+        Me.CustomCheckBoxCymeto.Location = New System.Drawing.Point(422, 84)
+        Me.CustomCheckBoxCymeto.Name = "CustomCheckBoxCymeto"
+        Me.CustomCheckBoxCymeto.Size = New System.Drawing.Size(72, 17)
+        Me.CustomCheckBoxCymeto.TabIndex = 36
+        Me.CustomCheckBoxCymeto.Text = "GARRIVO"
+        Me.CustomCheckBoxCymeto.UseVisualStyleBackColor = True
+        '
+        'CheckBoxTestAI
+        '
+        Me.CheckBoxTestAI.AutoSize = True
+        Me.CheckBoxTestAI.BackColor = System.Drawing.Color.Transparent
+        Me.CheckBoxTestAI.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.CheckBoxTestAI.FillImage = Nothing
+        Me.CheckBoxTestAI.Location = New System.Drawing.Point(541, 107)
+        Me.CheckBoxTestAI.Name = "CheckBoxTestAI"
+        Me.CheckBoxTestAI.Size = New System.Drawing.Size(88, 17)
+        Me.CheckBoxTestAI.TabIndex = 35
+        Me.CheckBoxTestAI.Text = "Bucle test AI"
+        Me.CheckBoxTestAI.UseVisualStyleBackColor = True
+        '
+        'Check2
+        '
+        Me.Check2.AutoSize = True
+        Me.Check2.BackColor = System.Drawing.Color.Transparent
+        Me.Check2.Enabled = False
+        Me.Check2.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Check2.FillImage = Nothing
+        Me.Check2.Location = New System.Drawing.Point(422, 107)
+        Me.Check2.Name = "Check2"
+        Me.Check2.Size = New System.Drawing.Size(113, 17)
+        Me.Check2.TabIndex = 34
+        Me.Check2.Text = "Version MODBUS"
+        Me.Check2.UseVisualStyleBackColor = True
+        '
+        'Check1
+        '
+        Me.Check1.AutoSize = True
+        Me.Check1.BackColor = System.Drawing.Color.Transparent
+        Me.Check1.FillColor = System.Drawing.Color.FromArgb(CType(CType(255, Byte), Integer), CType(CType(112, Byte), Integer), CType(CType(0, Byte), Integer))
+        Me.Check1.FillImage = Nothing
+        Me.Check1.Location = New System.Drawing.Point(541, 84)
+        Me.Check1.Name = "Check1"
+        Me.Check1.Size = New System.Drawing.Size(96, 17)
+        Me.Check1.TabIndex = 30
+        Me.Check1.Text = "No probar ED"
+        Me.Check1.UseVisualStyleBackColor = True
+        '
+        'DigitVin
+        '
+        Me.DigitVin.BackColor = System.Drawing.Color.Black
+        Me.DigitVin.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.DigitVin.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.DigitVin.Font = New System.Drawing.Font("Segoe UI Semibold", 14.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.DigitVin.ForeColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.DigitVin.Location = New System.Drawing.Point(207, 175)
+        Me.DigitVin.Name = "DigitVin"
+        Me.DigitVin.Size = New System.Drawing.Size(101, 28)
+        Me.DigitVin.TabIndex = 27
+        Me.DigitVin.Text = "0.0"
+        Me.DigitVin.TextAlign = System.Drawing.ContentAlignment.MiddleRight
+        '
+        'ProgressBar1
+        '
+        Me.ProgressBar1.Location = New System.Drawing.Point(207, 212)
+        Me.ProgressBar1.Maximum = 32
+        Me.ProgressBar1.Name = "ProgressBar1"
+        Me.ProgressBar1.Size = New System.Drawing.Size(157, 20)
+        Me.ProgressBar1.TabIndex = 25
+        '
+        'Label5
+        '
+        Me.Label5.Location = New System.Drawing.Point(148, 213)
+        Me.Label5.Name = "Label5"
+        Me.Label5.Size = New System.Drawing.Size(51, 15)
+        Me.Label5.TabIndex = 26
+        Me.Label5.Text = "Gsm:"
+        Me.Label5.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Label4
+        '
+        Me.Label4.Location = New System.Drawing.Point(169, 182)
+        Me.Label4.Name = "Label4"
+        Me.Label4.Size = New System.Drawing.Size(30, 15)
+        Me.Label4.TabIndex = 8
+        Me.Label4.Text = "VIn:"
+        Me.Label4.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'Label3
+        '
+        Me.Label3.Location = New System.Drawing.Point(160, 147)
+        Me.Label3.Name = "Label3"
+        Me.Label3.Size = New System.Drawing.Size(42, 15)
+        Me.Label3.TabIndex = 7
+        Me.Label3.Text = "Serial:"
+        Me.Label3.TextAlign = System.Drawing.ContentAlignment.TopRight
+        '
+        'LabelTest
+        '
+        Me.LabelTest.Location = New System.Drawing.Point(159, 55)
+        Me.LabelTest.Name = "LabelTest"
+        Me.LabelTest.Size = New System.Drawing.Size(257, 66)
+        Me.LabelTest.TabIndex = 2
+        Me.LabelTest.Text = "Preparado"
+        '
+        'Command1
+        '
+        Me.Command1.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.Command1.BackgroundImage = CType(resources.GetObject("Command1.BackgroundImage"), System.Drawing.Image)
+        Me.Command1.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Command1.FlatAppearance.BorderSize = 0
+        Me.Command1.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Command1.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Command1.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Command1.Location = New System.Drawing.Point(19, 90)
+        Me.Command1.Name = "Command1"
+        Me.Command1.Size = New System.Drawing.Size(113, 38)
+        Me.Command1.TabIndex = 1
+        Me.Command1.Text = "Iniciar Test"
+        Me.Command1.UseVisualStyleBackColor = False
+        '
+        'Command2
+        '
+        Me.Command2.BackColor = System.Drawing.Color.FromArgb(CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer), CType(CType(81, Byte), Integer))
+        Me.Command2.BackgroundImage = CType(resources.GetObject("Command2.BackgroundImage"), System.Drawing.Image)
+        Me.Command2.BackgroundImageLayout = System.Windows.Forms.ImageLayout.Stretch
+        Me.Command2.FlatAppearance.BorderSize = 0
+        Me.Command2.FlatAppearance.MouseDownBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Command2.FlatAppearance.MouseOverBackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.Command2.FlatStyle = System.Windows.Forms.FlatStyle.Flat
+        Me.Command2.Location = New System.Drawing.Point(19, 30)
+        Me.Command2.Name = "Command2"
+        Me.Command2.Size = New System.Drawing.Size(113, 48)
+        Me.Command2.TabIndex = 0
+        Me.Command2.Text = "Iniciar/ Parar Comunicacion"
+        Me.Command2.UseVisualStyleBackColor = False
+        '
+        'Titulo
+        '
+        Me.Titulo.BackColor = System.Drawing.Color.Transparent
+        Me.Titulo.Location = New System.Drawing.Point(266, 60)
+        Me.Titulo.Name = "Titulo"
+        Me.Titulo.Size = New System.Drawing.Size(496, 29)
+        Me.Titulo.TabIndex = 2
+        Me.Titulo.Text = "TEST"
+        Me.Titulo.TextAlign = System.Drawing.ContentAlignment.TopCenter
+        '
+        'PatronLedApagado
+        '
+        Me.PatronLedApagado.BackColor = System.Drawing.Color.FromArgb(CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer), CType(CType(72, Byte), Integer))
+        Me.PatronLedApagado.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PatronLedApagado.Location = New System.Drawing.Point(1101, 217)
+        Me.PatronLedApagado.Name = "PatronLedApagado"
+        Me.PatronLedApagado.Size = New System.Drawing.Size(20, 15)
+        Me.PatronLedApagado.TabIndex = 90
+        Me.PatronLedApagado.Visible = False
+        '
+        'PatronLedEncendido
+        '
+        Me.PatronLedEncendido.BackColor = System.Drawing.Color.FromArgb(CType(CType(247, Byte), Integer), CType(CType(138, Byte), Integer), CType(CType(9, Byte), Integer))
+        Me.PatronLedEncendido.BorderStyle = System.Windows.Forms.BorderStyle.FixedSingle
+        Me.PatronLedEncendido.Location = New System.Drawing.Point(1101, 208)
+        Me.PatronLedEncendido.Name = "PatronLedEncendido"
+        Me.PatronLedEncendido.Size = New System.Drawing.Size(20, 15)
+        Me.PatronLedEncendido.TabIndex = 89
+        Me.PatronLedEncendido.Visible = False
+        '
+        'TestN200Plus
+        '
+        Me.AutoScaleDimensions = New System.Drawing.SizeF(6.0!, 13.0!)
+        Me.AutoScaleMode = System.Windows.Forms.AutoScaleMode.Font
+        Me.BackColor = System.Drawing.Color.FromArgb(CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer), CType(CType(35, Byte), Integer))
+        Me.ClientSize = New System.Drawing.Size(1200, 530)
+        Me.Controls.Add(Me.PatronLedApagado)
+        Me.Controls.Add(Me.PatronLedEncendido)
+        Me.Controls.Add(Me.Frame3)
+        Me.Controls.Add(Me.Titulo)
+        Me.DoubleBuffered = True
+        Me.Font = New System.Drawing.Font("Segoe UI Semibold", 8.25!, System.Drawing.FontStyle.Regular, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.ForeColor = System.Drawing.Color.FromArgb(CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer), CType(CType(183, Byte), Integer))
+        Me.FormBorderStyle = System.Windows.Forms.FormBorderStyle.None
+        Me.Name = "TestN200Plus"
+        Me.StartPosition = System.Windows.Forms.FormStartPosition.Manual
+        Me.Text = "Blank"
+        Me.WindowState = System.Windows.Forms.FormWindowState.Maximized
+        Me.Frame3.ResumeLayout(False)
+        Me.Frame3.PerformLayout()
+        Me.ResumeLayout(False)
+
+    End Sub
+
+    Friend WithEvents BackgroundWorkerComms As System.ComponentModel.BackgroundWorker
+    Friend WithEvents Timer1 As System.Windows.Forms.Timer
+    Friend WithEvents CheckBoxTestAI As CustomCheckBox
+    Friend WithEvents Check2 As CustomCheckBox
+    Friend WithEvents LabelAlias As System.Windows.Forms.Label
+    Friend WithEvents ComboBoxModel As System.Windows.Forms.ComboBox
+    Friend WithEvents LabelStatID As System.Windows.Forms.Label
+    Friend WithEvents Check1 As CustomCheckBox
+    Friend WithEvents DigitSerial As System.Windows.Forms.Label
+    Friend WithEvents Frame3 As System.Windows.Forms.GroupBox
+    Friend WithEvents DigitVin As System.Windows.Forms.Label
+    Friend WithEvents ProgressBar1 As System.Windows.Forms.ProgressBar
+    Friend WithEvents Label5 As System.Windows.Forms.Label
+    Friend WithEvents Label4 As System.Windows.Forms.Label
+    Friend WithEvents Label3 As System.Windows.Forms.Label
+    Friend WithEvents LabelTest As System.Windows.Forms.Label
+    Friend WithEvents Command1 As System.Windows.Forms.Button
+    Friend WithEvents Command2 As System.Windows.Forms.Button
+    Friend WithEvents Titulo As System.Windows.Forms.Label
+    Friend WithEvents CustomCheckBoxCymeto As CustomCheckBox
+    Friend WithEvents Display As System.Windows.Forms.Label
+    Friend WithEvents CheckNOk As CustomCheckBox
+    Friend WithEvents CheckOk As CustomCheckBox
+    Friend WithEvents CheckTestPress As CustomCheckBox
+    Friend WithEvents CheckTestMODBUS As CustomCheckBox
+    Public WithEvents _Label_DIG_Name_0 As System.Windows.Forms.Label
+    Public WithEvents _Label_DIG_Name_1 As System.Windows.Forms.Label
+    Public WithEvents _Label_DIG_Name_2 As System.Windows.Forms.Label
+    Public WithEvents _Label_DIG_Name_3 As System.Windows.Forms.Label
+    Friend WithEvents _Led_D_0 As System.Windows.Forms.Panel
+    Friend WithEvents _Led_D_1 As System.Windows.Forms.Panel
+    Friend WithEvents _Led_D_2 As System.Windows.Forms.Panel
+    Friend WithEvents _Led_D_3 As System.Windows.Forms.Panel
+    Friend WithEvents PatronLedApagado As System.Windows.Forms.Panel
+    Friend WithEvents PatronLedEncendido As System.Windows.Forms.Panel
+    Friend WithEvents Button1 As System.Windows.Forms.Button
+    Friend WithEvents ButtonCancel As System.Windows.Forms.Button
+End Class
+End Namespace
