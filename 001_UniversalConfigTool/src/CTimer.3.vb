@@ -284,5 +284,15 @@ Partial Class CTimer
         UpdateNavigationIndexName()
     End Sub
 
+    ''' <summary>
+    ''' Puts every one of the cyclic timers back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In CTimerConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -218,5 +218,17 @@ Partial Public Class Caudal
         Timer1.Enabled = False
     End Sub
 
+    ''' <summary>
+    ''' Puts every one of the flowmeters back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In CaudalConf
+            ClearConf(c)
+        Next
+        GeneralConf.Bidir0 = False
+        GeneralConf.Bidir2 = False
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -568,7 +568,7 @@ Partial Public Class Comms
             For channel = 0 To CurrentDevice.SuppAI - 1
                 ' Interfaz values not listed in the Select add no interface token, but the channel
                 ' is still configured.
-                If AnalogConf(channel).Interfaz <> Interface_AI.OFF Then
+                If AnalogConf(channel).Interfaz <> INT_NONE Then
                     Text = "AICONF" & channel.ToString("0") & "=" & RaltefenTrim(AnalogConf(channel).Nombre)
                     Text = Text & ",UNIT=" & RaltefenTrim(AnalogConf(channel).Unidad)
                     Select Case AnalogConf(channel).Interfaz
@@ -1270,16 +1270,16 @@ Partial Public Class Comms
                 ' Channels up to MaxOneW are checked, but only those below SuppOneW are sent; the
                 ' rest only warn when enabled.
                 If channel < CurrentDevice.SuppOneW Then
-                    If OneWireConf(channel).Interfaz <> Interface_OneW.OFF Then
+                    If OneWireConf(channel).Interfaz <> INT_NONE Then
                         Text = "ONEWCONF" & channel.ToString("0") & "=" & RaltefenTrim(OneWireConf(channel).Nombre)
                         Text = Text & ",UNIT=" & RaltefenTrim(OneWireConf(channel).Unidad)
                         Text = Text & ",ONEWADD=" & OneWireConf(channel).Address
                         Select Case OneWireConf(channel).Interfaz
-                            Case Interface_OneW.ONEW_TEMP
+                            Case INT_1W_TEMP
                                 Text = Text & ",1WTEMP"
-                            Case Interface_OneW.ONEW_HUM
+                            Case INT_1W_HUM
                                 Text = Text & ",1WHUM"
-                            Case Interface_OneW.ONEW_LEVEL_ULTRA
+                            Case INT_1W_LEVEL
                                 If CurrentDevice.Features2 And &H4000 Then
                                     Text = Text & ",1WLEVEL"
                                     Text = Text & ",HEIGHT=" & OneWireConf(channel).ProbeHeight
@@ -1358,7 +1358,7 @@ Partial Public Class Comms
                         If Text <> "" Then confB.AppendLine(Text)
                     Next
                 Else
-                    If OneWireConf(channel).Interfaz <> Interface_OneW.OFF Then
+                    If OneWireConf(channel).Interfaz <> INT_NONE Then
                         If CurrentDevice.SuppOneW = 0 Then
                             fConfReview.Anadir(fLang.Translate("Sondas: Configuró canales sonda, pero su dispositivo no lo soporta.", -1) & ChannelConfString(channel, 0))
                         Else
@@ -1376,18 +1376,18 @@ Partial Public Class Comms
                 ' Channels at or above SuppExp are never sent; they only raise a warning when not
                 ' Disabled.
                 If channel >= CurrentDevice.SuppExp Then 'Si el canal no está soportado sólo puede verse si está desactivado
-                    If ModulosConf(channel).Mode <> ExpanssionModeType.Disabled Then 'Si se ha activado un canal que no está soportado
+                    If ModulosConf(channel).Mode <> MDL_MODE_NONE Then 'Si se ha activado un canal que no está soportado
                         fConfReview.Anadir(fLang.Translate("Expansiones: Configuró canales de expansion que su dispositivo no soporta. Su dispositivo soporta los canales 0 a ", -1) & CurrentDevice.SuppExp & ChannelConfString(channel, 0))
                     End If
                 Else
                     Select Case ModulosConf(channel).Mode
-                        Case ExpanssionModeType.Disabled
+                        Case MDL_MODE_NONE
                             If FirstExecCh Then
                                 Text = "DISEXPINPUT" & channel.ToString("0")
                                 confB.AppendLine(Text)
                             End If
 
-                        Case ExpanssionModeType.DigitalInput
+                        Case MDL_MODE_DIGITAL
                             Text = "EXPINPUTDCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).D_Nombre)
                             Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
                             If ModulosConf(channel).D_NC Then
@@ -1448,7 +1448,7 @@ Partial Public Class Comms
                                 confB.AppendLine(Text)
                             Next
 
-                        Case ExpanssionModeType.AnalogueInput
+                        Case MDL_MODE_FLOW
                             Text = "EXPINPUTQCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).Q_Nombre)
                             Text = Text & ",UNIT=" & RaltefenTrim(ModulosConf(channel).Q_Unidad)
                             Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
@@ -1511,21 +1511,21 @@ Partial Public Class Comms
                                 confB.AppendLine(Text)
                             Next
 
-                        Case ExpanssionModeType.PressureInput
+                        Case MDL_MODE_COUNTER
                             Text = "EXPINPUTCCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).C_Nombre)
                             Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
                             Text = Text & ",UNIT=" & RaltefenTrim(ModulosConf(channel).C_Unidad)
                             Text = Text & ",RATIO=" & MyStr(ModulosConf(channel).C_Ratio)
                             confB.AppendLine(Text)
 
-                        Case ExpanssionModeType.AnalogueOutput
+                        Case MDL_MODE_ANALOG
                             Text = "EXPINPUTACONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).A_Nombre)
                             Text = Text & ",UNIT=" & RaltefenTrim(ModulosConf(channel).A_Unidad)
                             Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
                             Select Case ModulosConf(channel).A_Interface
-                                Case OUT_Expans_Interface.CURR_AO
+                                Case INT_4a20
                                     Text = Text & ",CURRENT"
-                                Case OUT_Expans_Interface.V_10V
+                                Case INT_0a10
                                     Text = Text & ",10V"
                             End Select
                             Text = Text & ",BSVAL=" & ModulosConf(channel).A_IE.ToString.Replace(",", ".")
@@ -1595,11 +1595,11 @@ Partial Public Class Comms
                                 End If
                                 confB.AppendLine(Text)
                             Next
-                        Case ExpanssionModeType.DigitalOutput
+                        Case MDL_MODE_DIGITAL_OUT
                             Text = "EXPINPUTDOCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).DO_Nombre)
                             Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
                             confB.AppendLine(Text)
-                        Case ExpanssionModeType.TemperaturePT100
+                        Case MDL_MODE_PT100
                             ' PT100 channels need Features bit &H40000000. Without it nothing is
                             ' sent for the channel, not even a removal.
                             If CurrentDevice.Features And &H40000000 Then
@@ -1664,7 +1664,7 @@ Partial Public Class Comms
                                 fConfReview.Anadir(fLang.Translate("Expansiones: El firmware en su dispositivo no soporta el modo PT100 en los canales de expansión.", -1) & ChannelConfString(channel, 0))
                             End If
 
-                        Case ExpanssionModeType.LinearOutput
+                        Case MDL_MODE_ANALOG_OUT
                             ' Linear outputs need Features bit 524288; without it they only raise
                             ' a warning.
                             If CurrentDevice.Features And 524288 Then
@@ -1699,7 +1699,7 @@ Partial Public Class Comms
         End If
         For channel = 0 To CurrentDevice.MaxMath - 1
             If channel < maxMCreal Then
-                If MathConf(channel).Interfaz <> Interface_Math.OFF Then
+                If MathConf(channel).Interfaz <> INT_NONE Then
                     Text = "MCCONF" & channel.ToString("0") & "=" & RaltefenTrim(MathConf(channel).Nombre)
                     Text = Text & ",UNIT=" & RaltefenTrim(MathConf(channel).Unidad)
                     Text = Text & ",EQ=" & RaltefenTrim(MathConf(channel).Ecuacion)
@@ -1775,7 +1775,7 @@ Partial Public Class Comms
                     If Text <> "" Then confB.AppendLine(Text)
                 Next
             Else
-                If MathConf(channel).Interfaz <> Interface_Math.OFF Then
+                If MathConf(channel).Interfaz <> INT_NONE Then
                     If maxMCreal = 0 Then
                         fConfReview.Anadir(fLang.Translate("C.Matemáticos: Configuró canales matemáticos, pero su dispositivo no lo soporta.", -1))
                     Else

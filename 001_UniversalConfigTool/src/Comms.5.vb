@@ -341,15 +341,15 @@ ActNotSupp:
             Estado = Estado & ",UNIT=" & AnalogConf(Index).Unidad
 
             Select Case AnalogConf(Index).Interfaz
-                Case [Enum].Ins_4_20mA
+                Case INT_4a20
                     Estado = Estado & ",CURRENT"
-                Case [Enum].Ins_1V
+                Case INT_0a1
                     Estado = Estado & ",1V"
-                Case [Enum].Ins_5V
+                Case INT_0a5
                     Estado = Estado & ",5V"
-                Case [Enum].Ins_10V
+                Case INT_0a10
                     Estado = Estado & ",10V"
-                Case [Enum].Ins_Press
+                Case INT_PRESSURE
                     Estado = Estado & ",PRESSURE"
             End Select
 
@@ -702,6 +702,29 @@ ContinueWhile:
         CommsSem.ReleaseMutex()
 
         WriteDeviceRTC = Success
+    End Function
+
+    ''' <summary>
+    ''' Reply layout: "#A2", yyMMddHHmmss, device UTC offset in minutes (empty when the device has
+    ''' no zone). Any other reply leaves CurrentDevice unchanged.
+    ''' </summary>
+    Public Function ReadDeviceRTC() As Boolean
+        Dim Success As Boolean = False
+
+        CommsSem.WaitOne()
+
+        TxSer("#5D", TimeOut)
+        If Mid(RxBuf, 1, 3) = "#A2" Then
+            If DateTime.TryParseExact(GetField(2, ""), "yyMMddHHmmss", Globalization.CultureInfo.InvariantCulture, Globalization.DateTimeStyles.None, CurrentDevice.RTC) Then
+                CurrentDevice.tzValid = (GetField(3, "") <> "")
+                CurrentDevice.TZ = Val(GetField(3, "0"))
+                Success = True
+            End If
+        End If
+
+        CommsSem.ReleaseMutex()
+
+        ReadDeviceRTC = Success
     End Function
 
 

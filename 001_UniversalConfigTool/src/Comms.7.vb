@@ -368,6 +368,28 @@ Partial Public Class Comms
         PressCalTableWrite = Ans
     End Function
 
+    ''' <summary>
+    ''' Reads one stored row: "#FC3" + sensor + row gives "#0331" + raw, press and range (five
+    ''' digits each, pressures in thousandths as PressCalTableWrite sends them) + yyMMdd date.
+    ''' </summary>
+    Public Function PressCalTableRead(SensorIndex As Integer, TableIndex As Integer, ByRef Raw As Integer, ByRef Press As Single, ByRef CalDate As Date, ByRef SensorRange As Single) As Boolean
+        Dim Ans As Boolean
+
+        Ans = False
+        CommsSem.WaitOne()
+        TxSer("#FC3" & SensorIndex & TableIndex, TimeOut)
+        If Mid$(RxBuf, 1, 5) = "#0331" Then
+            Ans = True
+            Raw = CInt(Val(Mid$(RxBuf, 6, 5)))
+            Press = CSng(Val(Mid$(RxBuf, 11, 5)) / 1000)
+            SensorRange = CSng(Val(Mid$(RxBuf, 16, 5)) / 1000)
+            Date.TryParseExact(Mid$(RxBuf, 21, 6), "yyMMdd", Nothing, Globalization.DateTimeStyles.None, CalDate)
+        End If
+        CommsSem.ReleaseMutex()
+
+        PressCalTableRead = Ans
+    End Function
+
     Public Function SendCommand(Command As String) As Boolean
         SendCommand = False
         CommsSem.WaitOne()

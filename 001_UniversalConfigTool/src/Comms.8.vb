@@ -57,6 +57,12 @@ Partial Public Class Comms
         End If
     End Sub
     ''' <summary>
+    ''' Sends and waits for the reply with the link's default timeout.
+    ''' </summary>
+    Public Sub TxSer(ByRef Texto As String)
+        TxSer(Texto, TimeOut)
+    End Sub
+    ''' <summary>
     ''' Bytes before "#" are discarded, and the frame runs to the next CR. A read timeout ends the
     ''' loop through the Catch and returns False with RxBuf still "".
     ''' </summary>

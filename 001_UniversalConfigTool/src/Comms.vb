@@ -271,7 +271,7 @@ Comms_Error:    ' In case of error do all necessary to clean up the Comm structu
             Case 0, 1
                 Result = fComms.LocalCom.IsOpen()
             Case 2
-                Result = bt.btComStatus.ComOpen()
+                Result = bt.btComStatus.ComOpen
         End Select
         Return Result
     End Function

@@ -700,5 +700,16 @@ Partial Public Class E_Analog
 
 #End Region
 
+    ''' <summary>
+    ''' Puts every one of the analog inputs back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In AnalogConf
+            ClearConf(c)
+            If c IsNot Nothing Then c.LogOpt = 1
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -8,10 +8,10 @@ Public Class E_Aux
         Try
             ' One icon per setup, shown when that setup's alarm is enabled. Errors are ignored,
             ' leaving the icons as they were.
-            ImagenAlarmaConfigurada_0.Visible = AuxConf(Index).HabilAlarma(CONFIG0)
-            ImagenAlarmaConfigurada_1.Visible = AuxConf(Index).HabilAlarma(CONFIG1)
-            ImagenAlarmaConfigurada_2.Visible = AuxConf(Index).HabilAlarma(CONFIG2)
-            ImagenAlarmaConfigurada_3.Visible = AuxConf(Index).HabilAlarma(CONFIG3)
+            ImagenAlarmaConfigurada_0.Visible = AuxConf(Index).HabilAlarma(0)
+            ImagenAlarmaConfigurada_1.Visible = AuxConf(Index).HabilAlarma(1)
+            ImagenAlarmaConfigurada_2.Visible = AuxConf(Index).HabilAlarma(2)
+            ImagenAlarmaConfigurada_3.Visible = AuxConf(Index).HabilAlarma(3)
         Catch O_O As Exception
         End Try
     End Sub
@@ -245,7 +245,7 @@ Public Class E_Aux
     ''' </summary>
     Public Sub ChangeIndex(ByRef NewIndex As Short)
         Index = NewIndex
-        ConfSelect = CONFIG0
+        ConfSelect = 0
         LoadText()
     End Sub
 
@@ -346,7 +346,7 @@ Public Class E_Aux
         ' Save before changing ConfSelect so the edits on screen go to the setup being left, not
         ' the one being opened.
         SaveData()
-        ConfSelect = CONFIG0
+        ConfSelect = 0
         LoadData()
         ' This re-applies the enable states for the newly loaded setup. It also writes HabilAlarma
         ' back with the value LoadData just set.
@@ -355,21 +355,21 @@ Public Class E_Aux
 
     Private Sub Config1_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config1.MouseClick
         SaveData()
-        ConfSelect = CONFIG1
+        ConfSelect = 1
         LoadData()
         AlarmaHabil_Click(AlarmaHabil, New System.EventArgs())
     End Sub
 
     Private Sub Config2_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config2.MouseClick
         SaveData()
-        ConfSelect = CONFIG2
+        ConfSelect = 2
         LoadData()
         AlarmaHabil_Click(AlarmaHabil, New System.EventArgs())
     End Sub
 
     Private Sub Config3_MouseClick(ByVal sender As Object, ByVal e As System.EventArgs) Handles Config3.MouseClick
         SaveData()
-        ConfSelect = CONFIG3
+        ConfSelect = 3
         LoadData()
         AlarmaHabil_Click(AlarmaHabil, New System.EventArgs())
     End Sub
@@ -613,12 +613,22 @@ Public Class E_Aux
         ' Every activation returns to setup 0 and starts the once-a-second field check. Deactivate
         ' stops the check again.
         Config0.Checked = True
-        ConfSelect = CONFIG0
+        ConfSelect = 0
         Timer1.Enabled = True
     End Sub
 
     Private Sub E_Aux_Deactivate(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Deactivate
         Timer1.Enabled = False
     End Sub
+    ''' <summary>
+    ''' Puts every one of the auxiliary inputs back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In AuxConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

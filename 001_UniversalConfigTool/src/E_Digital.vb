@@ -666,5 +666,15 @@ Public Class E_Digital
     End Sub
 
 
+    ''' <summary>
+    ''' Puts every one of the digital inputs back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In DigitalConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -5,6 +5,9 @@ Namespace UniversalConfigTool
 Partial Public Class E_MODBUS
     Inherits System.Windows.Forms.Form
 
+    ' True while LoadData fills the controls.
+    Private LoadingData As Boolean
+
     ''' <summary>
     ''' This copies channel Index, its alarm set ConfSelect and the shared MODBUS link settings into
     ''' the controls. LoadingData stays True until the very end.

@@ -399,5 +399,16 @@ Partial Public Class E_MODBUS
 
     End Sub
 
+    ''' <summary>
+    ''' Puts every one of the MODBUS channels back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In MODBUSConf
+            ClearConf(c)
+            If c IsNot Nothing Then c.LogOpt = 1
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

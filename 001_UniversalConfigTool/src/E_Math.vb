@@ -680,5 +680,16 @@ Public Class E_Math
         Principal.cambiar_subtitulo_boton_subnavegacion("E_Math_" & Index & "subtitulo", new_sub_name)
     End Sub
 #End Region
+    ''' <summary>
+    ''' Puts every one of the math channels back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In MathConf
+            ClearConf(c)
+            If c IsNot Nothing Then c.LogOpt = 1
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -96,27 +96,27 @@ Partial Public Class E_Modular
         ' A channel that is not enabled gets an empty subtitle; otherwise the name comes from the
         ' settings of its mode.
         Select Case ModulosConf(Index).Mode
-            Case E_Mode.NOT_ENABLED
+            Case MDL_MODE_NONE
                 NombreBoton = ""
-            Case E_Mode.DIGITAL_INPUT
+            Case MDL_MODE_DIGITAL
                 NombreBoton = ModulosConf(Index).D_Nombre
 
-            Case E_Mode.FLOWMETER
+            Case MDL_MODE_FLOW
                 NombreBoton = ModulosConf(Index).Q_Nombre
 
-            Case E_Mode.COUNTER
+            Case MDL_MODE_COUNTER
                 NombreBoton = ModulosConf(Index).C_Nombre
 
-            Case E_Mode.ANALOG_INPUT
+            Case MDL_MODE_ANALOG
                 NombreBoton = ModulosConf(Index).A_Nombre
 
-            Case E_Mode.DIGITAL_OUTPUT
+            Case MDL_MODE_DIGITAL_OUT
                 NombreBoton = ModulosConf(Index).DO_Nombre
 
-            Case E_Mode.THERMOMETER
+            Case MDL_MODE_PT100
                 NombreBoton = ModulosConf(Index).T_Nombre
 
-            Case E_Mode.ANALOG_OUTPUT
+            Case MDL_MODE_ANALOG_OUT
                 NombreBoton = ModulosConf(Index).AO_Nombre
 
         End Select
@@ -143,7 +143,7 @@ Partial Public Class E_Modular
                 SSTab1.SelectedIndex = 5
             Case 6
                 SSTab1.SelectedIndex = 6
-            Case E_Mode.ANALOG_OUTPUT
+            Case MDL_MODE_ANALOG_OUT
                 SSTab1.SelectedIndex = 7
         End Select
         ' Every mode change sends the input back to the first entry, so any input chosen earlier
@@ -173,7 +173,7 @@ Partial Public Class E_Modular
             Case 6
                 'Sondas PT100 sólo 0,1,3,4
                 MaxIndex = 4
-            Case E_Mode.ANALOG_OUTPUT
+            Case MDL_MODE_ANALOG_OUT
                 'Salidas analógicas cubichos. Desde el 0, 1, 3 y 4
                 MaxIndex = 4
         End Select

@@ -362,5 +362,15 @@ Partial Public Class E_OneWire
 
 #End Region
 
+    ''' <summary>
+    ''' Puts every one of the 1-Wire probes back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In OneWireConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

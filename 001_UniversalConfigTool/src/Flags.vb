@@ -486,5 +486,15 @@ L0:
     End Sub
     Private Sub CheckLun_CheckedChanged(ByVal sender As Object, ByVal e As EventArgs) Handles CheckLun.CheckedChanged
     End Sub
+    ''' <summary>
+    ''' Puts every one of the flags back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In FlagConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

@@ -67,7 +67,7 @@ Partial Public Class General
         ShowZenrilin.Checked = True
         ' ComStat is only overwritten when the Zenrilin channel is active. Otherwise it keeps its
         ' current text.
-        If fComms.ComChannel = CommChannel.ZenrilinChannel Then
+        If fComms.ComChannel = ComOpt.COM_ZENRILIN Then
             ComStat.Text = fLang.Translate("Conectado a Zenrilin", True)
         End If
         ResourceUseCalc.CalcConfResourceUse()

@@ -287,7 +287,7 @@ Partial Public Class General
         ' These three prompts run only when the device reports ZID support. Each compares the
         ' value to be written with the one already on the device and can put the device value
         ' back.
-        If CurrentDevice.Features2 And DevFeats2.ZID Then
+        If CurrentDevice.Features2 And FEATURES2_ZID_SUPPORT Then
             If GeneralConf.ZID <> "" And CurrentDevice.ZID <> "" Then
                 If GeneralConf.ZID <> CurrentDevice.ZID Then
                     If MsgBox(fLang.Translate("El Zenrilin ID que se va a escribir es diferente del que tiene actualmente el dispositivo, ¿esta seguro de que desea modificarlo? Si modifica el Zenrilin ID el dispositivo será asignado a otra estación en Zenrilin.", -1), MsgBoxStyle.YesNo, CurrentDevice.ModelName) = MsgBoxResult.No Then

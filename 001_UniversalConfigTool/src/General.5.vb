@@ -3,12 +3,6 @@ Partial Public Class General
     Inherits System.Windows.Forms.Form
 
     ''' <summary>
-    ''' Host and TLS port loaded by BtnLoadRaltefenServerParams. The port is kept as text because it
-    ''' goes straight into TextPort.
-    ''' </summary>
-    Private Const IP_ZenrilinWebRaltefen As String = "configserver.example"
-
-    ''' <summary>
     ''' Rebuilds GeneralConf, GPRSConf, AdvConf and LANConf from CurrentInifile, starting from
     ''' Clear(). The newer "TLFM" phone format takes precedence over the older "TLF" format.
     ''' </summary>

@@ -48,13 +48,13 @@ Partial Public Class General
             Select Case CurrentDevice.ID
                 Case 3, 11, 12
                     If CurrentDevice.VBat > 3.65 Then
-                        CurrentDevice.BatteryColor = BAT_VERDE
+                        CurrentDevice.BatteryColor = BatteryColor.Verde
                     ElseIf CurrentDevice.VBat > 3.62 Then
-                        CurrentDevice.BatteryColor = BAT_NARANJA
+                        CurrentDevice.BatteryColor = BatteryColor.Naranja
                     ElseIf CurrentDevice.VBat > 3.0 Then
-                        CurrentDevice.BatteryColor = BAT_ROJO
+                        CurrentDevice.BatteryColor = BatteryColor.Rojo
                     Else
-                        CurrentDevice.BatteryColor = BAT_AGOTADA
+                        CurrentDevice.BatteryColor = BatteryColor.Vacio
                     End If
 
             End Select
@@ -129,14 +129,14 @@ Partial Public Class General
         ' Each known colour shows exactly one battery image. A colour outside these five cases
         ' leaves the images and the reset button unchanged.
         Select Case CurrentDevice.BatteryColor
-            Case BAT_VERDE
+            Case BatteryColor.Verde
                 ImagenBateriaVerde.Visible = True
                 ImagenBateriaNaranja.Visible = False
                 ImagenBateriaRojo.Visible = False
                 ImagenBateriaBlanco.Visible = False
                 ImagenBateriaAgotada.Visible = False
                 ButtonBatRst.Visible = False
-            Case BAT_NARANJA
+            Case BatteryColor.Naranja
                 ImagenBateriaVerde.Visible = False
                 ImagenBateriaNaranja.Visible = True
                 ImagenBateriaRojo.Visible = False
@@ -145,21 +145,21 @@ Partial Public Class General
                 ' The battery reset button is offered only for orange, red and exhausted states,
                 ' and only from firmware 926 (v9.26) upward.
                 ButtonBatRst.Visible = (CurrentDevice.FW_Ver >= 926)
-            Case BAT_ROJO
+            Case BatteryColor.Rojo
                 ImagenBateriaVerde.Visible = False
                 ImagenBateriaNaranja.Visible = False
                 ImagenBateriaRojo.Visible = True
                 ImagenBateriaBlanco.Visible = False
                 ImagenBateriaAgotada.Visible = False
                 ButtonBatRst.Visible = (CurrentDevice.FW_Ver >= 926)
-            Case BAT_AGOTADA
+            Case BatteryColor.Vacio
                 ImagenBateriaVerde.Visible = False
                 ImagenBateriaNaranja.Visible = False
                 ImagenBateriaRojo.Visible = False
                 ImagenBateriaBlanco.Visible = False
                 ImagenBateriaAgotada.Visible = True
                 ButtonBatRst.Visible = (CurrentDevice.FW_Ver >= 926)
-            Case BAT_BLANCO
+            Case BatteryColor.Desconocido
                 ImagenBateriaVerde.Visible = False
                 ImagenBateriaNaranja.Visible = False
                 ImagenBateriaRojo.Visible = False

@@ -40,6 +40,8 @@ Partial Public Class General
 
     ' Requerido por el Diseñador de Windows Forms
     Private components As System.ComponentModel.IContainer
+    ' Holds the map of ConfigurarPosicionGeografica, which shows and hides it.
+    Friend PanelContenedorMapa As New System.Windows.Forms.Panel
     Friend WithEvents ComboBoxCountryOperators As System.Windows.Forms.ComboBox
     Friend WithEvents TextAPNUserName As System.Windows.Forms.TextBox
     Friend WithEvents TextAPNServer As System.Windows.Forms.TextBox

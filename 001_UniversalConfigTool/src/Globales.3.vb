@@ -614,6 +614,51 @@ Partial Module Globales
     End Class
 #End Region
 
+    ''' <summary>
+    ''' Allocates the array fields of a configuration class: Count entries each (setups, or the
+    ''' actions of a timer), and for the action tables (,) Count setups by actions 0..MAX_ACTION.
+    ''' Flag, MODBUS, Math and expansion pages keep four setups too (Config0..3; E_Modular.4 reads 0..3).
+    ''' </summary>
+    Friend Sub AllocConfArrays(ByVal Conf As Object, ByVal Count As Integer)
+        For Each f As Reflection.FieldInfo In Conf.GetType().GetFields()
+            If f.FieldType.IsArray Then
+                If f.FieldType.GetArrayRank() = 2 Then
+                    f.SetValue(Conf, Array.CreateInstance(f.FieldType.GetElementType(), Count, MAX_ACTION + 1))
+                Else
+                    f.SetValue(Conf, Array.CreateInstance(f.FieldType.GetElementType(), Count))
+                End If
+            End If
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Puts every field of a configuration object back to its default, as the pages' Clear() want
+    ''' it: texts "", flags False, numbers 0 and times 00:00 (today), in its arrays too.
+    ''' </summary>
+    Friend Sub ClearConf(ByVal Conf As Object)
+        If Conf Is Nothing Then Return
+        For Each f As Reflection.FieldInfo In Conf.GetType().GetFields()
+            If f.FieldType.IsArray Then
+                Dim a As Array = CType(f.GetValue(Conf), Array)
+                If a Is Nothing Then Continue For
+                Array.Clear(a, 0, a.Length)
+                If a.Rank = 1 AndAlso Not f.FieldType.GetElementType().IsPrimitive Then
+                    For i As Integer = 0 To a.Length - 1
+                        a.SetValue(ConfDefault(f.FieldType.GetElementType()), i)
+                    Next
+                End If
+            Else
+                f.SetValue(Conf, ConfDefault(f.FieldType))
+            End If
+        Next
+    End Sub
+
+    Private Function ConfDefault(ByVal t As Type) As Object
+        If t Is GetType(String) Then Return ""
+        If t Is GetType(Date) Then Return Today
+        Return Activator.CreateInstance(t)
+    End Function
+
 #Region "Clases de configuracion de canales"
     Public Class TPConfAnalog
         Public Nombre As String
@@ -645,6 +690,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_ANALOG_CONF)
+        End Sub
     End Class
 
     Public Class TPConfAux
@@ -674,6 +722,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_AUX_CONF)
+        End Sub
     End Class
 
     Public Class TPConfCaudal
@@ -704,6 +755,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_CAUDAL_CONF)
+        End Sub
     End Class
 
     Public Class TPConfDigital
@@ -725,6 +779,9 @@ Partial Module Globales
         Public Eq() As Short
         Public ActHi(,) As Short
         Public ActLo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_DIGITAL_CONF)
+        End Sub
     End Class
 
     Public Class TPConfFlag
@@ -744,6 +801,9 @@ Partial Module Globales
         Public Week() As Byte
         Public ActHi(,) As Short
         Public ActLo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, 4)
+        End Sub
     End Class
 
     Public Class TPConfMODBUS
@@ -784,6 +844,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, 4)
+        End Sub
     End Class
 
     Public Class TPConfMath
@@ -812,6 +875,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, 4)
+        End Sub
     End Class
 
     Public Class TPConfModulos
@@ -921,6 +987,9 @@ Partial Module Globales
         Public AO_FE As Single
         Public AO_EqIE As Single
         Public AO_EqFE As Single
+        Public Sub New()
+            AllocConfArrays(Me, 4)
+        End Sub
     End Class
 
     Public Class TPConfOneWire
@@ -950,6 +1019,9 @@ Partial Module Globales
         Public ActHi(,) As Short
         Public ActLo(,) As Short
         Public ActNo(,) As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_ONEW_CONF)
+        End Sub
     End Class
 
     Public Class TPCyclicTimer
@@ -961,6 +1033,9 @@ Partial Module Globales
         Public Week As Byte
         Public Eq As Short
         Public Act() As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_ACTION + 1)
+        End Sub
     End Class
 
     Public Class TPMonthTimer
@@ -968,6 +1043,9 @@ Partial Module Globales
         Public StartTime As Date
         Public Mes As Double
         Public Act() As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_ACTION + 1)
+        End Sub
     End Class
 
     Public Class TPWeekTimer
@@ -975,6 +1053,9 @@ Partial Module Globales
         Public StartTime As Date
         Public Week As Byte
         Public Act() As Short
+        Public Sub New()
+            AllocConfArrays(Me, MAX_ACTION + 1)
+        End Sub
     End Class
 #End Region
 

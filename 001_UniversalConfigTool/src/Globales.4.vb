@@ -51,6 +51,27 @@ Partial Module Globales
     Public Const HERMES_M103 As Short = 17
     Public Const NEMOS_N100_PLUS As Short = 18
 
+    ' IDs of another hardware line (Comms.4, ResourceUseCalc): no product ID above takes them.
+    Public Enum DeviceType As Short
+        Zenrilin3 = 101
+        Zenrilin3_Ext = 102
+        Zenrilin_5_ext_G2 = 103
+        Zenrilin_5_ntc_ext = 104
+        NX1000 = 105
+    End Enum
+    Public Const HWID_DF1 As Short = 111
+    Public Const HWID_DF1EX As Short = 112
+    Public Const HWID_DF9 As Short = 113
+    Public Const HWID_DB7 As Short = 114
+    Public Const HWID_ZMC As Short = 115
+    Public Const HWID_DC1 As Short = 116
+    Public Const HWID_GMC As Short = 117
+
+    Public Enum SampleRate As Short
+        Seg_64 = 64
+        Seg_256 = 256
+    End Enum
+
     Public Const SUB_NONE As Short = 0
     Public Const SUB_N100_PLUS As Short = 1
     Public Const SUB_N110_PLUS As Short = 2

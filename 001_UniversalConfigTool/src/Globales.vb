@@ -31,6 +31,10 @@ Partial Module Globales
     Public Const MDL_MODE_PT100 As Short = 6
     Public Const MDL_MODE_ANALOG_OUT As Short = 7
 
+    'Mensaje de ventana para arrastrar formularios sin borde (ExpSetTotal)
+    Public Const WM_NCLBUTTONDOWN As Integer = &HA1
+    Public Const HTCAPTION As Integer = 2
+
 #End Region
 
     Public Const MAX_AUX_NUM As Short = 4

@@ -1,6 +1,8 @@
 Namespace UniversalConfigTool
 Public Class Lang
     Public LangSel As Short
+    Public Const SPANISH As Short = 1
+    Public Const ENGLISH As Short = 2
     Dim Idiom As New List(Of String)
     Dim Diccionario_traducciones As New Dictionary(Of String, String())
     Dim DictLoaded As Boolean

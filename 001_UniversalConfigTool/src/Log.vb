@@ -40,6 +40,28 @@ Public Class Log
 
 #Region "SOLICITAR RUTA DE ALMACENAMIENTO"
 
+    ''' <summary>
+    ''' Starts the download from the picked date and time into Path.Text; a second click while it
+    ''' runs asks DownloadLogToCSV to stop.
+    ''' </summary>
+    Private Sub StarBut_Click(sender As Object, e As EventArgs)
+        If DownloadInProgress Then
+            Cancel = True
+        ElseIf Not fComms.OnLine Then
+            MsgBox(fLang.Translate("Debe iniciar la comunicación primero"), MsgBoxStyle.OkOnly, CurrentDevice.ModelName)
+        ElseIf Path.Text = "" Then
+            MsgBox(fLang.Translate("Debe seleccionar la ruta de descarga"), MsgBoxStyle.OkOnly, CurrentDevice.ModelName)
+        Else
+            DownloadDate = DatePicker.Value.Date + TimePicker.Value.TimeOfDay
+            DownloadPath = Path.Text
+            LockForm(True)
+            fPrincipal.habilitar_deshabilitar_navegacion(False)
+            StarBut.Text = fLang.Translate("Detener", -1)
+            System.Windows.Forms.Cursor.Current = System.Windows.Forms.Cursors.WaitCursor
+            BackgroundWorkerDownload.RunWorkerAsync()
+        End If
+    End Sub
+
     ' *****************************************************************
     ' ***** SELECCIÓN RUTA DE DESCARGA
     ' *****************************************************************

@@ -166,5 +166,138 @@ Partial Public Class MTimer
 
     End Sub
 
+    ''' <summary>
+    ''' The day mask as text, lowest bit first: character N is "1" when bit N-1 is set (box N of a
+    ''' row, see GetMonth). Always 32 characters.
+    ''' </summary>
+    Private Function Dec2Bin(ByVal Value As Double) As String
+        Dim Bits As Long = CLng(Value)
+        Dim Text As String = ""
+        For i As Integer = 0 To 31
+            Text &= If(((Bits >> i) And 1) = 1, "1", "0")
+        Next
+        Return Text
+    End Function
+
+    ''' <summary>
+    ''' Shows the four timers of the current page (Index to Index + 3).
+    ''' </summary>
+    Public Sub LoadData()
+        _TimerHabil_0.CheckState = If(MTimerConf(Index + 0).HabilTimer, CheckState.Checked, CheckState.Unchecked)
+        TimerHabil_MouseClick(_TimerHabil_0, New System.EventArgs)
+        Try
+            _HoraInicio_0.Value = New Date(Now.Year, Now.Month, Now.Day, MTimerConf(Index + 0).StartTime.Hour, MTimerConf(Index + 0).StartTime.Minute, MTimerConf(Index + 0).StartTime.Second)
+        Catch ex As Exception
+            _HoraInicio_0.Value = New Date(Now.Year, Now.Month, Now.Day, 0, 0, 0)
+        End Try
+        SetMonth(MTimerConf(Index + 0).Mes, 0)
+        _TimerHabil_1.CheckState = If(MTimerConf(Index + 1).HabilTimer, CheckState.Checked, CheckState.Unchecked)
+        TimerHabil_MouseClick(_TimerHabil_1, New System.EventArgs)
+        Try
+            _HoraInicio_1.Value = New Date(Now.Year, Now.Month, Now.Day, MTimerConf(Index + 1).StartTime.Hour, MTimerConf(Index + 1).StartTime.Minute, MTimerConf(Index + 1).StartTime.Second)
+        Catch ex As Exception
+            _HoraInicio_1.Value = New Date(Now.Year, Now.Month, Now.Day, 0, 0, 0)
+        End Try
+        SetMonth(MTimerConf(Index + 1).Mes, 1)
+        _TimerHabil_2.CheckState = If(MTimerConf(Index + 2).HabilTimer, CheckState.Checked, CheckState.Unchecked)
+        TimerHabil_MouseClick(_TimerHabil_2, New System.EventArgs)
+        Try
+            _HoraInicio_2.Value = New Date(Now.Year, Now.Month, Now.Day, MTimerConf(Index + 2).StartTime.Hour, MTimerConf(Index + 2).StartTime.Minute, MTimerConf(Index + 2).StartTime.Second)
+        Catch ex As Exception
+            _HoraInicio_2.Value = New Date(Now.Year, Now.Month, Now.Day, 0, 0, 0)
+        End Try
+        SetMonth(MTimerConf(Index + 2).Mes, 2)
+        _TimerHabil_3.CheckState = If(MTimerConf(Index + 3).HabilTimer, CheckState.Checked, CheckState.Unchecked)
+        TimerHabil_MouseClick(_TimerHabil_3, New System.EventArgs)
+        Try
+            _HoraInicio_3.Value = New Date(Now.Year, Now.Month, Now.Day, MTimerConf(Index + 3).StartTime.Hour, MTimerConf(Index + 3).StartTime.Minute, MTimerConf(Index + 3).StartTime.Second)
+        Catch ex As Exception
+            _HoraInicio_3.Value = New Date(Now.Year, Now.Month, Now.Day, 0, 0, 0)
+        End Try
+        SetMonth(MTimerConf(Index + 3).Mes, 3)
+    End Sub
+
+    ''' <summary>
+    ''' Stores the four timers shown into MTimerConf.
+    ''' </summary>
+    Public Sub SaveData()
+        On Error Resume Next
+        MTimerConf(Index + 0).HabilTimer = _TimerHabil_0.Checked
+        MTimerConf(Index + 0).StartTime = _HoraInicio_0.Value
+        MTimerConf(Index + 0).Mes = GetMonth(0)
+        MTimerConf(Index + 1).HabilTimer = _TimerHabil_1.Checked
+        MTimerConf(Index + 1).StartTime = _HoraInicio_1.Value
+        MTimerConf(Index + 1).Mes = GetMonth(1)
+        MTimerConf(Index + 2).HabilTimer = _TimerHabil_2.Checked
+        MTimerConf(Index + 2).StartTime = _HoraInicio_2.Value
+        MTimerConf(Index + 2).Mes = GetMonth(2)
+        MTimerConf(Index + 3).HabilTimer = _TimerHabil_3.Checked
+        MTimerConf(Index + 3).StartTime = _HoraInicio_3.Value
+        MTimerConf(Index + 3).Mes = GetMonth(3)
+    End Sub
+
+    ''' <summary>
+    ''' Resets the sixteen timers (disabled, 00:00, no days, no actions) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For i As Short = 0 To 15
+            MTimerConf(i).HabilTimer = False
+            MTimerConf(i).StartTime = Today
+            MTimerConf(i).Mes = 0
+            For k As Short = 0 To 7
+                MTimerConf(i).Act(k) = 0
+            Next
+        Next
+        LoadData()
+    End Sub
+
+    ''' <summary>
+    ''' Writes all sixteen timers, section "MTIMER n", with the keys of the weekly timers and MES.
+    ''' </summary>
+    Public Sub SaveConf(ByRef ini As IniFile)
+        For i As Short = 0 To 15
+            ini.SetKeyValue(BoolToString(MTimerConf(i).HabilTimer), "MTIMER " & i, "HABIL")
+            ini.SetKeyValue(MTimerConf(i).StartTime.ToString("HH\:mm\:ss"), "MTIMER " & i, "INICIO")
+            ini.SetKeyValue(MTimerConf(i).Mes, "MTIMER " & i, "MES")
+            For k As Short = 0 To 7
+                ini.SetKeyValue(MTimerConf(i).Act(k), "MTIMER " & i, "ACT( " & k & ")")
+            Next
+        Next
+    End Sub
+
+    ''' <summary>
+    ''' Reads the sixteen timers from CurrentInifile; a missing key keeps the value of Clear.
+    ''' </summary>
+    Public Sub RestoreConf()
+        On Error Resume Next
+        Clear()
+        For i As Short = 0 To 15
+            MTimerConf(i).HabilTimer = StringToBool(CurrentInifile.GetKeyValue("MTIMER " & i, "HABIL"))
+            MTimerConf(i).StartTime = DateTime.ParseExact(CurrentInifile.GetKeyValue("MTIMER " & i, "INICIO").Trim, "H:m:s", Nothing)
+            MTimerConf(i).Mes = Val(CurrentInifile.GetKeyValue("MTIMER " & i, "MES"))
+            For k As Short = 0 To 7
+                MTimerConf(i).Act(k) = Val(CurrentInifile.GetKeyValue("MTIMER " & i, "ACT( " & k & ")"))
+            Next
+        Next
+        LoadData()
+        SaveData()
+        UpdateNavigationIndexName()
+    End Sub
+
+    Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
+        Timer1.Enabled = False
+        UpdateNavigationIndexName()
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub MTimer_Activated(sender As Object, e As EventArgs) Handles Me.Activated
+        Timer1.Enabled = True
+    End Sub
+
+    Private Sub MTimer_Deactivate(sender As Object, e As EventArgs) Handles Me.Deactivate
+        Timer1.Enabled = False
+        UpdateNavigationIndexName()
+    End Sub
+
 End Class
 End Namespace

@@ -98,7 +98,7 @@ Public Class MicroPLC
         If ScriptConf.Page(Index) <> "" Then
             Dim strings As String() = ScriptConf.Page(Index).Split("$")
             If strings.Length > 0 Then
-                For Each Str In strings
+                For Each Str As String In strings
                     Script.Items.Add(Str)
                 Next
             End If

@@ -42,7 +42,7 @@ Public Class PinUnlock
 
     Private Sub BackgroundWorkerComms_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerComms.DoWork
         Dim worker As BackgroundWorker = DirectCast(sender, BackgroundWorker)
-
+        fComms.SendCommand("PIN=" & PIN)
     End Sub
 
     Private Sub BackgroundWorkerComms_ProgressChanged(ByVal sender As System.Object, ByVal e As System.ComponentModel.ProgressChangedEventArgs) Handles BackgroundWorkerComms.ProgressChanged

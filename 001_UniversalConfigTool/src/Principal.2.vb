@@ -17,6 +17,9 @@ Partial Public Class Principal
 
     Private WithEvents MouseDetector As MouseDetector
 
+    Private Const GWL_EXSTYLE As Integer = -20
+    Private Const WS_EX_CLIENTEDGE As Integer = &H200
+
     Private Sub Principal_Load(sender As System.Object, e As System.EventArgs) Handles MyBase.Load
 
 

@@ -137,7 +137,7 @@ Partial Public Class Principal
         ' Pushes edits from the form currently shown into its data before the file is written. The
         ' failure when no form is loaded is ignored so that Guardar still runs.
         Try
-            formulario_actual.SaveData()
+            CObj(formulario_actual).SaveData()
         Catch ex As Exception
             ' no se puede guardar nada porque no hay formularios cargados
         End Try
@@ -184,26 +184,26 @@ Partial Public Class Principal
         Select Case CurrentDevice.ID
             ' Keep these model groups identical to the ones in RestoreConf, or saved sections will
             ' not be read back.
-            Case ProdID.HERMES_TCR200,
-                ProdID.HERMES_M100MB,
-                ProdID.HERMES_TCR210,
-                ProdID.HERMES_TCR200_PLUS
+            Case Globales.HERMES_TCR200,
+                Globales.HERMES_M100MB,
+                Globales.HERMES_TCR210,
+                Globales.HERMES_TCR200_PLUS
                 formulario_E_MODBUS.SaveConf(f)
-            Case ProdID.HERMES_M100
+            Case Globales.HERMES_M100
                 formulario_E_Modular.SaveConf(f)
-            Case ProdID.HERMES_M102,
-                ProdID.HERMES_M103
+            Case Globales.HERMES_M102,
+                Globales.HERMES_M103
                 formulario_E_MODBUS.SaveConf(f)
                 formulario_E_Modular.SaveConf(f)
                 formulario_E_OneWire.SaveConf(f)
-            Case ProdID.HERMES_LC2,
-                ProdID.HERMES_LC1,
-                ProdID.NEMOS_LP,
-                ProdID.HERMES_LC2_PLUS
+            Case Globales.HERMES_LC2,
+                Globales.HERMES_LC1,
+                Globales.NEMOS_LP,
+                Globales.HERMES_LC2_PLUS
                 formulario_E_OneWire.SaveConf(f)
-            Case ProdID.NEMOS_N200,
-                ProdID.NEMOS_LP_PLUS,
-                ProdID.NEMOS_N200_PLUS
+            Case Globales.NEMOS_N200,
+                Globales.NEMOS_LP_PLUS,
+                Globales.NEMOS_N200_PLUS
                 formulario_E_OneWire.SaveConf(f)
                 formulario_E_MODBUS.SaveConf(f)
         End Select
@@ -319,27 +319,27 @@ Partial Public Class Principal
             ' This list must mirror the model-specific sections in SaveConf. It uses
             ' CurrentDevice.ID after any model change made above.
             Select Case CurrentDevice.ID
-                Case ProdID.HERMES_TCR200,
-                    ProdID.HERMES_M100MB,
-                    ProdID.HERMES_TCR210,
-                    ProdID.HERMES_TCR200_PLUS
+                Case Globales.HERMES_TCR200,
+                    Globales.HERMES_M100MB,
+                    Globales.HERMES_TCR210,
+                    Globales.HERMES_TCR200_PLUS
                     formulario_E_MODBUS.RestoreConf()
-                Case ProdID.HERMES_M100
+                Case Globales.HERMES_M100
                     formulario_E_Modular.RestoreConf()
-                Case ProdID.HERMES_M102,
-                    ProdID.HERMES_M103
+                Case Globales.HERMES_M102,
+                    Globales.HERMES_M103
                     formulario_E_MODBUS.RestoreConf()
                     formulario_E_Modular.RestoreConf()
                     formulario_E_OneWire.RestoreConf()
-                Case ProdID.HERMES_LC2,
-                    ProdID.HERMES_LC1,
-                    ProdID.NEMOS_LP,
-                    ProdID.HERMES_LC2_PLUS
+                Case Globales.HERMES_LC2,
+                    Globales.HERMES_LC1,
+                    Globales.NEMOS_LP,
+                    Globales.HERMES_LC2_PLUS
                     formulario_E_OneWire.RestoreConf()
 
-                Case ProdID.NEMOS_N200,
-                    ProdID.NEMOS_LP_PLUS,
-                    ProdID.NEMOS_N200_PLUS
+                Case Globales.NEMOS_N200,
+                    Globales.NEMOS_LP_PLUS,
+                    Globales.NEMOS_N200_PLUS
                     formulario_E_OneWire.RestoreConf()
                     formulario_E_MODBUS.RestoreConf()
             End Select
@@ -593,74 +593,74 @@ Partial Public Class Principal
     Sub LoadModelBtn()
         If OP_SIMPLE_MENU = 0 Then
             Select Case CurrentDevice.ID
-                Case ProdID.HERMES_LC1
+                Case Globales.HERMES_LC1
                     BtnSeleccionModelo.Image = BtnModeloHermesLC1.Image
-                Case ProdID.HERMES_LC2
+                Case Globales.HERMES_LC2
                     BtnSeleccionModelo.Image = BtnModeloHermesLC2.Image
-                Case ProdID.HERMES_LC2_PLUS
+                Case Globales.HERMES_LC2_PLUS
                     BtnSeleccionModelo.Image = BtnModeloHermesLC2Plus.Image
-                Case ProdID.HERMES_TCR200
+                Case Globales.HERMES_TCR200
                     BtnSeleccionModelo.Image = BtnModeloHermesTCR200.Image
-                Case ProdID.HERMES_TCR200_PLUS
+                Case Globales.HERMES_TCR200_PLUS
                     BtnSeleccionModelo.Image = BtnModeloHermesTCR200Plus.Image
-                Case ProdID.HERMES_M100
+                Case Globales.HERMES_M100
                     BtnSeleccionModelo.Image = BtnModeloHermesM100.Image
-                Case ProdID.HERMES_M100MB
+                Case Globales.HERMES_M100MB
                     BtnSeleccionModelo.Image = BtnModeloHermesM100Modbus.Image
-                Case ProdID.HERMES_M102
+                Case Globales.HERMES_M102
                     BtnSeleccionModelo.Image = BtnModeloHermesM102.Image
-                Case ProdID.HERMES_M103
+                Case Globales.HERMES_M103
                     BtnSeleccionModelo.Image = BtnModeloHermesM103.Image
-                Case ProdID.NEMOS_N100
+                Case Globales.NEMOS_N100
                     BtnSeleccionModelo.Image = BtnModeloNemosN100.Image
-                Case ProdID.NEMOS_N100_PLUS
+                Case Globales.NEMOS_N100_PLUS
                     BtnSeleccionModelo.Image = BtnModeloNemosN100Plus.Image
-                Case ProdID.NEMOS_N200
+                Case Globales.NEMOS_N200
                     BtnSeleccionModelo.Image = BtnModeloNemosN200.Image
-                Case ProdID.NEMOS_N200_PLUS
+                Case Globales.NEMOS_N200_PLUS
                     BtnSeleccionModelo.Image = BtnModeloNemosN200Plus.Image
-                Case ProdID.NEMOS_LP
+                Case Globales.NEMOS_LP
                     BtnSeleccionModelo.Image = BtnModeloNemosLP.Image
-                Case ProdID.NEMOS_LP_PLUS
+                Case Globales.NEMOS_LP_PLUS
                     BtnSeleccionModelo.Image = BtnModeloNemosLPPlus.Image
-                Case ProdID.HERMES_TCR210
+                Case Globales.HERMES_TCR210
                     BtnSeleccionModelo.Image = BtnModeloHermesTCR210.Image
             End Select
         Else
             BtnSeleccionModelo.Image = Nothing
             BtnSeleccionModelo.Font = New System.Drawing.Font("Segoe UI Semibold", 12.0!)
             Select Case CurrentDevice.ID
-                Case ProdID.HERMES_LC1
+                Case Globales.HERMES_LC1
                     BtnSeleccionModelo.Text = BtnModeloHermesLC1.Text
-                Case ProdID.HERMES_LC2
+                Case Globales.HERMES_LC2
                     BtnSeleccionModelo.Text = BtnModeloHermesLC2.Text
-                Case ProdID.HERMES_LC2_PLUS
+                Case Globales.HERMES_LC2_PLUS
                     BtnSeleccionModelo.Text = BtnModeloHermesLC2Plus.Text
-                Case ProdID.HERMES_TCR200
+                Case Globales.HERMES_TCR200
                     BtnSeleccionModelo.Text = BtnModeloHermesTCR200.Text
-                Case ProdID.HERMES_TCR200_PLUS
+                Case Globales.HERMES_TCR200_PLUS
                     BtnSeleccionModelo.Text = BtnModeloHermesTCR200Plus.Text
-                Case ProdID.HERMES_M100
+                Case Globales.HERMES_M100
                     BtnSeleccionModelo.Text = BtnModeloHermesM100.Text
-                Case ProdID.HERMES_M100MB
+                Case Globales.HERMES_M100MB
                     BtnSeleccionModelo.Text = BtnModeloHermesM100Modbus.Text
-                Case ProdID.HERMES_M102
+                Case Globales.HERMES_M102
                     BtnSeleccionModelo.Text = BtnModeloHermesM102.Text
-                Case ProdID.HERMES_M103
+                Case Globales.HERMES_M103
                     BtnSeleccionModelo.Text = BtnModeloHermesM103.Text
-                Case ProdID.NEMOS_N100
+                Case Globales.NEMOS_N100
                     BtnSeleccionModelo.Text = BtnModeloNemosN100.Text
-                Case ProdID.NEMOS_N100_PLUS
+                Case Globales.NEMOS_N100_PLUS
                     BtnSeleccionModelo.Text = BtnModeloNemosN100Plus.Text
-                Case ProdID.NEMOS_N200
+                Case Globales.NEMOS_N200
                     BtnSeleccionModelo.Text = BtnModeloNemosN200.Text
-                Case ProdID.NEMOS_N200_PLUS
+                Case Globales.NEMOS_N200_PLUS
                     BtnSeleccionModelo.Text = BtnModeloNemosN200Plus.Text
-                Case ProdID.NEMOS_LP
+                Case Globales.NEMOS_LP
                     BtnSeleccionModelo.Text = BtnModeloNemosLP.Text
-                Case ProdID.NEMOS_LP_PLUS
+                Case Globales.NEMOS_LP_PLUS
                     BtnSeleccionModelo.Text = BtnModeloNemosLPPlus.Text
-                Case ProdID.HERMES_TCR210
+                Case Globales.HERMES_TCR210
                     BtnSeleccionModelo.Text = BtnModeloHermesTCR210.Text
             End Select
         End If

@@ -178,7 +178,7 @@ Partial Public Class Principal
         Try
             ' Any exception from saving the outgoing form is discarded, so switching subcategory
             ' always goes ahead even when the save fails or no form has been shown yet.
-            formulario_actual.SaveData()
+            CObj(formulario_actual).SaveData()
         Catch ex As Exception
 
         End Try

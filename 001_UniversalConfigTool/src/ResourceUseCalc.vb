@@ -129,7 +129,7 @@ Module ResourceUseCalc
           Case 3
             ResourceUse.PresTranPower += z(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
           Case 0
-            If AnalogConf(2).Interfaz = INT_PT Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
+            If AnalogConf(2).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
         End Select
 
       ' DF9 reads the transducer settings from analog channel 0, while DF1 uses channel 2.
@@ -148,7 +148,7 @@ Module ResourceUseCalc
           Case 3
             ResourceUse.PresTranPower += z(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
           Case 0
-            If AnalogConf(0).Interfaz = INT_PT Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
+            If AnalogConf(0).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
         End Select
 
       Case HWID_DB7
@@ -167,7 +167,7 @@ Module ResourceUseCalc
           Case 3
             ResourceUse.PresTranPower += VarMin30_OneW * 3.6 - VarMinFSKV23_OneW
           Case 0
-            If AnalogConf(0).Interfaz = INT_PT Then ResourceUse.PresTranPower += VarMin10_OneW * 3.6 - VarMinFSKV23_OneW
+            If AnalogConf(0).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += VarMin10_OneW * 3.6 - VarMinFSKV23_OneW
         End Select
 
       ' These models add only a fixed communication figure, with no transducer term.

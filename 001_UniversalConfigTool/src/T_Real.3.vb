@@ -68,7 +68,7 @@ Partial Class T_Real
     ''' per-model overrides. The order matters. Each step may only switch on what an earlier step
     ''' left off, otherwise a previous device's layout would show through.
     ''' </summary>
-    Private Sub T_Real_Activated(sender As Object, e As EventArgs)
+    Private Sub T_Real_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         'Establece el foco en el formulario
         Me.FocusOnMe = True
         fPrincipal.RefreshShow = True
@@ -696,7 +696,7 @@ Partial Class T_Real
     ''' Mirrors the start of T_Real_Activated: focus flag, RefreshShow and the timer are all
     ''' switched off together.
     ''' </summary>
-    Private Sub T_Real_Deactivate(sender As Object, e As EventArgs)
+    Private Sub T_Real_Deactivate(sender As Object, e As EventArgs) Handles MyBase.Deactivate
         Me.FocusOnMe = False
         fPrincipal.RefreshShow = False
         Me.Timer1.Enabled = False

@@ -156,8 +156,8 @@ Public Class T_Real_Telrolio
             End If
 
             'Actualizar RTC
-            If RTCText.Text <> "RTC: " & RTC Then
-                RTCText.Text = "RTC: " & RTC
+            If RTCText.Text <> "RTC: " & CurrentDevice.RTC Then
+                RTCText.Text = "RTC: " & CurrentDevice.RTC
             End If
 
             Timer1.Enabled = True

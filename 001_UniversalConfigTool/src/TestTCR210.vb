@@ -82,7 +82,7 @@ Public Class TestTCR210
 
             ' The comma is replaced so the voltage shows with a dot whatever the locale.
             DigitVin.Text = CStr(CurrentDevice.VBat).Replace(",", ".")
-            DigitSerial.Text = CurrentDevice.Serial()
+            DigitSerial.Text = CurrentDevice.Serial
 
             ' ProgressBar1.Maximum is 32. An RSSI outside 0 to 32 makes the Value assignment
             ' throw.
@@ -365,7 +365,7 @@ fin:
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial()
+        DigitSerial.Text = CurrentDevice.Serial
 
         ' Any single failure suppresses the sticker file.
         If Fallo Then

@@ -509,5 +509,15 @@ Public Class WTimer
     Private Sub TimerHabil_MouseClick(sender As Object, e As MouseEventArgs) Handles _TimerHabil_0.MouseClick, _TimerHabil_1.MouseClick, _TimerHabil_2.MouseClick, _TimerHabil_3.MouseClick
 
     End Sub
+    ''' <summary>
+    ''' Puts every one of the weekly timers back to its defaults (see ClearConf) and shows them.
+    ''' </summary>
+    Public Sub Clear()
+        For Each c In WTimerConf
+            ClearConf(c)
+        Next
+        LoadData()
+    End Sub
+
 End Class
 End Namespace

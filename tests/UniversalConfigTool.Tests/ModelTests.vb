@@ -1,0 +1,79 @@
+''' <summary>
+''' Issue 2, job 2: the model chosen in the model drop-down sets the device capabilities
+''' (TargetDeviceChange / DeviceNameToDeviceId) and the navigation follows them.
+''' </summary>
+<Collection("UI")>
+Public Class ModelTests
+
+    Private Shared Function StartPrincipal() As Principal
+        My.Settings.ShowFW9 = False
+        My.Settings.MustUpgrade = False
+        My.Settings.Save()
+        Dim p As New Principal
+        p.Show()
+        Return p
+    End Function
+
+    Private Shared Function SelectModelAndOpenInputsOutputs(p As Principal, modelButton As Button) As List(Of String)
+        p.BtnSeleccionModelo.PerformClick()
+        modelButton.PerformClick()
+        p.BtnEntradasSalidas.PerformClick()
+        Return p.PanelNavegacionSubcategoria.Controls.Cast(Of Control).Select(Function(c) c.Name).ToList()
+    End Function
+
+    <Fact>
+    Public Sub ModelDropDown_NavigationFollowsTheModel()
+        Using p = StartPrincipal()
+            Dim pages = SelectModelAndOpenInputsOutputs(p, p.BtnModeloNemosN200)
+            Assert.Same(p.BtnModeloNemosN200.Image, p.BtnSeleccionModelo.Image)
+            Assert.Contains("E_Analog", pages)
+            Assert.Contains("MODBUS", pages)
+            Assert.DoesNotContain("Modulo", pages)
+
+            pages = SelectModelAndOpenInputsOutputs(p, p.BtnModeloHermesLC1)
+            Assert.Same(p.BtnModeloHermesLC1.Image, p.BtnSeleccionModelo.Image)
+            Assert.DoesNotContain("E_Analog", pages)
+            Assert.DoesNotContain("MODBUS", pages)
+            Assert.Contains("E_OneWire", pages)
+
+            pages = SelectModelAndOpenInputsOutputs(p, p.BtnModeloHermesM100)
+            Assert.Contains("Modulo", pages)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub EveryModelNameSelectsItsOwnModel_AnUnknownNameNone()
+        Using p = StartPrincipal()
+            Dim models As New Dictionary(Of String, Short) From {
+                {HERMES_LC1_ALIAS, HERMES_LC1}, {HERMES_LC2_ALIAS, HERMES_LC2}, {HERMES_LC2_PLUS_ALIAS, HERMES_LC2_PLUS},
+                {HERMES_TCR200_ALIAS, HERMES_TCR200}, {HERMES_TCR200_PLUS_ALIAS, HERMES_TCR200_PLUS}, {HERMES_TCR210_ALIAS, HERMES_TCR210},
+                {HERMES_M100_ALIAS, HERMES_M100}, {HERMES_M100MB_ALIAS, HERMES_M100MB}, {HERMES_M102_ALIAS, HERMES_M102},
+                {HERMES_M103_ALIAS, HERMES_M103}, {NEMOS_LP_ALIAS, NEMOS_LP}, {NEMOS_LP_PLUS_ALIAS, NEMOS_LP_PLUS},
+                {NEMOS_LQ_ALIAS, NEMOS_LQ}, {NEMOS_N100_ALIAS, NEMOS_N100}, {NEMOS_N100_PLUS_ALIAS, NEMOS_N100_PLUS},
+                {NEMOS_N200_ALIAS, NEMOS_N200}, {NEMOS_N200_PLUS_ALIAS, NEMOS_N200_PLUS}}
+            For Each m In models
+                TargetDeviceChange(DeviceNameToDeviceId(m.Key))
+                Assert.Equal(m.Value, CurrentDevice.ID)
+                Assert.Equal(m.Key, CurrentDevice.ModelName)
+            Next
+            Assert.Equal(DEVICE_NONE, DeviceNameToDeviceId("Modelo desconocido"))
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub N100PlusSubModel_NarrowsTheInputsOfTheBaseModel()
+        Using p = StartPrincipal()
+            CurrentDevice.subModel = SUB_NONE
+            TargetDeviceChange(NEMOS_N100_PLUS)
+            Assert.Equal(3, CurrentDevice.MaxAI)
+            Assert.Equal(4, CurrentDevice.MaxDI)
+
+            CurrentDevice.subModel = SUB_N100_PLUS
+            TargetDeviceChange(NEMOS_N100_PLUS)
+            Assert.Equal(0, CurrentDevice.MaxAI)
+            Assert.Equal(2, CurrentDevice.MaxDI)
+            CurrentDevice.subModel = SUB_NONE
+        End Using
+    End Sub
+
+End Class

@@ -1,0 +1,104 @@
+Imports System.Reflection
+
+''' <summary>
+''' Issue 2: start, model, language, navigation and quit, through Principal as the program
+''' starts it (My.Settings, Principal_Load, the page forms and their resources).
+''' </summary>
+<Collection("UI")>
+Public Class StartTests
+
+    Private Shared Function StartPrincipal(idioma As String, target As String) As Principal
+        My.Settings.Idioma = idioma
+        My.Settings.Target = target
+        My.Settings.ShowFW9 = False
+        My.Settings.MustUpgrade = False
+        My.Settings.Save()
+        Dim p As New Principal
+        p.Show()
+        Return p
+    End Function
+
+    <Fact>
+    Public Sub Start_RestoresSavedLanguageAndModel()
+        Using p = StartPrincipal("2", "Nemos N200")
+            Assert.Same(p, fPrincipal)
+            Assert.Equal(2S, fLang.LangSel)
+            Assert.Equal(NEMOS_N200, CurrentDevice.ID)
+            Assert.Same(fGeneral, p.formulario_actual)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub ModelButton_ChangesModelAndKeepsIt()
+        Using p = StartPrincipal("1", "")
+            Assert.Equal(HERMES_LC1, CurrentDevice.ID)
+            p.BtnSeleccionModelo.PerformClick()
+            p.BtnModeloHermesM100.PerformClick()
+            Assert.Equal(HERMES_M100, CurrentDevice.ID)
+            Assert.False(p.PanelModelo.Visible)
+        End Using
+        My.Settings.Reload()
+        Assert.Equal("Hermes M100", My.Settings.Target)
+    End Sub
+
+    <Fact>
+    Public Sub LanguageButton_IsKeptForNextStart()
+        Using p = StartPrincipal("1", "")
+            p.BtnSeleccionIdioma.PerformClick()
+            p.BtnEnglish.PerformClick()
+            Assert.Equal(2S, fLang.LangSel)
+            Assert.Equal(p.BtnEnglish.Text, p.BtnSeleccionIdioma.Text)
+        End Using
+        My.Settings.Reload()
+        Assert.Equal("2", My.Settings.Idioma)
+    End Sub
+
+    <Fact>
+    Public Sub Menu_CategoryAndSubcategoryOpenThePage()
+        Using p = StartPrincipal("1", "")
+            p.SuperBoton.PerformClick()
+            Assert.True(p.PanelNavegacionCategoria.Visible)
+            p.BtnEntradasSalidas.PerformClick()
+            CType(p.PanelNavegacionSubcategoria.Controls("E_Digital"), Button).PerformClick()
+            Assert.Same(formulario_E_Digital, p.formulario_actual)
+            Assert.True(formulario_E_Digital.Visible)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub MouseDetector_RaisesButtonPressesAndLetsThemThrough()
+        Dim seen As New List(Of MouseButtons)
+        Using md As New MouseDetector
+            AddHandler md.MouseLeftButtonClick, Sub(s, e) seen.Add(e.Button)
+            AddHandler md.MouseRightButtonClick, Sub(s, e) seen.Add(e.Button)
+            Dim handled = False
+            For Each msg In {&H201, &H204, &H200}
+                handled = handled Or md.PreFilterMessage(Message.Create(IntPtr.Zero, msg, IntPtr.Zero, IntPtr.Zero))
+            Next
+            Assert.False(handled)
+        End Using
+        Assert.Equal({MouseButtons.Left, MouseButtons.Right}, seen)
+    End Sub
+
+    <Fact>
+    Public Sub CloseButton_SavesSettings()
+        Using p = StartPrincipal("1", "")
+            fLang.LangSel = 3
+            p.BtnCerrar.PerformClick()
+        End Using
+        My.Settings.Reload()
+        Assert.Equal("3", My.Settings.Idioma)
+    End Sub
+
+    <Fact>
+    Public Sub EveryFormOpensWithItsResources()
+        Using p = StartPrincipal("1", "")
+            For Each t In GetType(Principal).Assembly.GetTypes()
+                If GetType(Form).IsAssignableFrom(t) AndAlso Not t.IsAbstract AndAlso t.GetConstructor(Type.EmptyTypes) IsNot Nothing Then
+                    Using f = CType(Activator.CreateInstance(t), Form)
+                    End Using
+                End If
+            Next
+        End Using
+    End Sub
+End Class
