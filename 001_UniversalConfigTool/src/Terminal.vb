@@ -17,6 +17,17 @@ Public Class Terminal
 
     Private Sub Terminal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadText()
+        ' Mono raises neither Activated nor Deactivate for an MDI child, only the parent's
+        ' MdiChildActivate, which then drives the same two handlers.
+        If MdiParent IsNot Nothing Then AddHandler MdiParent.MdiChildActivate, AddressOf MdiChildActivated
+    End Sub
+
+    Private Sub MdiChildActivated(sender As Object, e As EventArgs)
+        If MdiParent.ActiveMdiChild Is Me Then
+            If Not Active Then Terminal_Activated(sender, e)
+        ElseIf Active Then
+            Terminal_Deactivated(sender, e)
+        End If
     End Sub
 
     Public Sub LoadText()

@@ -14,6 +14,8 @@ mkdir -p "$run"
 gcc -shared -fPIC -O2 -o "$run/libptyfix.so" "$here/ptyfix.c" -ldl
 dotnet build "$here/DeviceStandIn.vbproj" -o "$run/standin" -nologo -v q
 [ -n "$NO_APP_BUILD" ] || dotnet build "$root/001_UniversalConfigTool/src/App.vbproj" -nologo -v q
+# as the plain start command: the user32/gdi32 stand-in next to the exe
+[ ! -f "$root/stubs/win32/win32.c" ] || gcc -shared -fPIC -O2 -o "$out/libwin32.so" "$root/stubs/win32/win32.c"
 [ -f "$run/profile.ini" ] || cp "$here/profile.ini" "$run/profile.ini"
 
 # The program lists /dev/ttyS*, ttyUSB*, ttyACM* and opens "COM" & n relative to its working directory.

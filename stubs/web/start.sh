@@ -4,11 +4,12 @@
 #   there over HTTPS with openssl s_server -WWW, using a throwaway CA made here (its key is deleted at
 #   once) that only this run's private Mono store trusts (XDG_CONFIG_HOME, filled by cert-sync);
 # - starts portal.py (Zenrilin portal stand-in) on 127.0.0.1:${PORTAL_PORT:-8765}, user demo, password demo;
-# - runs the program with the given arguments under xvfb-run; the stand-ins stop when it exits.
+# - runs the program with the given arguments; the stand-ins stop when it exits.
 # Usage: stubs/web/start.sh ['hcfx:http://127.0.0.1:8765/$$$$$Pozo%20Norte$$$$$demo$$$$$fe01ce2a7fbac8fafaed7c982a04e229']
 set -eu
-here=$(cd "$(dirname "$0")" && pwd)
-app=${UCT_APP:-$here/../../001_UniversalConfigTool/src/bin/Debug/net48/UniversalConfigTool.exe}
+root=$(cd "$(dirname "$0")/../.." && pwd)
+here=$root/stubs/web
+out=$root/001_UniversalConfigTool/src/bin/Debug/net48
 run=$(mktemp -d /tmp/uct-web.XXXXXX)
 trap 'kill $(jobs -p) 2>/dev/null; rm -rf "$run"' EXIT
 grep -q ' updates.example$' /etc/hosts || echo '127.0.0.1 updates.example' >> /etc/hosts
@@ -19,9 +20,11 @@ openssl req -newkey rsa:2048 -nodes -subj /CN=updates.example -keyout srv.key -o
 echo subjectAltName=DNS:updates.example > ext
 openssl x509 -req -in srv.csr -CA ca.crt -CAkey ca.key -CAcreateserial -days 1 -extfile ext -out srv.crt 2>/dev/null
 rm ca.key
-export XDG_CONFIG_HOME=$run/config
+export XDG_CONFIG_HOME=$run/config MONO_IOMAP=all
 cert-sync --quiet --user ca.crt
 (cd "$here/actualizaciones" && exec openssl s_server -quiet -WWW -accept 443 -cert "$run/srv.crt" -key "$run/srv.key") &
 python3 "$here/portal.py" "${PORTAL_PORT:-8765}" &
-cd "$(dirname "$app")"
-MONO_IOMAP=all xvfb-run -a mono "$(basename "$app")" "$@"
+# as the plain start command: the user32/gdi32 stand-in next to the exe
+[ ! -f "$root/stubs/win32/win32.c" ] || gcc -shared -fPIC -O2 -o "$out/libwin32.so" "$root/stubs/win32/win32.c"
+cd "$out"
+if [ -n "${DISPLAY:-}" ]; then mono UniversalConfigTool.exe "$@"; else xvfb-run -a mono UniversalConfigTool.exe "$@"; fi

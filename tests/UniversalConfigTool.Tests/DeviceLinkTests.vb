@@ -70,6 +70,7 @@ Namespace UniversalConfigTool.Tests
     End Class
 
     ''' <summary>Issue 4: connect, status, clock, read, write and commands against the device stand-in.</summary>
+    <Collection("UI")>
     Public Class DeviceLinkTests
         Implements IClassFixture(Of StandIn)
 
@@ -80,10 +81,7 @@ Namespace UniversalConfigTool.Tests
 
         Public Sub New(d As StandIn)
             dev = d
-            If fPrincipal Is Nothing Then
-                Dim p As New Principal
-                p.Show()
-            End If
+            If fPrincipal Is Nothing OrElse fPrincipal.IsDisposed Then StartTests.StartPrincipal("1", "")
             Dialogs.Start()
         End Sub
 
@@ -98,10 +96,11 @@ Namespace UniversalConfigTool.Tests
                 reviewShown = True
                 fConfReview.ButtonContinue.PerformClick()
             End If
-            For Each f In Application.OpenForms.Cast(Of Form).ToList()
-                For Each b In f.Controls.OfType(Of Button)()
-                    If TypeOf f Is Form AndAlso f.Modal AndAlso b.DialogResult = DialogResult.Yes Then b.PerformClick()
-                Next
+            For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Visible).ToList()
+                Dim buttons = f.GetType().GetField("buttons", BindingFlags.NonPublic Or BindingFlags.Instance)
+                If buttons Is Nothing Then Continue For
+                Dim yes = CType(buttons.GetValue(f), Button()).FirstOrDefault(Function(x) x IsNot Nothing AndAlso x.Text = "Yes")
+                If yes IsNot Nothing Then yes.PerformClick()
             Next
         End Sub
 
@@ -110,7 +109,7 @@ Namespace UniversalConfigTool.Tests
             fGeneral.ShowModem.Checked = (modem <> "")
             fGeneral.CallNum.Text = modem
             fGeneral.IniCom.PerformClick()
-            Return StandIn.Wait(Function() fComms.OnLine AndAlso fGeneral.ComStat.Text = fLang.Translate("Conectado"))
+            Return StandIn.Wait(Function() fComms.OnLine AndAlso fGeneral.ComStat.Text = fLang.Translate("Conectado") AndAlso fGeneral.Leer.Enabled)
         End Function
 
         Private Function Disconnect() As Boolean
@@ -187,6 +186,7 @@ Namespace UniversalConfigTool.Tests
                 fGeneral.NameBox.Text = "Pozo 7"
                 fGeneral.Escribir.PerformClick()
                 Assert.True(StandIn.Wait(Function() fGeneral.ComStat.Text = fLang.Translate("Configuración escrita con éxito")))
+                Assert.True(reviewShown)
                 Dim sent = File.ReadAllText(Path.Combine(dev.Dir, "script.txt"))
                 Assert.Equal(fComms.ConfGenerator().ToString().Replace(vbCr, ""), sent)
                 Assert.Contains("ID=Pozo 7" & vbLf, sent)

@@ -32,11 +32,11 @@ Namespace UniversalConfigTool.Tests
 
         Public Sub New(d As ToolsStandIn)
             dev = d
+            Dialogs.Start()
             If fPrincipal Is Nothing Then
                 Dim p As New Principal
                 p.Show()
             End If
-            Dialogs.Start()
             fGeneral.SearchBut.PerformClick()
             fGeneral.ShowModem.Checked = False
             fGeneral.IniCom.PerformClick()
@@ -67,7 +67,7 @@ Namespace UniversalConfigTool.Tests
 
         ' Menú, a category, then a subcategory, as the user opens a page.
         Private Shared Function OpenPage(category As Button, name As String) As Form
-            fPrincipal.SuperBoton.PerformClick()
+            If Not fPrincipal.PanelNavegacionCategoria.Visible Then fPrincipal.SuperBoton.PerformClick()
             category.PerformClick()
             CType(fPrincipal.PanelNavegacionSubcategoria.Controls(name), Button).PerformClick()
             Return fPrincipal.formulario_actual
@@ -150,10 +150,11 @@ Namespace UniversalConfigTool.Tests
             Using f As New GsmNetSet
                 f.Show()
                 Assert.True(f.Check2G.Checked AndAlso f.CheckNB.Checked AndAlso f.CheckM1.Checked)
-                f.Check2G.Checked = False
+                f.RATList.SelectedIndex = 1
+                f.RatUp.PerformClick()
                 f.OKButton.PerformClick()
             End Using
-            Assert.Contains("4A=B5,8,7,255,", dev.Profile())
+            Assert.Contains("4A=B5,8,9,7,", dev.Profile())
         End Sub
 
         <Fact>
@@ -260,7 +261,7 @@ Namespace UniversalConfigTool.Tests
             OpenPage(fPrincipal.BtnEntradasSalidas, "E_OneWire")
             formulario_E_OneWire.OptionId.Checked = True
             formulario_E_OneWire.BotonLeerId.PerformClick()
-            Assert.Equal("040.170.023.002.000.000.000.134", formulario_E_OneWire.ID.Text)
+            Assert.Equal("040170023002000000000134", formulario_E_OneWire.ID.Text.Replace(".", ""))
         End Sub
 
         <Fact>

@@ -5,25 +5,17 @@
 <Collection("UI")>
 Public Class ModelTests
 
-    Private Shared Function StartPrincipal() As Principal
-        My.Settings.ShowFW9 = False
-        My.Settings.MustUpgrade = False
-        My.Settings.Save()
-        Dim p As New Principal
-        p.Show()
-        Return p
-    End Function
-
     Private Shared Function SelectModelAndOpenInputsOutputs(p As Principal, modelButton As Button) As List(Of String)
         p.BtnSeleccionModelo.PerformClick()
         modelButton.PerformClick()
+        p.SuperBoton.PerformClick()
         p.BtnEntradasSalidas.PerformClick()
         Return p.PanelNavegacionSubcategoria.Controls.Cast(Of Control).Select(Function(c) c.Name).ToList()
     End Function
 
     <Fact>
     Public Sub ModelDropDown_NavigationFollowsTheModel()
-        Using p = StartPrincipal()
+        Using p = StartTests.StartPrincipal("1", "")
             Dim pages = SelectModelAndOpenInputsOutputs(p, p.BtnModeloNemosN200)
             Assert.Same(p.BtnModeloNemosN200.Image, p.BtnSeleccionModelo.Image)
             Assert.Contains("E_Analog", pages)
@@ -43,7 +35,7 @@ Public Class ModelTests
 
     <Fact>
     Public Sub EveryModelNameSelectsItsOwnModel_AnUnknownNameNone()
-        Using p = StartPrincipal()
+        Using p = StartTests.StartPrincipal("1", "")
             Dim models As New Dictionary(Of String, Short) From {
                 {HERMES_LC1_ALIAS, HERMES_LC1}, {HERMES_LC2_ALIAS, HERMES_LC2}, {HERMES_LC2_PLUS_ALIAS, HERMES_LC2_PLUS},
                 {HERMES_TCR200_ALIAS, HERMES_TCR200}, {HERMES_TCR200_PLUS_ALIAS, HERMES_TCR200_PLUS}, {HERMES_TCR210_ALIAS, HERMES_TCR210},
@@ -62,7 +54,7 @@ Public Class ModelTests
 
     <Fact>
     Public Sub N100PlusSubModel_NarrowsTheInputsOfTheBaseModel()
-        Using p = StartPrincipal()
+        Using p = StartTests.StartPrincipal("1", "")
             CurrentDevice.subModel = SUB_NONE
             TargetDeviceChange(NEMOS_N100_PLUS)
             Assert.Equal(3, CurrentDevice.MaxAI)

@@ -7,7 +7,13 @@ Imports System.Reflection
 <Collection("UI")>
 Public Class StartTests
 
-    Private Shared Function StartPrincipal(idioma As String, target As String) As Principal
+    ''' <summary>
+    ''' Starts the main window as a plain start does: saved settings, no command-line argument (the
+    ''' test host's own arguments would be taken for an .hcf path) and no InfoV9 prompt.
+    ''' </summary>
+    Friend Shared Function StartPrincipal(idioma As String, target As String) As Principal
+        Dim app = GetType(Principal).Assembly.GetType("My.MyProject").GetProperty("Application", BindingFlags.Static Or BindingFlags.NonPublic).GetValue(Nothing)
+        GetType(ApplicationServices.ConsoleApplicationBase).GetProperty("InternalCommandLine", BindingFlags.Instance Or BindingFlags.NonPublic).SetValue(app, New ObjectModel.ReadOnlyCollection(Of String)(New String() {}))
         My.Settings.Idioma = idioma
         My.Settings.Target = target
         My.Settings.ShowFW9 = False
@@ -67,17 +73,17 @@ Public Class StartTests
 
     <Fact>
     Public Sub MouseDetector_RaisesButtonPressesAndLetsThemThrough()
-        Dim seen As New List(Of MouseButtons)
+        Dim seen As New List(Of String)
         Using md As New MouseDetector
-            AddHandler md.MouseLeftButtonClick, Sub(s, e) seen.Add(e.Button)
-            AddHandler md.MouseRightButtonClick, Sub(s, e) seen.Add(e.Button)
+            AddHandler md.MouseLeftButtonClick, Sub(s, e) seen.Add(e.Button.ToString())
+            AddHandler md.MouseRightButtonClick, Sub(s, e) seen.Add(e.Button.ToString())
             Dim handled = False
             For Each msg In {&H201, &H204, &H200}
                 handled = handled Or md.PreFilterMessage(Message.Create(IntPtr.Zero, msg, IntPtr.Zero, IntPtr.Zero))
             Next
             Assert.False(handled)
         End Using
-        Assert.Equal({MouseButtons.Left, MouseButtons.Right}, seen)
+        Assert.Equal({"Left", "Right"}, seen)
     End Sub
 
     <Fact>

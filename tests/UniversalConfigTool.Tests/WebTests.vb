@@ -17,6 +17,17 @@ Public Class WebTests
     Private ReadOnly dir As String = Path.Combine(Path.GetTempPath(), "web-" & Guid.NewGuid().ToString("N").Substring(0, 8))
     Private ReadOnly procs As New List(Of Process)
     Private ReadOnly stubs As String = FindStubs()
+    Private ReadOnly dialogs As New List(Of String)
+    Private WithEvents Closer As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
+
+    ' Closes any modal dialog as a user would and keeps its text (Mono's message box keeps it in
+    ' msgbox_text), so that no test waits on one.
+    Private Sub Closer_Tick(sender As Object, e As EventArgs) Handles Closer.Tick
+        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
+            dialogs.Add(If(f.GetType().GetField("msgbox_text", BindingFlags.NonPublic Or BindingFlags.Instance)?.GetValue(f), f.Text))
+            f.Close()
+        Next
+    End Sub
 
     Private Shared Function FindStubs() As String
         Dim d = AppDomain.CurrentDomain.BaseDirectory
@@ -65,15 +76,12 @@ Public Class WebTests
     End Function
 
     Private Shared Function StartPrincipal() As Principal
-        My.Settings.ShowFW9 = False
         My.Settings.TagsCanales = ""
-        My.Settings.Save()
-        Dim p As New Principal
-        p.Show()
-        Return p
+        Return StartTests.StartPrincipal("1", "")
     End Function
 
     Public Sub Dispose() Implements IDisposable.Dispose
+        Closer.Dispose()
         For Each p In procs
             p.Kill()
         Next
@@ -114,6 +122,7 @@ Public Class WebTests
             Dim kept = Path.Combine(dir, "recibidos", "Pozo Norte.txt")
             Assert.True(Wait(Function() File.Exists(kept)))
             Assert.Contains("ID=Pozo Norte" & vbLf, File.ReadAllText(kept))
+            Assert.Empty(dialogs)
             fComms.ComChannel = 0
         End Using
     End Sub
@@ -121,17 +130,10 @@ Public Class WebTests
     <Fact>
     Public Sub PortalSession_AWrongCookieGetsTheErrorMessage()
         Dim url = "http://127.0.0.1:" & Serve("'" & stubs & "/portal.py' {0} demo demo '" & dir & "'") & "/"
-        Dim shown As Boolean
-        Using p = StartPrincipal(), closer As New Windows.Forms.Timer With {.Interval = 100, .Enabled = True}
-            AddHandler closer.Tick, Sub()
-                                        For Each f In Application.OpenForms.Cast(Of Form).Where(Function(x) x.Modal).ToList()
-                                            shown = True
-                                            f.Close()
-                                        Next
-                                    End Sub
+        Using p = StartPrincipal()
             Dim file = GetType(Principal).GetMethod("obtener_archivo_hcfx_desde_ZenrilinWeb", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {url, "Pozo%20Norte", "demo", "00000000000000000000000000000000"})
             Assert.Equal("", file)
-            Assert.True(shown)
+            Assert.Equal({fLang.Translate("La aplicación no tiene permiso de acceso a red", -1)}, dialogs)
         End Using
     End Sub
 
