@@ -33,7 +33,17 @@ Partial Public Class Principal
     ''' <summary>
     ''' This starts as Nothing, so any use has to allow for no form having been set yet.
     ''' </summary>
-    Public formulario_actual As System.Windows.Forms.Form = Nothing
+    Private formulario_actual_ As System.Windows.Forms.Form = Nothing
+    Public Property formulario_actual As System.Windows.Forms.Form
+        Get
+            Return formulario_actual_
+        End Get
+        Set(value As System.Windows.Forms.Form)
+            formulario_actual_ = value
+            ' Mono raises a maximized MDI child with Activate, not with BringToFront.
+            If value IsNot Nothing AndAlso value.Visible Then value.Activate()
+        End Set
+    End Property
 
     Private LedTxDownC As Integer
     Private LedRxDownC As Integer
