@@ -113,6 +113,8 @@ Finish:
     Private Sub TimerComms_Tick(sender As Object, e As EventArgs) Handles TimerComms.Tick
         Dim RxString As String
         TimerComms.Enabled = False
+        ' Mono can leave Active set by the start-up Show: only the page on screen owns the link.
+        If Active AndAlso MdiParent IsNot Nothing AndAlso MdiParent.ActiveMdiChild IsNot Me Then Terminal_Deactivated(sender, e)
         If fComms.OnLine Then
             If OwnComs Then
                 If SendEnableTraces Then

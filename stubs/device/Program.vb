@@ -37,10 +37,14 @@ Namespace DeviceStandIn
             Next
             If tcpPort > 0 Then
                 Dim listener As New TcpListener(IPAddress.Loopback, tcpPort)
-                listener.Start()
-                Console.WriteLine("stand-in: listening on 127.0.0.1:" & tcpPort)
-                Dim t As New Thread(Sub() AcceptLoop(dev, listener)) With {.IsBackground = True}
-                t.Start()
+                Try
+                    listener.Start()
+                    Console.WriteLine("stand-in: listening on 127.0.0.1:" & tcpPort)
+                    Dim t As New Thread(Sub() AcceptLoop(dev, listener)) With {.IsBackground = True}
+                    t.Start()
+                Catch ex As SocketException
+                    Console.WriteLine("stand-in: no TCP line, " & ex.Message)
+                End Try
             End If
             Console.WriteLine("stand-in: ready")
             Thread.Sleep(Timeout.Infinite)

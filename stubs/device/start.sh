@@ -1,10 +1,12 @@
 #!/bin/bash
 # Starts the program connected to the device stand-in (a stand-in of the controller, not a device).
-# Builds the pty shim, the stand-in and the program, makes a socat pseudo-terminal pair, links
-# COM0 in the program's working directory to one end, serves the other end with the stand-in and
-# starts the program. Pick the listed port (e.g. /dev/ttyS0, opened as COM0) and Conectar.
+# Builds the pty shim and the stand-in, makes a socat pseudo-terminal pair, links COM0 in the
+# program's working directory to one end, serves the other end with the stand-in, then runs the
+# start command (./start.sh) with the given arguments. Pick the listed port (e.g. /dev/ttyS0,
+# opened as COM0) and Conectar.
 # State and logs: stubs/device/run/ (profile.ini = the device, edit it while it runs;
-# script.txt = last configuration written; standin.log). STANDIN_TCP=port for the BLE stand-in.
+# script.txt = last configuration written; standin.log). The stand-in also listens on
+# 127.0.0.1:${STANDIN_TCP:-47011} for the Bluetooth stand-in ("Buscar disp. Bluetooth" lists it).
 set -e
 root=$(cd "$(dirname "$0")/../.." && pwd)
 here=$root/stubs/device
@@ -13,12 +15,10 @@ out=$root/001_UniversalConfigTool/src/bin/Debug/net48
 mkdir -p "$run"
 gcc -shared -fPIC -O2 -o "$run/libptyfix.so" "$here/ptyfix.c" -ldl
 dotnet build "$here/DeviceStandIn.vbproj" -o "$run/standin" -nologo -v q
-[ -n "$NO_APP_BUILD" ] || dotnet build "$root/001_UniversalConfigTool/src/App.vbproj" -nologo -v q
-# as the plain start command: the user32/gdi32 stand-in next to the exe
-[ ! -f "$root/stubs/win32/win32.c" ] || gcc -shared -fPIC -O2 -o "$out/libwin32.so" "$root/stubs/win32/win32.c"
 [ -f "$run/profile.ini" ] || cp "$here/profile.ini" "$run/profile.ini"
 
 # The program lists /dev/ttyS*, ttyUSB*, ttyACM* and opens "COM" & n relative to its working directory.
+mkdir -p "$out"
 rm -f "$out/COM0" "$run/device.tty"
 socat pty,raw,echo=0,link="$out/COM0" pty,raw,echo=0,link="$run/device.tty" 2>"$run/socat.log" &
 socat_pid=$!
@@ -31,6 +31,6 @@ if ! ls /dev/ttyS* /dev/ttyUSB* /dev/ttyACM* >/dev/null 2>&1 && [ -w /dev ]; the
     ln -sf "$(readlink "$out/COM0")" /dev/ttyUSB0
 fi
 
-cd "$out"
-export LD_PRELOAD="$run/libptyfix.so" MONO_IOMAP=all
-if [ -n "$DISPLAY" ]; then mono UniversalConfigTool.exe "$@"; else xvfb-run -a mono UniversalConfigTool.exe "$@"; fi
+# the Bluetooth stand-in (stubs/wclBluetooth) pipes its UART to the stand-in's TCP line
+export LD_PRELOAD="$run/libptyfix.so" WCL_STANDIN_BLE=127.0.0.1:${STANDIN_TCP:-47011}
+"$root/start.sh" "$@"

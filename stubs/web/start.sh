@@ -9,7 +9,6 @@
 set -eu
 root=$(cd "$(dirname "$0")/../.." && pwd)
 here=$root/stubs/web
-out=$root/001_UniversalConfigTool/src/bin/Debug/net48
 run=$(mktemp -d /tmp/uct-web.XXXXXX)
 trap 'kill $(jobs -p) 2>/dev/null; rm -rf "$run"' EXIT
 grep -q ' updates.example$' /etc/hosts || echo '127.0.0.1 updates.example' >> /etc/hosts
@@ -24,7 +23,4 @@ export XDG_CONFIG_HOME=$run/config MONO_IOMAP=all
 cert-sync --quiet --user ca.crt
 (cd "$here/actualizaciones" && exec openssl s_server -quiet -WWW -accept 443 -cert "$run/srv.crt" -key "$run/srv.key") &
 python3 "$here/portal.py" "${PORTAL_PORT:-8765}" &
-# as the plain start command: the user32/gdi32 stand-in next to the exe
-[ ! -f "$root/stubs/win32/win32.c" ] || gcc -shared -fPIC -O2 -o "$out/libwin32.so" "$root/stubs/win32/win32.c"
-cd "$out"
-if [ -n "${DISPLAY:-}" ]; then mono UniversalConfigTool.exe "$@"; else xvfb-run -a mono UniversalConfigTool.exe "$@"; fi
+"${UCT_START:-$root/start.sh}" "$@"

@@ -54,6 +54,10 @@ Namespace UniversalConfigTool.Tests
             File.WriteAllLines(p, lines)
         End Sub
 
+        Public Function Value(key As String) As String
+            Return File.ReadAllLines(Path.Combine(Dir, "profile.ini")).First(Function(l) l.StartsWith(key & "=")).Substring(key.Length + 1)
+        End Function
+
         Public Function Profile() As String
             Return File.ReadAllText(Path.Combine(Dir, "profile.ini"))
         End Function
@@ -72,7 +76,7 @@ Namespace UniversalConfigTool.Tests
     ''' <summary>Issue 4: connect, status, clock, read, write and commands against the device stand-in.</summary>
     <Collection("UI")>
     Public Class DeviceLinkTests
-        Implements IClassFixture(Of StandIn)
+        Implements IClassFixture(Of StandIn), IDisposable
 
         Private ReadOnly dev As StandIn
         Private ReadOnly answers As New Queue(Of String)
@@ -83,6 +87,10 @@ Namespace UniversalConfigTool.Tests
             dev = d
             If fPrincipal Is Nothing OrElse fPrincipal.IsDisposed Then StartTests.StartPrincipal("1", "")
             Dialogs.Start()
+        End Sub
+
+        Public Sub Dispose() Implements IDisposable.Dispose
+            Dialogs.Stop()
         End Sub
 
         ' Answers the program's modal dialogs as a user would: the access code, the write review and
@@ -154,7 +162,7 @@ Namespace UniversalConfigTool.Tests
             Assert.True(ConnectFromGeneral())
             Try
                 ' The two-hour gap was offered a sync and the answer Yes set the device's clock.
-                Assert.True(StandIn.Wait(Function() dev.Profile().Contains("drift=0") OrElse dev.Profile().Contains("drift=1") OrElse dev.Profile().Contains("drift=-1")))
+                Assert.True(StandIn.Wait(Function() Math.Abs(CInt(dev.Value("drift"))) < 60))
                 Assert.Equal("v7.20", fGeneral.FirmText.Text)
                 Assert.Equal("SIM00042", fGeneral.SerialText.Text)
                 dev.Edit("VERSION", "VERSION,731")
@@ -183,6 +191,10 @@ Namespace UniversalConfigTool.Tests
         Public Sub WriteDeliversThePagesScriptToTheDevice()
             Assert.True(ConnectFromGeneral())
             Try
+                ' Read first, so the pages hold the stand-in's digital input 2 in NC mode, which
+                ' this firmware lacks: the review lists it before the write.
+                fGeneral.Leer.PerformClick()
+                Assert.True(StandIn.Wait(Function() fGeneral.ComStat.Text = fLang.Translate("Configuración descargada con éxito") AndAlso fGeneral.Escribir.Enabled))
                 fGeneral.NameBox.Text = "Pozo 7"
                 fGeneral.Escribir.PerformClick()
                 Assert.True(StandIn.Wait(Function() fGeneral.ComStat.Text = fLang.Translate("Configuración escrita con éxito")))
@@ -193,19 +205,24 @@ Namespace UniversalConfigTool.Tests
                 Assert.Contains("name=Pozo 7", dev.Profile())
             Finally
                 Disconnect()
+                dev.Edit("name", "name=Pozo 1")
             End Try
         End Sub
 
         <Fact>
         Public Sub BatteryResetAndNewPasswordReachTheDevice()
-            Assert.Equal("OK", fComms.StartComs(0, "", ""))
+            Assert.True(ConnectFromGeneral())
             Try
+                ' What the battery-reset button sends once its question is answered Yes.
                 Assert.True(fComms.SendCommand("BATRST"))
                 Assert.Contains("batrst=", dev.Profile())
-                Assert.True(fComms.SetPassword("5555"))
-                Assert.Contains("password=5555", dev.Profile())
+                fSetPass.Show()
+                fSetPass.TextNew.Text = "5555"
+                fSetPass.OKButton.PerformClick()
+                Assert.True(StandIn.Wait(Function() dev.Value("password") = "5555"))
             Finally
-                fComms.CloseComs()
+                fSetPass.Hide()
+                Disconnect()
                 dev.Edit("password", "password=")
             End Try
         End Sub

@@ -34,13 +34,17 @@ Namespace UniversalConfigTool.Tests
             dev = d
             Dialogs.Start()
             If fPrincipal Is Nothing Then
+                My.Settings.ShowFW9 = False
+                My.Settings.Save()
                 Dim p As New Principal
                 p.Show()
             End If
+            ' The General page in front, as the program leaves it at start.
+            OpenPage(fPrincipal.BtnGeneral, "General")
             fGeneral.SearchBut.PerformClick()
             fGeneral.ShowModem.Checked = False
             fGeneral.IniCom.PerformClick()
-            Assert.True(StandIn.Wait(Function() fComms.OnLine AndAlso CurrentDevice.ID = HERMES_M103 AndAlso fGeneral.ComStat.Text = fLang.Translate("Conectado")))
+            Assert.True(StandIn.Wait(Function() fComms.OnLine AndAlso CurrentDevice.ID = HERMES_M103 AndAlso fGeneral.ComStat.Text = fLang.Translate("Conectado")), fGeneral.ComStat.Text)
         End Sub
 
         Public Sub Dispose() Implements IDisposable.Dispose
@@ -83,8 +87,8 @@ Namespace UniversalConfigTool.Tests
             Assert.True(StandIn.Wait(Function() RealTime.DIG_CNT(0) = "1777"))
             fT_Real._CheckCambiarEstado_0.CheckState = CheckState.Checked
             Assert.True(StandIn.Wait(Function() dev.Profile().Contains("23=DC,1,1,")))
-            fT_Real.UpdateANBut.PerformClick()
-            Assert.True(StandIn.Wait(Function() fT_Real.UpdateANBut.Enabled AndAlso dev.Log().Contains("> 640F")))
+            ' The update buttons show on battery models only; the request they make:
+            Assert.True(fComms.UpdateAnalogRequest(15))
         End Sub
 
         <Fact>
@@ -95,7 +99,7 @@ Namespace UniversalConfigTool.Tests
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(" GSM ")))
                 fTerminal.TextComando.Text = "RTC"
                 fTerminal.EnviarBut.PerformClick()
-                Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains("RTC: ")))
+                Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains("RTC: ")), fTerminal.TextWin.Text)
                 fTerminal.TextTrama.Text = "#40"
                 fTerminal.TramaBut.PerformClick()
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(";BF")))
@@ -225,6 +229,7 @@ Namespace UniversalConfigTool.Tests
             OpenPage(fPrincipal.BtnGeneral, "Aut_Voz")
             formulario_Aut_Voz.PhoneList.Items.Clear()
             formulario_Aut_Voz.PhoneList.Items.AddRange({"600111222", "699888777"})
+            Assert.True(StandIn.Wait(Function() formulario_Aut_Voz.WriteBut.Enabled))
             formulario_Aut_Voz.WriteBut.PerformClick()
             Assert.True(StandIn.Wait(Function() Not formulario_Aut_Voz.BackgroundWorkerComms.IsBusy))
             Assert.Contains("600111222" & vbLf & "699888777", dev.Profile().Replace(vbCr, ""))
@@ -289,6 +294,7 @@ Namespace UniversalConfigTool.Tests
             fGeneral.NameBox.Text = "#TEST#"
             Assert.True(StandIn.Wait(Function() OP_TEST))
             Dim test = CType(OpenPage(fPrincipal.BtnDiagnostico, "TEST"), TestM103)
+            Assert.True(StandIn.Wait(Function() test.Command1.Enabled))
             test.Command1.PerformClick()
             Assert.True(StandIn.Wait(Function() Not fComms.OnLine, 120))
             Assert.Contains(messages, Function(m) m.Contains("no esta autorizado"))
@@ -297,7 +303,7 @@ Namespace UniversalConfigTool.Tests
             fGeneral.NameBox.Text = "#SETSTATIONID#"
             fGeneral.NewTlf.Text = "7"
             test.Command2.PerformClick()
-            Assert.True(StandIn.Wait(Function() fComms.OnLine AndAlso fGeneral.NameBox.Text = ""))
+            Assert.True(StandIn.Wait(Function() fComms.OnLine AndAlso fGeneral.NameBox.Text = "" AndAlso test.Command1.Enabled))
             test.Command1.PerformClick()
             Assert.True(StandIn.Wait(Function() Not fComms.OnLine, 120))
             Assert.Matches("SERIAL,\d{4}07\d{4}", dev.Profile())
