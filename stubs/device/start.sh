@@ -15,7 +15,7 @@ out=$root/001_UniversalConfigTool/src/bin/Debug/net48
 mkdir -p "$run"
 gcc -shared -fPIC -O2 -o "$run/libptyfix.so" "$here/ptyfix.c" -ldl
 dotnet build "$here/DeviceStandIn.vbproj" -o "$run/standin" -nologo -v q
-[ -f "$run/profile.ini" ] || cp "$here/profile.ini" "$run/profile.ini"
+[ -f "$run/profile.ini" ] || cp "${STANDIN_PROFILE:-$here/profile.ini}" "$run/profile.ini"
 
 # The program lists /dev/ttyS*, ttyUSB*, ttyACM* and opens "COM" & n relative to its working directory.
 mkdir -p "$out"

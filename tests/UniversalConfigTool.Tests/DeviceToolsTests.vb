@@ -214,7 +214,7 @@ Namespace UniversalConfigTool.Tests
             fSetTotal.Show()
             fSetTotal.TextNew.Text = "2000"
             fSetTotal.OKButton.PerformClick()
-            Assert.True(StandIn.Wait(Function() RealTime.DIG_CNT(0) = "2000"))
+            Assert.True(StandIn.Wait(Function() RealTime.DIG_CNT(0) = "2000" AndAlso Not fSetTotal.BackgroundWorkerComms.IsBusy))
             fSetTotal.Hide()
             fExpSetTotal.SetIndex(1)
             fExpSetTotal.Show()
