@@ -112,6 +112,8 @@ Public Class WebTests
             CurrentZenrilinSession.User = "demo"
             CurrentZenrilinSession.Pass = "fe01ce2a7fbac8fafaed7c982a04e229"
             CurrentZenrilinSession.File = GetType(Principal).GetMethod("obtener_archivo_hcfx_desde_ZenrilinWeb", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(p, {url, "Pozo%20Norte", "demo", CurrentZenrilinSession.Pass})
+            ' A fresh start has no conversion tables (the hcfx sets none; ConfigFileTests leaves one).
+            ConvTableConf = New TPConfTblConv
             fComms.LoadHCFX(CurrentZenrilinSession.File)
             p.PostNewConfChecks()
             fGeneral.LoadData()
