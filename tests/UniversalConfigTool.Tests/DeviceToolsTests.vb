@@ -14,6 +14,8 @@ Namespace UniversalConfigTool.Tests
                 src = Path.GetDirectoryName(src.TrimEnd("/"c))
             End While
             File.Copy(Path.Combine(src, "stubs", "device", "profile-m103.ini"), Path.Combine(Dir, "profile.ini"), True)
+            ' A copy keeps the source's time, which a fresh checkout gives both profiles: mark it edited.
+            File.SetLastWriteTimeUtc(Path.Combine(Dir, "profile.ini"), DateTime.UtcNow.AddSeconds(1))
         End Sub
 
         Public Function Log() As String
