@@ -209,7 +209,8 @@ Partial Public Class Comms
             If LocalCom.IsOpen = False Then Return Buffer
             Try
                 LocalCom.ReadTimeout = TimeOut
-                Buffer = LocalCom.ReadExisting()
+                ' Mono's ReadExisting waits and throws when nothing has arrived; .NET returns "".
+                If LocalCom.BytesToRead > 0 Then Buffer = LocalCom.ReadExisting()
             Catch ex As Exception
                 LocalCom.Close()
                 OnLine = False
