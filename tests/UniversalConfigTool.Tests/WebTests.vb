@@ -67,12 +67,7 @@ Public Class WebTests
     End Function
 
     Private Shared Function Wait(cond As Func(Of Boolean), Optional seconds As Integer = 30) As Boolean
-        Dim sw = Stopwatch.StartNew()
-        While Not cond() AndAlso sw.Elapsed.TotalSeconds < seconds
-            Application.DoEvents()
-            Thread.Sleep(20)
-        End While
-        Return cond()
+        Return UniversalConfigTool.Tests.StandIn.Wait(cond, seconds)
     End Function
 
     Private Shared Function StartPrincipal() As Principal
