@@ -408,6 +408,7 @@ L0:
         Dim ErrorComServidor As Boolean
         Dim Step1 As Integer
         Dim NumReg As Long
+        Dim Total_Registros As Long
         Dim PrevNumReg As Long
         Dim StepMode As Boolean
         Dim Numbytes As Long
@@ -536,11 +537,11 @@ L0:
                         If Senalizacion = 1 Or Senalizacion = 4 Then
                             Num_Registros_a_Descargar = RegCount
                             Progress = RegCount
-                            If NumReg = 0 Then NumReg = Num_Registros_a_Descargar
+                            If NumReg = 0 Then Total_Registros = Num_Registros_a_Descargar
                             Senalizacion = 5
                         End If
                         If Senalizacion = 5 Then
-                            Progress = ((NumReg - Num_Registros_a_Descargar) * 100) / NumReg
+                            Progress = ((Total_Registros - Num_Registros_a_Descargar) * 100) / Total_Registros
                             ' Each "#CF" carries a count, and a record is stored only when that
                             ' count equals the number still expected. Otherwise Busy forces a
                             ' resync.

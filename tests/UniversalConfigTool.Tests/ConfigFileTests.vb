@@ -195,4 +195,22 @@ Public Class ConfigFileTests
             Threading.Thread.CurrentThread.CurrentCulture = saved
         End Try
     End Sub
+
+    <Fact>
+    Public Sub OperatorsOfSpain_FillApnAndSmsCentre_AndGuardarKeepsThem()
+        Using p = StartTests.StartPrincipal("1", "Hermes M102")
+            Dim g = fGeneral, hcf = TempHcf()
+            g.ComboBoxOperators.SelectedIndex = 1
+            Dim second = g.TextAPNServer.Text & ";" & g.SMSCBox.Text
+            g.ComboBoxOperators.SelectedIndex = 0
+            Assert.Matches("^[^;]+;[^;]+$", second)
+            Assert.NotEqual(second, g.TextAPNServer.Text & ";" & g.SMSCBox.Text)
+            g.SaveData()
+            CurrentFileName = hcf
+            p.SaveConf()
+            Dim text = File.ReadAllText(hcf)
+            Assert.Contains("APN_SERVER=" & g.TextAPNServer.Text, text)
+            Assert.Contains("CSM=" & g.SMSCBox.Text, text)
+        End Using
+    End Sub
 End Class

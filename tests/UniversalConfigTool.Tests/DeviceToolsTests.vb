@@ -126,6 +126,8 @@ Namespace UniversalConfigTool.Tests
             Dim text = File.ReadAllText(csv)
             Assert.Contains("1520", text)
             Assert.DoesNotContain("1490", text)
+            ' Station line, header, and the two times from 08:30 (09:00, 10:00): no empty record.
+            Assert.Equal(4, File.ReadAllLines(csv).Length)
         End Sub
 
         ' Intel HEX with the text in one data record, CRLF line ends.
