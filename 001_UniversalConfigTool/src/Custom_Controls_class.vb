@@ -342,6 +342,10 @@ Public Class CustomDateTimePicker
     End Sub
 
     Protected Overrides Sub OnPaint(ByVal e As PaintEventArgs)
+        ' Called first: Mono paints its own picker (white box) in a Paint handler, so the custom
+        ' drawing below has to come after it and cover it.
+        MyBase.OnPaint(e)
+        e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), ClientRectangle)
         Dim customFormat As String = ""
 
         ' Uses the same culture patterns the base control displays, so the drawn text matches.
@@ -411,9 +415,6 @@ Public Class CustomDateTimePicker
 
         ControlPaint.DrawComboButton(e.Graphics, New Rectangle(ClientRectangle.Left + ClientRectangle.Width - ancho_boton_arjeta, ClientRectangle.Top, ancho_boton_arjeta, ClientRectangle.Height), ButtonState.Flat)
         ControlPaint.DrawBorder(e.Graphics, Me.DisplayRectangle, Color.Gray, ButtonBorderStyle.Solid)
-
-        ' Called last so that Paint event handlers draw on top of the custom drawing.
-        MyBase.OnPaint(e)
 
     End Sub
 

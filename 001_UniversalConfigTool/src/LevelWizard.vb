@@ -182,10 +182,10 @@ Public Class LevelWizard
     End Sub
 
     ''' <summary>
-    ''' Both lists are rebuilt each time the form gets focus, and the selection goes back to the
-    ''' first entry.
+    ''' Both lists are rebuilt each time the form gets focus (Mono raises Shown instead), and the
+    ''' selection goes back to the first entry.
     ''' </summary>
-    Private Sub LevelWizard_GotFocus(sender As Object, e As EventArgs) Handles Me.GotFocus
+    Private Sub LevelWizard_GotFocus(sender As Object, e As EventArgs) Handles Me.GotFocus, Me.Shown
         ComboInt.Items.Clear()
         ComboInt.Items.Add("4/20mA")
         If formulario_E_Analog.Int_0_10.Enabled = True Then

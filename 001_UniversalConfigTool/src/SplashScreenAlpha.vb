@@ -22,6 +22,8 @@ Public Class SplashScreenAlpha
         Me.Size = My.Forms.SplashScreen.Size
         Me.Icon = My.Forms.SplashScreen.Icon
         Me.SetBitmap(useBackground)
+        ' Where layered windows are missing (Mono), the form shows the same bitmap as its background.
+        Me.BackgroundImage = useBackground
     End Sub
 End Class
 End Namespace
