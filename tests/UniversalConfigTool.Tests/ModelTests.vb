@@ -68,4 +68,44 @@ Public Class ModelTests
         End Using
     End Sub
 
+    ''' <summary>Issue 12, job 3: E.Analógicas' "Asistente sonda nivel" lists the probes and fills the scale.</summary>
+    <Fact>
+    Public Sub LevelWizard_ComputesTheScaleIntoTheAnalogInput()
+        Using p = StartTests.StartPrincipal("1", "Nemos N200")
+            p.SuperBoton.PerformClick()
+            p.BtnEntradasSalidas.PerformClick()
+            CType(p.PanelNavegacionSubcategoria.Controls("E_Analog"), Button).PerformClick()
+            Dim t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   fLevelWizard.Minimo.Text = "0.2"
+                                   fLevelWizard.Maximo.Text = "6"
+                                   fLevelWizard.AlturaSondaNivel.Text = "3"
+                                   fLevelWizard.Aceptar.PerformClick()
+                               End Sub
+            t.Start()
+            formulario_E_Analog.ButtonWiz.PerformClick()
+            Assert.Equal(8, fLevelWizard.ComboModel.Items.Count)
+            Assert.Equal(12.28, Math.Round(Val(formulario_E_Analog.IE.Text), 2))
+            Assert.Equal(20.0, Val(formulario_E_Analog.FE.Text))
+        End Using
+    End Sub
+
+    ''' <summary>Issue 12, job 4: a timer's time box draws the time that is set.</summary>
+    <Fact>
+    Public Sub TimeBox_DrawsTheTimeThatIsSet()
+        Using p = StartTests.StartPrincipal("1", "")
+            Dim box = formulario_WTimer._HoraInicio_0
+            Dim shot = Function(h As Integer)
+                           box.Value = Today.AddHours(h)
+                           Using b As New Bitmap(box.Width, box.Height), ms As New IO.MemoryStream
+                               box.DrawToBitmap(b, New Rectangle(0, 0, b.Width, b.Height))
+                               b.Save(ms, Imaging.ImageFormat.Png)
+                               Return Convert.ToBase64String(ms.ToArray())
+                           End Using
+                       End Function
+            Assert.NotEqual(shot(3), shot(18))
+        End Using
+    End Sub
+
 End Class
