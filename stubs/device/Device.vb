@@ -78,6 +78,7 @@ Namespace DeviceStandIn
 
         Public Sub DispatchRaw(ln As Link, text As String)
             SyncLock gate
+                ReloadIfEdited()
                 Dim t = text.TrimStart("+"c, " "c)
                 Dim h = Find(raw, t.ToUpperInvariant())
                 If h IsNot Nothing Then h(ln, t)

@@ -229,7 +229,7 @@ namespace wclBluetooth
         if (Sock.Available == 0)
         {
           // A readable socket with nothing to read has been closed by the device.
-          if (Sock.Poll(0, SelectMode.SelectRead))
+          if (Sock.Poll(0, SelectMode.SelectRead) && Sock.Available == 0)
           {
             Drop(StandIn.ErrIo);
             return StandIn.ErrIo;

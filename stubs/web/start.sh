@@ -23,4 +23,5 @@ export XDG_CONFIG_HOME=$run/config MONO_IOMAP=all
 cert-sync --quiet --user ca.crt
 (cd "$here/actualizaciones" && exec openssl s_server -quiet -WWW -accept 443 -cert "$run/srv.crt" -key "$run/srv.key") &
 python3 "$here/portal.py" "${PORTAL_PORT:-8765}" &
+cd "$OLDPWD"
 "${UCT_START:-$root/start.sh}" "$@"
