@@ -220,6 +220,15 @@ Namespace UniversalConfigTool.Tests
                 fSetPass.TextNew.Text = "5555"
                 fSetPass.OKButton.PerformClick()
                 Assert.True(StandIn.Wait(Function() dev.Value("password") = "5555"))
+                ' The session that set the code stays in (its polls are answered: REFRESCO restarts),
+                ' and the next connection asks for the code.
+                fGeneral.Leer.PerformClick()
+                Assert.True(StandIn.Wait(Function() fGeneral.ComStat.Text = fLang.Translate("Configuración descargada con éxito")))
+                fPrincipal.RefreshCount = 400
+                Assert.True(StandIn.Wait(Function() fPrincipal.RefreshCount < 400))
+                Assert.True(Disconnect())
+                answers.Enqueue("5555")
+                Assert.True(ConnectFromGeneral())
             Finally
                 fSetPass.Hide()
                 Disconnect()
@@ -256,6 +265,16 @@ Namespace UniversalConfigTool.Tests
             Finally
                 fComms.CloseComs()
                 dev.Edit("tz", "tz=0")
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub ModemAnswerEditedInTheProfileIsSeenByTheNextDial()
+            dev.Edit("dial", "dial=NO CARRIER")
+            Try
+                Assert.Equal("NO CARRIER", fComms.StartComs(0, "600123123", ""))
+            Finally
+                dev.Edit("dial", "dial=CONNECT 9600")
             End Try
         End Sub
 
