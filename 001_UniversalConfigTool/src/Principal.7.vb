@@ -64,18 +64,18 @@ Partial Public Class Principal
 
     Private Sub Principal_SizeChanged(sender As Object, e As EventArgs) Handles Me.SizeChanged
         'recolocamos los botones, las selecciones de modelo y idioma y los logos en caso de que se redimensione el formulario
-        BtnCerrar.Left = Me.ClientSize.Width - 36
-        BtnMinimizar.Left = Me.ClientSize.Width - 36 - 23
-        LogoFocus.Left = Me.ClientSize.Width - 114
+        BtnCerrar.Left = PanelCabecera.Width - 36
+        BtnMinimizar.Left = PanelCabecera.Width - 36 - 23
+        LogoFocus.Left = PanelCabecera.Width - 114
         ' Both logos share the same left edge, so the version label always ends up 45 px left of
         ' whichever logo is shown.
         LabelVersion.Left = LogoFocus.Left - 45
-        LogoNoFocus.Left = Me.ClientSize.Width - 114
+        LogoNoFocus.Left = PanelCabecera.Width - 114
         LabelVersion.Left = LogoNoFocus.Left - 45
-        BtnSeleccionModelo.Left = Me.ClientSize.Width - 469
+        BtnSeleccionModelo.Left = PanelCabecera.Width - 469
         ' Each drop-down panel is aligned to its selector button so it opens directly beneath it.
         PanelModelo.Left = BtnSeleccionModelo.Left
-        BtnSeleccionIdioma.Left = Me.ClientSize.Width - 205
+        BtnSeleccionIdioma.Left = PanelCabecera.Width - 205
         PanelIdioma.Left = BtnSeleccionIdioma.Left
     End Sub
 
