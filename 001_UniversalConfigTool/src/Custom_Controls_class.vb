@@ -42,6 +42,15 @@ Public Class DoubleBufferFlowLayoutPanel
 
     End Sub
 
+    ''' <summary>
+    ''' Mono wraps the rows only at a proposed width; .NET wraps an unbounded proposal at
+    ''' MaximumSize, so that width is proposed here.
+    ''' </summary>
+    Public Overrides Function GetPreferredSize(proposedSize As Size) As Size
+        If proposedSize.Width = 0 Then proposedSize.Width = MaximumSize.Width
+        Return MyBase.GetPreferredSize(proposedSize)
+    End Function
+
 End Class
 
 ''' <summary>

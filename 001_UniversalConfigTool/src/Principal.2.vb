@@ -443,8 +443,9 @@ Partial Public Class Principal
         fGeneral.LoadData()
 
         PanelNavegacionIndice.MinimumSize = New System.Drawing.Size(0, 45)
-        ' A height of 0 in MaximumSize means no height limit. Only the width is capped at 384.
-        PanelNavegacionIndice.MaximumSize = New System.Drawing.Size(384, 0)
+        ' A height of 0 in MaximumSize means no height limit. Only the width is capped, at the
+        ' right edge of the title above the rows, so four index buttons fit in a row at any scale.
+        PanelNavegacionIndice.MaximumSize = New System.Drawing.Size(LabelTituloSeccionActual.Right, 0)
 
         LabelVersion.Text = "v" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build
 

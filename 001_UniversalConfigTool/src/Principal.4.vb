@@ -386,6 +386,9 @@ Partial Public Class Principal
         End Select
 
         PanelNavegacionIndice.ResumeLayout()
+        ' Mono shows a panel again without restacking it, which leaves it under the MDI client.
+        PanelSelectorRangoIndices.BringToFront()
+        PanelIndices.BringToFront()
     End Sub
 
 
