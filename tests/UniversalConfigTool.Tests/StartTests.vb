@@ -107,4 +107,26 @@ Public Class StartTests
             Next
         End Using
     End Sub
+
+    ''' <summary>
+    ''' Issue 12: under Mono's font autoscale the header buttons stay inside the window, and every
+    ''' index button of the page opened, in rows of four, lies inside the index panel.
+    ''' </summary>
+    <Fact>
+    Public Sub HeaderAndIndexButtons_LieInsideTheirPanels()
+        Using p = StartPrincipal("1", "Hermes M103")
+            For Each b In {p.BtnSeleccionIdioma, p.BtnMinimizar, p.BtnCerrar}
+                Assert.InRange(b.Right, 1, p.ClientSize.Width)
+            Next
+            p.SuperBoton.PerformClick()
+            p.BtnEntradasSalidas.PerformClick()
+            CType(p.PanelNavegacionSubcategoria.Controls("E_Digital"), Button).PerformClick()
+            Dim filas = p.PanelNavegacionIndice.Controls.Cast(Of Control).Select(Function(g) g.Top).Distinct().Count()
+            Assert.Equal((p.PanelNavegacionIndice.Controls.Count + 3) \ 4, filas)
+            For Each g As Control In p.PanelNavegacionIndice.Controls
+                Assert.True(p.PanelNavegacionIndice.ClientRectangle.Contains(g.Bounds), g.Controls(0).Text)
+            Next
+            Assert.True(p.PanelIndices.ClientRectangle.Contains(p.PanelNavegacionIndice.Bounds))
+        End Using
+    End Sub
 End Class
