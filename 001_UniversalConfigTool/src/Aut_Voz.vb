@@ -13,7 +13,6 @@ Public Class Aut_Voz
         ConfAutVoz.Macro = -1
 
         LoadText()
-        If MdiParent IsNot Nothing Then AddHandler MdiParent.MdiChildActivate, AddressOf MdiChildActivated
 
     End Sub
 
@@ -326,16 +325,6 @@ Public Class Aut_Voz
 
         Timer1.Enabled = False
 
-    End Sub
-
-    ' Mono raises neither Activated nor Deactivate for an MDI child, only the parent's
-    ' MdiChildActivate (joined in Load), which then drives the same two handlers.
-    Private Sub MdiChildActivated(sender As Object, e As EventArgs)
-        If MdiParent.ActiveMdiChild Is Me Then
-            If Not Timer1.Enabled Then Aut_Voz_Activated(sender, e)
-        ElseIf Timer1.Enabled Then
-            Aut_Voz_Deactivate(sender, e)
-        End If
     End Sub
 
     Private Sub BackgroundWorkerComms_DoWork(ByVal sender As Object, ByVal e As System.ComponentModel.DoWorkEventArgs) _

@@ -112,6 +112,13 @@ Partial Public Class Principal
         LogoFocus.Visible = True
     End Sub
 
+    Private Sub Principal_Shown(sender As Object, e As EventArgs) Handles Me.Shown
+        ' Mono drops the activation of the page set in Load and leaves the last page shown there
+        ' (Terminal) active: that page goes on top, so that activating the first page deactivates it.
+        fTerminal.BringToFront()
+        formulario_actual = formulario_actual
+    End Sub
+
     Private Sub Principal_Deactivated(sender As Object, e As EventArgs) Handles Me.Deactivate
         PanelCabecera.BackColor = Color.FromArgb(145, 145, 145)
         BtnSeleccionModelo.Enabled = False

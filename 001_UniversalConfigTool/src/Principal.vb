@@ -40,7 +40,14 @@ Partial Public Class Principal
         End Get
         Set(value As System.Windows.Forms.Form)
             formulario_actual_ = value
-            ' Mono raises a maximized MDI child with Activate, not with BringToFront.
+            ' Mono raises a maximized MDI child with Activate, not with BringToFront. It raises
+            ' Deactivate for the page on top only while that page has the focus, and Activated
+            ' only while the new page has none of its controls focused: passing the focus through
+            ' the new page to the page on top sees to both.
+            If ActiveMdiChild IsNot Nothing AndAlso value IsNot Nothing AndAlso value.Visible Then
+                ActiveControl = value
+                ActiveControl = ActiveMdiChild
+            End If
             If value IsNot Nothing AndAlso value.Visible Then value.Activate()
         End Set
     End Property

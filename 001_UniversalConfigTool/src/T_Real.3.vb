@@ -703,22 +703,6 @@ Partial Class T_Real
     End Sub
 
     ''' <summary>
-    ''' Mono raises neither Activated nor Deactivate for an MDI child, only the parent's
-    ''' MdiChildActivate, which then drives the same two handlers.
-    ''' </summary>
-    Private Sub T_Real_Load(sender As Object, e As EventArgs) Handles MyBase.Load
-        If MdiParent IsNot Nothing Then AddHandler MdiParent.MdiChildActivate, AddressOf MdiChildActivated
-    End Sub
-
-    Private Sub MdiChildActivated(sender As Object, e As EventArgs)
-        If MdiParent.ActiveMdiChild Is Me Then
-            If Not FocusOnMe Then T_Real_Activated(sender, e)
-        ElseIf FocusOnMe Then
-            T_Real_Deactivate(sender, e)
-        End If
-    End Sub
-
-    ''' <summary>
     ''' Toggles one digital output. The new state is the inverse of bit Index in RealTime.DigitalOut
     ''' as it stands at the time of the call; no fresh reading is taken first. For example, Index 3
     ''' gives the mask 2 ^ 3 = 8, and DigitalOut = &amp;H0A has that bit set, so output 3 is

@@ -17,17 +17,6 @@ Public Class Terminal
 
     Private Sub Terminal_Load(sender As Object, e As EventArgs) Handles MyBase.Load
         LoadText()
-        ' Mono raises neither Activated nor Deactivate for an MDI child, only the parent's
-        ' MdiChildActivate, which then drives the same two handlers.
-        If MdiParent IsNot Nothing Then AddHandler MdiParent.MdiChildActivate, AddressOf MdiChildActivated
-    End Sub
-
-    Private Sub MdiChildActivated(sender As Object, e As EventArgs)
-        If MdiParent.ActiveMdiChild Is Me Then
-            If Not Active Then Terminal_Activated(sender, e)
-        ElseIf Active Then
-            Terminal_Deactivated(sender, e)
-        End If
     End Sub
 
     Public Sub LoadText()
@@ -113,8 +102,6 @@ Finish:
     Private Sub TimerComms_Tick(sender As Object, e As EventArgs) Handles TimerComms.Tick
         Dim RxString As String
         TimerComms.Enabled = False
-        ' Mono can leave Active set by the start-up Show: only the page on screen owns the link.
-        If Active AndAlso MdiParent IsNot Nothing AndAlso MdiParent.ActiveMdiChild IsNot Me Then Terminal_Deactivated(sender, e)
         If fComms.OnLine Then
             If OwnComs Then
                 If SendEnableTraces Then
