@@ -426,8 +426,9 @@ Partial Public Class E_Analog
         CheckSab.Enabled = EnableGroup
         CheckDom.Enabled = EnableGroup
         ' This runs on every tick, so it fires whenever a model or input change leaves checked a
-        ' mode that is not enabled.
-        If CheckOpMode() = False Then
+        ' mode that is not enabled. Mono disables the page itself while a modal dialog is open,
+        ' and every mode then reads as not enabled.
+        If Enabled AndAlso CheckOpMode() = False Then
             MsgBox(fLang.Translate("Selección de modo de operación de entrada analógica invalida para este modelo", -1), Microsoft.VisualBasic.MsgBoxStyle.Exclamation, CurrentDevice.ModelName)
             Int_NoHabil.Checked = True
         End If
