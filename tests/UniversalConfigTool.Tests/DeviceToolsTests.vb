@@ -83,7 +83,7 @@ Namespace UniversalConfigTool.Tests
 
         <Fact>
         Public Sub RealTimeViewRefreshesTogglesAnOutputAndAsksForFreshReadings()
-            OpenPage(fPrincipal.BtnDiagnostico, "T_Real").Activate()
+            OpenPage(fPrincipal.BtnDiagnostico, "T_Real")
             Assert.True(StandIn.Wait(Function() fT_Real.Timer1.Enabled))
             dev.Edit("20", "20=DF,1777,33,0,0,0,0,0,0,0")
             Assert.True(StandIn.Wait(Function() RealTime.DIG_CNT(0) = "1777"))
@@ -96,7 +96,7 @@ Namespace UniversalConfigTool.Tests
         <Fact>
         Public Sub TerminalSendsTracesCommandsAndFramesAndShowsTheAnswers()
             fTerminal.CheckTrace.Checked = True
-            OpenPage(fPrincipal.BtnDiagnostico, "Terminal").Activate()
+            OpenPage(fPrincipal.BtnDiagnostico, "Terminal")
             Try
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(" GSM ")))
                 fTerminal.TextComando.Text = "RTC"
@@ -106,7 +106,7 @@ Namespace UniversalConfigTool.Tests
                 fTerminal.TramaBut.PerformClick()
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(";BF")))
             Finally
-                OpenPage(fPrincipal.BtnGeneral, "General").Activate()
+                OpenPage(fPrincipal.BtnGeneral, "General")
                 StandIn.Wait(Function() dev.Log().Contains("> 040"), 10)
             End Try
         End Sub
