@@ -72,10 +72,10 @@ Partial Public Class Principal
         LabelVersion.Left = LogoFocus.Left - 45
         LogoNoFocus.Left = PanelCabecera.Width - 114
         LabelVersion.Left = LogoNoFocus.Left - 45
-        BtnSeleccionModelo.Left = PanelCabecera.Width - 469
+        BtnSeleccionModelo.Left = BtnMinimizar.Left - BtnSeleccionIdioma.Width - BtnSeleccionModelo.Width + 8
         ' Each drop-down panel is aligned to its selector button so it opens directly beneath it.
         PanelModelo.Left = BtnSeleccionModelo.Left
-        BtnSeleccionIdioma.Left = PanelCabecera.Width - 205
+        BtnSeleccionIdioma.Left = BtnMinimizar.Left - BtnSeleccionIdioma.Width - 8
         PanelIdioma.Left = BtnSeleccionIdioma.Left
     End Sub
 
