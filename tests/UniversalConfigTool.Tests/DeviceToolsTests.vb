@@ -42,7 +42,7 @@ Namespace UniversalConfigTool.Tests
                 p.Show()
             End If
             ' The General page in front, as the program leaves it at start.
-            OpenPage(fPrincipal.BtnGeneral, "General")
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "General")
             fGeneral.SearchBut.PerformClick()
             fGeneral.ShowModem.Checked = False
             fGeneral.IniCom.PerformClick()
@@ -71,19 +71,11 @@ Namespace UniversalConfigTool.Tests
             Return Path.Combine(dev.Dir, name)
         End Function
 
-        ' Menú, a category, then a subcategory, as the user opens a page.
-        Private Shared Function OpenPage(category As Button, name As String) As Form
-            If Not fPrincipal.PanelNavegacionCategoria.Visible Then fPrincipal.SuperBoton.PerformClick()
-            category.PerformClick()
-            CType(fPrincipal.PanelNavegacionSubcategoria.Controls(name), Button).PerformClick()
-            Return fPrincipal.formulario_actual
-        End Function
-
         ' ---- Issue 5 ----
 
         <Fact>
         Public Sub RealTimeViewRefreshesTogglesAnOutputAndAsksForFreshReadings()
-            OpenPage(fPrincipal.BtnDiagnostico, "T_Real")
+            StartTests.OpenPage(fPrincipal.BtnDiagnostico, "T_Real")
             Assert.True(StandIn.Wait(Function() fT_Real.Timer1.Enabled))
             dev.Edit("20", "20=DF,1777,33,0,0,0,0,0,0,0")
             Assert.True(StandIn.Wait(Function() RealTime.DIG_CNT(0) = "1777"))
@@ -96,7 +88,7 @@ Namespace UniversalConfigTool.Tests
         <Fact>
         Public Sub TerminalSendsTracesCommandsAndFramesAndShowsTheAnswers()
             fTerminal.CheckTrace.Checked = True
-            OpenPage(fPrincipal.BtnDiagnostico, "Terminal")
+            StartTests.OpenPage(fPrincipal.BtnDiagnostico, "Terminal")
             Try
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(" GSM ")))
                 fTerminal.TextComando.Text = "RTC"
@@ -106,14 +98,14 @@ Namespace UniversalConfigTool.Tests
                 fTerminal.TramaBut.PerformClick()
                 Assert.True(StandIn.Wait(Function() fTerminal.TextWin.Text.Contains(";BF")))
             Finally
-                OpenPage(fPrincipal.BtnGeneral, "General")
+                StartTests.OpenPage(fPrincipal.BtnGeneral, "General")
                 StandIn.Wait(Function() dev.Log().Contains("> 040"), 10)
             End Try
         End Sub
 
         <Fact>
         Public Sub HistoryIsWrittenToCsvAndAMissingPathIsRefused()
-            OpenPage(fPrincipal.BtnGeneral, "Historico")
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "Historico")
             fLog.Path.Text = ""
             fLog.StarBut.PerformClick()
             Assert.True(StandIn.Wait(Function() messages.Contains(fLang.Translate("Debe seleccionar la ruta de descarga"))))
@@ -142,7 +134,7 @@ Namespace UniversalConfigTool.Tests
 
         <Fact>
         Public Sub FirmwareForTheModelIsUploadedAndAnotherModelsIsRefused()
-            OpenPage(fPrincipal.BtnGeneral, "Firmware")
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "Firmware")
             fFirm.LoaderPath.Text = HexFile("CopyFlash.hex", "CopyFlash loader")
             fFirm.FirmPath.Text = HexFile("lc2.hex", "Hermes LC2")
             fFirm.StarBut.PerformClick()
@@ -230,7 +222,7 @@ Namespace UniversalConfigTool.Tests
 
         <Fact>
         Public Sub VoiceListIsWrittenAndReadBack()
-            OpenPage(fPrincipal.BtnGeneral, "Aut_Voz")
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "Aut_Voz")
             formulario_Aut_Voz.PhoneList.Items.Clear()
             formulario_Aut_Voz.PhoneList.Items.AddRange({"600111222", "699888777"})
             Assert.True(StandIn.Wait(Function() formulario_Aut_Voz.WriteBut.Enabled))
@@ -245,7 +237,7 @@ Namespace UniversalConfigTool.Tests
         <Fact>
         Public Sub MicroPlcWritesVerifiesRunsAndTheMonitorSetsAVariable()
             ScriptConf.Page(0) = "M0=1$M1=(M0+2"
-            OpenPage(fPrincipal.BtnGeneral, "MicroPLC")
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "MicroPLC")
             fMicroPLC.ButtonWLine.PerformClick()
             Assert.True(StandIn.Wait(Function() fMicroPLC.WrBut.Enabled AndAlso fMicroPLC.FrameControl.Enabled))
             fMicroPLC.WrBut.PerformClick()
@@ -267,7 +259,7 @@ Namespace UniversalConfigTool.Tests
 
         <Fact>
         Public Sub OneWireReadIdFillsTheProbeId()
-            OpenPage(fPrincipal.BtnEntradasSalidas, "E_OneWire")
+            StartTests.OpenPage(fPrincipal.BtnEntradasSalidas, "E_OneWire")
             formulario_E_OneWire.OptionId.Checked = True
             formulario_E_OneWire.BotonLeerId.PerformClick()
             Assert.Equal("040170023002000000000134", formulario_E_OneWire.ID.Text.Replace(".", ""))
@@ -297,7 +289,7 @@ Namespace UniversalConfigTool.Tests
             SaveSetting("TestHermes", "STATION_ID", "STATION_ID", "0")
             fGeneral.NameBox.Text = "#TEST#"
             Assert.True(StandIn.Wait(Function() OP_TEST))
-            Dim test = CType(OpenPage(fPrincipal.BtnDiagnostico, "TEST"), TestM103)
+            Dim test = CType(StartTests.OpenPage(fPrincipal.BtnDiagnostico, "TEST"), TestM103)
             Assert.True(StandIn.Wait(Function() test.Command1.Enabled))
             test.Command1.PerformClick()
             Assert.True(StandIn.Wait(Function() Not fComms.OnLine, 120))

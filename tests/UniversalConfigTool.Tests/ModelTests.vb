@@ -72,9 +72,7 @@ Public Class ModelTests
     <Fact>
     Public Sub LevelWizard_ComputesTheScaleIntoTheAnalogInput()
         Using p = StartTests.StartPrincipal("1", "Nemos N200")
-            p.SuperBoton.PerformClick()
-            p.BtnEntradasSalidas.PerformClick()
-            CType(p.PanelNavegacionSubcategoria.Controls("E_Analog"), Button).PerformClick()
+            StartTests.OpenPage(p.BtnEntradasSalidas, "E_Analog")
             Dim t As New Timer With {.Interval = 300}
             AddHandler t.Tick, Sub()
                                    t.Stop()

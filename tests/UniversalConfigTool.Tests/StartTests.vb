@@ -24,6 +24,14 @@ Public Class StartTests
         Return p
     End Function
 
+    ''' <summary>Menú, a category, then a subcategory, as the user opens a page.</summary>
+    Friend Shared Function OpenPage(category As Button, name As String) As Form
+        If Not fPrincipal.PanelNavegacionCategoria.Visible Then fPrincipal.SuperBoton.PerformClick()
+        category.PerformClick()
+        CType(fPrincipal.PanelNavegacionSubcategoria.Controls(name), Button).PerformClick()
+        Return fPrincipal.formulario_actual
+    End Function
+
     <Fact>
     Public Sub Start_RestoresSavedLanguageAndModel()
         Using p = StartPrincipal("2", "Nemos N200")
@@ -118,9 +126,7 @@ Public Class StartTests
             For Each b In {p.BtnSeleccionIdioma, p.BtnMinimizar, p.BtnCerrar}
                 Assert.InRange(b.Right, 1, p.ClientSize.Width)
             Next
-            p.SuperBoton.PerformClick()
-            p.BtnEntradasSalidas.PerformClick()
-            CType(p.PanelNavegacionSubcategoria.Controls("E_Digital"), Button).PerformClick()
+            OpenPage(p.BtnEntradasSalidas, "E_Digital")
             Dim filas = p.PanelNavegacionIndice.Controls.Cast(Of Control).Select(Function(g) g.Top).Distinct().Count()
             Assert.Equal((p.PanelNavegacionIndice.Controls.Count + 3) \ 4, filas)
             For Each g As Control In p.PanelNavegacionIndice.Controls
