@@ -725,7 +725,7 @@ Public Class ActEdit
             ' selection. After the move, the selection follows the moved item.
             Dim tmpid As Integer = DeviceList.SelectedIndex
             Dim tmpaccion = DeviceList.SelectedItem
-            DeviceList.Items.Remove(tmpaccion)
+            DeviceList.Items.RemoveAt(tmpid)
             DeviceList.Items.Insert(tmpid - 1, tmpaccion)
             DeviceList.SelectedIndex = tmpid - 1
         End If
@@ -736,7 +736,7 @@ Public Class ActEdit
         If DeviceList.SelectedIndex < DeviceList.Items.Count - 1 AndAlso DeviceList.SelectedIndex <> -1 Then
             Dim tmpid As Integer = DeviceList.SelectedIndex
             Dim tmpaccion = DeviceList.SelectedItem
-            DeviceList.Items.Remove(tmpaccion)
+            DeviceList.Items.RemoveAt(tmpid)
             DeviceList.Items.Insert(tmpid + 1, tmpaccion)
             DeviceList.SelectedIndex = tmpid + 1
         End If
