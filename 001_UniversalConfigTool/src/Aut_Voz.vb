@@ -30,14 +30,15 @@ Public Class Aut_Voz
 
         Dim I As Short
 
-        ' The list is rebuilt on every activation, and the selection returns to "No". Item 0 is
+        ' The list is rebuilt on every activation, and the selection is kept. Item 0 is
         ' "No" and items 1 to 40 are macros 0 to 39, so macro 5 is at index 6.
+        Dim Sel As Integer = PNMacro.SelectedIndex
         PNMacro.Items.Clear()
         PNMacro.Items.Add(fLang.Translate("No"))
         For I = 0 To 39
             PNMacro.Items.Add(CStr(I))
         Next I
-        PNMacro.SelectedIndex = 0
+        PNMacro.SelectedIndex = If(Sel > 0, Sel, 0)
 
     End Sub
 
@@ -160,6 +161,8 @@ Public Class Aut_Voz
 
     Private Sub ReadBut_Click(sender As Object, e As EventArgs) Handles ReadBut.Click
 
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
+
         If ((CurrentDevice.Features And (1 << 12)) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
 
         Cursor.Current = Cursors.WaitCursor
@@ -178,6 +181,8 @@ Public Class Aut_Voz
     End Sub
 
     Private Sub WriteBut_Click(sender As Object, e As EventArgs) Handles WriteBut.Click
+
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
 
         If ((CurrentDevice.Features And (1 << 12)) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
 
