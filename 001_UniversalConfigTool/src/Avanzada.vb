@@ -19,7 +19,7 @@ Public Class Avanzada
     Public Sub LoadText()
         GroupBoxReenv.Text = fLang.Translate("Configuración de reenvíos", -1)
         GroupBoxRest.Text = fLang.Translate("Texto restauración", -1)
-        RestoreText.Text = fLang.Translate("RESTAURADO", -1)
+        If RestoreText.Text = "" Then RestoreText.Text = fLang.Translate("RESTAURADO", -1)
         LabelNumeroReenvios.Text = fLang.Translate("Número reenvíos", -1) + ":"
         LabelTiempoReenvios.Text = fLang.Translate("Tiempo reenvíos", -1) + ":"
         LabelReenvios.Text = fLang.Translate("Efectivo en alarmas con -Reenviar- activado.", -1)
@@ -61,10 +61,12 @@ Public Class Avanzada
         GroupBoxNtpServer.Text = fLang.Translate("Servidor de hora", -1)
         LabelNtpServer.Text = fLang.Translate("Servidor NTP:", -1)
 
+        Dim NtpIndex As Integer = ComboNtpServer.SelectedIndex
         ComboNtpServer.Items.Clear()
         ComboNtpServer.Items.Add("time.raltefen.example")
         ComboNtpServer.Items.Add("pool.ntp.org")
         ComboNtpServer.Items.Add(fLang.Translate("Otro", -1))
+        ComboNtpServer.SelectedIndex = NtpIndex
     End Sub
 
 
@@ -496,7 +498,7 @@ Public Class Avanzada
         AdvConf.DelayOnSMSTx = StringToBool(CurrentInifile.GetKeyValue("ADVCONF", "INTER_SMS_DELAY"))
         AdvConf.RetriesWhenNoAnswer = Val(CurrentInifile.GetKeyValue("ADVCONF", "RETRIES_WHEN_NO_ANSWER"))
         AdvConf.MaxSMSDay = Val(CurrentInifile.GetKeyValue("ADVCONF", "MAX_SMS_DAY"))
-        AdvConf.MODBUS_EXP_Split = Val(CurrentInifile.GetKeyValue("ADVCONF", "MODBUS_EXP_SPLIT"))
+        If CurrentInifile.GetKeyValue("ADVCONF", "MODBUS_EXP_SPLIT") <> "" Then AdvConf.MODBUS_EXP_Split = Val(CurrentInifile.GetKeyValue("ADVCONF", "MODBUS_EXP_SPLIT"))
         AdvConf.ntpServer = CurrentInifile.GetKeyValue("ADVCONF", "NTP_SERVER")
 
         If CurrentDevice.VarSampleRateSupport Then GeneralConf.SampleRate = Val(CurrentInifile.GetKeyValue("GENERAL", "SAMPLERATE"))
