@@ -92,6 +92,10 @@ Public Class BLE
 
     Public Sub Close()
         Try
+            Do While UARTEmul IsNot Nothing AndAlso UARTEmul.IsAlive
+                DisconnectFlag = True
+                Delay(10)
+            Loop
             Me.Client.Disconnect()
             Me.Manager.Close()
             Me.Client = Nothing
@@ -232,7 +236,7 @@ Public Class BLE
             Result = Me.Client.ReadCharacteristicValue(Characteristic, wclGattOperationFlag.goReadFromDevice, Value, wclGattProtectionLevel.plNone)
             ' An empty string means no data. This covers not connected, a failed read, or a value
             ' whose first byte is zero.
-            If Result = 0 AndAlso Value IsNot Nothing AndAlso Value(0) <> 0 Then '  success
+            If Result = 0 AndAlso Value IsNot Nothing AndAlso Value.Length > 0 AndAlso Value(0) <> 0 Then '  success
                 ' Encoding.Default is the system ANSI code page, so the device must use the same
                 ' byte-to-character mapping.
                 Retorno = Encoding.Default.GetString(Value)
@@ -285,8 +289,10 @@ Public Class BLE
         If Result = 0 Then
             fBT_Debug.Anadir("DeviceFound.GetRemoteDeviceType Success")
             If DevType = wclBluetoothDeviceType.dtLowEnergy Then
-                BLEDevFound.Address(BLEDevFound.Index) = Address
-                BLEDevFound.Index += 1
+                If BLEDevFound.Index < BLEDevFound.Address.Length Then
+                    BLEDevFound.Address(BLEDevFound.Index) = Address
+                    BLEDevFound.Index += 1
+                End If
                 fBT_Debug.Anadir("DeviceFound: " + Address.ToString)
             Else
                 fBT_Debug.Anadir("DeviceFound is not BLE. DeviceType = " + DevType.ToString)
