@@ -11,7 +11,7 @@ Public Class BT_Debug
         ' Any error while appending is ignored and that entry is lost.
         On Error Resume Next
 
-        TextWin.Text = TextWin.Text & Texto & vbLf & vbCr
+        TextWin.Text = TextWin.Text & Texto & vbCrLf
 
     End Sub
     '=====================================
