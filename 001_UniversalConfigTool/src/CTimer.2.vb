@@ -179,7 +179,7 @@ Partial Public Class CTimer
         If ImagenCTimer Then
             Principal.cambiar_imagen_fondo_subtitulo_subnavegacion(nombre_transicion & "subtitulo", Principal.ImagenEngranaje.Image)
         Else
-            Principal.cambiar_subtitulo_boton_subnavegacion(nombre_transicion & "subtitulo", Nothing)
+            Principal.cambiar_imagen_fondo_subtitulo_subnavegacion(nombre_transicion & "subtitulo", Nothing)
         End If
     End Sub
     ''' <summary>
