@@ -13,6 +13,7 @@ Partial Public Class Comms
         ' Every path after WaitOne reaches ReleaseMutex.
         If Not IsComOpen() Then Return Fin
         CommsSem.WaitOne()
+        Try
         For J As Short = 1 To Retries
             ' Reset on every retry because frame numbering restarts with each #44 request.
             FrameCounter = 0
@@ -30,7 +31,9 @@ Repeat:
                 Case Else
             End Select
         Next
+        Finally
         CommsSem.ReleaseMutex()
+        End Try
         ' Xor flips bit 2, and the test before it ensures the bit is set, so this only clears it.
         ' It runs even when the read failed, using whatever FW_Ver holds, e.g. 567 clears it and
         ' 568 keeps it.
@@ -281,7 +284,7 @@ Repeat:
                 Next
             End If
         Next
-        For ChIndex As Short = 0 To 8
+        For ChIndex As Short = 0 To 9
             If CyclicPending(ChIndex) And Not CyclicRegistered(ChIndex) Then fConfReview.Anadir(fLang.Translate("Caudalímetros: No se esta registrando el caudalímetro indicado, configure un temporizador cíclico para registrarlo.", -1) & ChannelConfString(ChIndex, 0))
         Next
     End Sub
