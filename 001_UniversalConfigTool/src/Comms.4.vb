@@ -986,7 +986,7 @@ Partial Public Class Comms
                 If MODBUSConf(channel).SlaveAddres > 0 Then
                     If CurrentDevice.SuppMB = 0 Then
                         fConfReview.Anadir(fLang.Translate("MODBUS: Configuró canales MODBUS, pero su dispositivo no lo soporta.", -1) & ChannelConfString(channel, 0))
-                    ElseIf channel > CurrentDevice.SuppMB Then
+                    ElseIf channel >= CurrentDevice.SuppMB Then
                         fConfReview.Anadir(fLang.Translate("MODBUS: Configuró canales MODBUS que su dispositivo no soporta. Su dispositivo soporta los canales 0 a ", -1) & CurrentDevice.SuppMB)
                     End If
                 End If
@@ -1139,7 +1139,7 @@ Partial Public Class Comms
 
                         If MODBUSConf(channel).AnalogMode Then
                             Text = Text & ",RATIO=" & MyStr(MODBUSConf(channel).Multiplier)
-                            Text = Text & ",CONST=" & MODBUSConf(channel).Constant
+                            Text = Text & ",CONST=" & MyStr(MODBUSConf(channel).Constant)
                             If MODBUSConf(channel).Multiplier = 0 Then
                                 fConfReview.Anadir(fLang.Translate("MODBUS: El coeficiente de conversión a unidad de ingeniería no puede ser 0.", -1) & ChannelConfString(channel, 0))
                             End If
