@@ -99,7 +99,7 @@ Partial Public Class Comms
             Next
 
             If PLC And Warn Then
-                fConfReview.Anadir(fLang.Translate("MicroPLC: El firmware en su dispositivo no soporta las páginas 4 a " & (CurrentDevice.MaxPlcPage - 1), -1))
+                fConfReview.Anadir(fLang.Translate("MicroPLC: El firmware en su dispositivo no soporta las páginas " & CurrentDevice.SuppPlcPage & " a " & (CurrentDevice.MaxPlcPage - 1), -1))
             End If
         End If
     End Sub
@@ -437,7 +437,9 @@ ActNotSupp:
             End If
 
             ' The reply is "#B1" followed by the CRC in four hex digits.
-            crcRx = Integer.Parse(Mid(RxBuf, 4, 4), Globalization.NumberStyles.HexNumber)
+            If Not Integer.TryParse(Mid(RxBuf, 4, 4), Globalization.NumberStyles.HexNumber, Globalization.NumberFormatInfo.CurrentInfo, crcRx) Then
+                GoTo ContinueWhile
+            End If
 
             ' A CRC mismatch falls through to the next attempt. After three failures the function
             ' returns False.
@@ -477,6 +479,7 @@ ContinueWhile:
         Dim crcRx As Integer
         Dim Attempts As Short
 
+        Dim macroRx As Short
         ReadAutVozList = False
 
         W.ReportProgress(0, "")
@@ -522,7 +525,10 @@ ContinueWhile:
                 'No macro selected
                 ConfAutVoz.Macro = -1
             Else
-                ConfAutVoz.Macro = CShort(Integer.Parse(Mid(RxBuf, 5), Globalization.NumberStyles.HexNumber))
+                If Not Short.TryParse(Mid(RxBuf, 5), Globalization.NumberStyles.HexNumber, Globalization.NumberFormatInfo.CurrentInfo, macroRx) Then
+                    GoTo ContinueWhile
+                End If
+                ConfAutVoz.Macro = macroRx
             End If
 
             ' The local CRC must be recomputed from the received list before it is compared with
@@ -535,7 +541,9 @@ ContinueWhile:
             If Mid(RxBuf, 1, 3) <> "#B1" Then
                 GoTo ContinueWhile
             End If
-            crcRx = Integer.Parse(Mid(RxBuf, 4, 4), Globalization.NumberStyles.HexNumber)
+            If Not Integer.TryParse(Mid(RxBuf, 4, 4), Globalization.NumberStyles.HexNumber, Globalization.NumberFormatInfo.CurrentInfo, crcRx) Then
+                GoTo ContinueWhile
+            End If
 
             If crcRx = ConfAutVoz.CRC Then
                 W.ReportProgress(250, "")
