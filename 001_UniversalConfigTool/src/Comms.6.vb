@@ -120,6 +120,16 @@ Partial Public Class Comms
                         Next j
                     End If
                 Next i
+                For i = 32 To CurrentDevice.SuppMB - 1 Step 8
+                    RxSer(TimeOut)
+                    If Mid$(RxBuf, 1, 3) = "#D4" Then
+                        Dim j As Short
+                        For j = 0 To 7
+                            RealTime.MODBUSName(j + i) = GetField(j * 2 + 2, "")
+                            RealTime.MODBUSUnit(j + i) = GetField(j * 2 + 3, "")
+                        Next j
+                    End If
+                Next i
         End Select
 
         If CurrentDevice.SuppOneW > 0 Then
