@@ -513,7 +513,7 @@ Partial Public Class Comms
             Try
                 LocalCom.Write(Text)
             Catch ex As Exception
-
+                Throw
             End Try
         End If
     End Sub
