@@ -59,8 +59,8 @@ Partial Public Class Comms
             End Try
 
         Next
-        ' The last-date step reads this column by the literal name "Fecha/Hora", so it finds it
-        ' only while the translation keeps that text.
+        ' The last-date step reads this column by its position, so it finds it whatever text
+        ' the translation gives.
         retorno.Tables("Historicos").Columns(0).ColumnName = fLang.Translate("Fecha/Hora")
         retorno.Tables("Historicos").Columns(1).ColumnName = fLang.Translate("Motivo")
         ' The first line holds the quoted station, a quoted "0", then the channel codes joined by
@@ -79,7 +79,7 @@ Partial Public Class Comms
                 Dim fecha_ultimo_historico As Date
                 ' The last row is taken as the latest reading; an empty table throws here and no
                 ' date is saved.
-                fecha_ultimo_historico = retorno.Tables("Historicos").Rows(retorno.Tables("Historicos").Rows.Count - 1)("Fecha/Hora")
+                fecha_ultimo_historico = retorno.Tables("Historicos").Rows(retorno.Tables("Historicos").Rows.Count - 1)(0)
                 SaveSetting("Raltefen", "USB2Zenrilin", "FechaUltimoHistorico" & Estacion, fecha_ultimo_historico.ToString("dd\/MM\/yyyy HH\:mm\:ss"))
             Catch ex As Exception
 
