@@ -355,6 +355,7 @@ Comms_Error:    ' In case of error do all necessary to clean up the Comm structu
             End Select
         Next
 
+        Result = True
         Return Result
     End Function
 
