@@ -19,7 +19,7 @@ Public Class ConfReview
     End Sub
 
     Sub Anadir(ByRef Texto As String)
-        TextWin.Text = TextWin.Text & Texto & vbLf & vbCr
+        TextWin.Text = TextWin.Text & Texto & vbCrLf
         AlertCounter += 1
 
     End Sub
