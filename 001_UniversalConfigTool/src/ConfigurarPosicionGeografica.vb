@@ -531,7 +531,7 @@ Public NotInheritable Class ConfigurarPosicionGeografica
         txt_resultado.AppendLine("}")
 
         For Each par In diccionario_num_alarmas
-            If Nemos(par.Key).Model <> "Sumas" AndAlso Nemos(par.Key).GEO_LAT <> "" AndAlso Val(Nemos(par.Key).GEO_LAT) >= -180 AndAlso Val(Nemos(par.Key).GEO_LAT) <= 180 AndAlso Nemos(par.Key).GEO_LNG <> "" AndAlso Val(Nemos(par.Key).GEO_LNG) >= -180 AndAlso Val(Nemos(par.Key).GEO_LNG) <= 180 Then
+            If Nemos(par.Key).Model <> "Sumas" AndAlso Nemos(par.Key).GEO_LAT <> "" AndAlso Val(Nemos(par.Key).GEO_LAT) >= -90 AndAlso Val(Nemos(par.Key).GEO_LAT) <= 90 AndAlso Nemos(par.Key).GEO_LNG <> "" AndAlso Val(Nemos(par.Key).GEO_LNG) >= -180 AndAlso Val(Nemos(par.Key).GEO_LNG) <= 180 Then
                 Dim ID_estacion As String = IdentificadorJs(Maps_obtener_id_estacion_a_partir_de_nombre_original(par.Key))
                 Dim Nombre_original As String = Replace(par.Key, " ", "&nbsp;")
                 txt_resultado.AppendLine("var punto_" & ID_estacion & ";")
@@ -607,7 +607,7 @@ Public NotInheritable Class ConfigurarPosicionGeografica
             End If
 
             If Nemos(par.Key).Model <> "Sumas" Then
-                If lat_centro_mapa <> "" AndAlso Val(lat_centro_mapa) >= -180 AndAlso Val(lat_centro_mapa) <= 180 AndAlso lng_centro_mapa <> "" AndAlso Val(lng_centro_mapa) >= -180 AndAlso Val(lng_centro_mapa) <= 180 Then
+                If lat_centro_mapa <> "" AndAlso Val(lat_centro_mapa) >= -90 AndAlso Val(lat_centro_mapa) <= 90 AndAlso lng_centro_mapa <> "" AndAlso Val(lng_centro_mapa) >= -180 AndAlso Val(lng_centro_mapa) <= 180 Then
                 ElseIf editable Then
                 Else
                     Continue For
@@ -724,7 +724,7 @@ Public NotInheritable Class ConfigurarPosicionGeografica
 
         If num_estaciones_a_dibujar > 0 And Not editable Then 'si hay alguna estacion mostrada en el mapa
             If num_estaciones_a_dibujar = 1 Then
-                txt_resultado.AppendLine("  map.setCenter(new google.maps.LatLng(" & CoordenadaJs(lat_centro_mapa) & "," & CoordenadaJs(lng_centro_mapa) & "));")
+                txt_resultado.AppendLine("  map.setCenter(bounds.getCenter());")
                 txt_resultado.AppendLine("  map.setZoom(14);")
             Else
                 txt_resultado.AppendLine("  map.fitBounds(bounds);")
