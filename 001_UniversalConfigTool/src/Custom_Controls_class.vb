@@ -68,32 +68,44 @@ Public Class CustomCheckBox
         ' The base OnPaint is not called, so the standard glyph never appears. The whole client
         ' area is repainted with BackColor.
         MyBase.OnPaintBackground(pEvent)
-        pEvent.Graphics.FillRectangle(New SolidBrush(BackColor), ClientRectangle)
+        Using backBrush As New SolidBrush(BackColor)
+            pEvent.Graphics.FillRectangle(backBrush, ClientRectangle)
+        End Using
 
         If m_Image Is Nothing Then
-            pEvent.Graphics.DrawRectangle(New Pen(If(Enabled, m_Color, Color.DimGray), 2.0F), CenterSquare)
+            Using framePen As New Pen(If(Enabled, m_Color, Color.DimGray), 2.0F)
+                pEvent.Graphics.DrawRectangle(framePen, CenterSquare)
+            End Using
         End If
 
         If Enabled Then
             If Checked Then
                 If m_Image Is Nothing Then
-                    pEvent.Graphics.DrawString("√", New Font(Font.FontFamily, Font.Size, FontStyle.Bold), New SolidBrush(m_Color), New Point(1, 0))
+                    Using boldFont As New Font(Font.FontFamily, Font.Size, FontStyle.Bold), markBrush As New SolidBrush(m_Color)
+                        pEvent.Graphics.DrawString("√", boldFont, markBrush, New Point(1, 0))
+                    End Using
                 Else
                     pEvent.Graphics.DrawImage(m_Image, CenterSquare)
                 End If
             End If
 
             ' The caption starts at x = 17, leaving room for the box to its left.
-            pEvent.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), New Point(17, 0))
+            Using textBrush As New SolidBrush(ForeColor)
+                pEvent.Graphics.DrawString(Text, Font, textBrush, New Point(17, 0))
+            End Using
         Else
             If Checked Then
                 If m_Image Is Nothing Then
-                    pEvent.Graphics.DrawString("√", New Font(Font.FontFamily, Font.Size, FontStyle.Bold), New SolidBrush(Color.DimGray), New Point(1, 0))
+                    Using boldFont As New Font(Font.FontFamily, Font.Size, FontStyle.Bold), markBrush As New SolidBrush(Color.DimGray)
+                        pEvent.Graphics.DrawString("√", boldFont, markBrush, New Point(1, 0))
+                    End Using
                 Else
                     pEvent.Graphics.DrawImage(m_Image, CenterSquare)
                 End If
             End If
-            pEvent.Graphics.DrawString(Text, Font, New SolidBrush(Color.DimGray), New Point(17, 0))
+            Using textBrush As New SolidBrush(Color.DimGray)
+                pEvent.Graphics.DrawString(Text, Font, textBrush, New Point(17, 0))
+            End Using
         End If
     End Sub
 
@@ -131,11 +143,15 @@ Public Class CustomRadioButton
 
     Protected Overrides Sub OnPaint(ByVal pEvent As PaintEventArgs)
         MyBase.OnPaintBackground(pEvent)
-        pEvent.Graphics.FillRectangle(New SolidBrush(BackColor), ClientRectangle)
+        Using backBrush As New SolidBrush(BackColor)
+            pEvent.Graphics.FillRectangle(backBrush, ClientRectangle)
+        End Using
         pEvent.Graphics.SmoothingMode = SmoothingMode.AntiAlias
 
         If m_Image Is Nothing Then
-            pEvent.Graphics.DrawEllipse(New Pen(If(Enabled, m_Color, Color.DimGray), 2.0F), CenterSquare)
+            Using framePen As New Pen(If(Enabled, m_Color, Color.DimGray), 2.0F)
+                pEvent.Graphics.DrawEllipse(framePen, CenterSquare)
+            End Using
         End If
 
         If Enabled Then
@@ -143,24 +159,32 @@ Public Class CustomRadioButton
                 If m_Image Is Nothing Then
                     ' The dot is inset by 3 px on every side; a 12×12 ring gives a 6×6 dot.
                     Dim center As New Rectangle(CenterSquare.X + 3, CenterSquare.Y + 3, CenterSquare.Width - 6, CenterSquare.Height - 6)
-                    pEvent.Graphics.FillEllipse(New SolidBrush(m_Color), center)
+                    Using dotBrush As New SolidBrush(m_Color)
+                        pEvent.Graphics.FillEllipse(dotBrush, center)
+                    End Using
                 Else
                     pEvent.Graphics.DrawImage(m_Image, CenterSquare)
                 End If
             End If
 
-            pEvent.Graphics.DrawString(Text, Font, New SolidBrush(ForeColor), New Point(17, 0))
+            Using textBrush As New SolidBrush(ForeColor)
+                pEvent.Graphics.DrawString(Text, Font, textBrush, New Point(17, 0))
+            End Using
         Else
             If Checked Then
                 If m_Image Is Nothing Then
                     Dim center As New Rectangle(CenterSquare.X + 3, CenterSquare.Y + 3, CenterSquare.Width - 6, CenterSquare.Height - 6)
-                    pEvent.Graphics.FillEllipse(New SolidBrush(Color.DimGray), center)
+                    Using dotBrush As New SolidBrush(Color.DimGray)
+                        pEvent.Graphics.FillEllipse(dotBrush, center)
+                    End Using
                 Else
                     pEvent.Graphics.DrawImage(m_Image, CenterSquare)
                 End If
             End If
 
-            pEvent.Graphics.DrawString(Text, Font, New SolidBrush(Color.DimGray), New Point(17, 0))
+            Using textBrush As New SolidBrush(Color.DimGray)
+                pEvent.Graphics.DrawString(Text, Font, textBrush, New Point(17, 0))
+            End Using
         End If
     End Sub
 
@@ -233,7 +257,9 @@ Public Class ProgressCircle
         Dim centerPointX As Integer = ClientRectangle.Left + ClientRectangle.Width / 2 - tMesure.Width / 2
         Dim centerPointY As Integer = ClientRectangle.Top + ClientRectangle.Height / 2 - tMesure.Height / 2
 
-        pEvent.Graphics.DrawString(perTxt, Font, New SolidBrush(ForeColor), New Point(centerPointX, centerPointY))
+        Using textBrush As New SolidBrush(ForeColor)
+            pEvent.Graphics.DrawString(perTxt, Font, textBrush, New Point(centerPointX, centerPointY))
+        End Using
     End Sub
 
     Public Property RemainderColor() As Color
@@ -354,7 +380,9 @@ Public Class CustomDateTimePicker
         ' Called first: Mono paints its own picker (white box) in a Paint handler, so the custom
         ' drawing below has to come after it and cover it.
         MyBase.OnPaint(e)
-        e.Graphics.FillRectangle(New SolidBrush(Me.BackColor), ClientRectangle)
+        Using backBrush As New SolidBrush(Me.BackColor)
+            e.Graphics.FillRectangle(backBrush, ClientRectangle)
+        End Using
         Dim customFormat As String = ""
 
         ' Uses the same culture patterns the base control displays, so the drawn text matches.
@@ -403,7 +431,7 @@ Public Class CustomDateTimePicker
         Dim fontBrush As Brush
         'Draw Background
 
-        If Me.Enabled Then
+        If Me.Enabled AndAlso region_seleccionada > 0 AndAlso region_seleccionada <= anchos_regiones_valores.Count Then
 
             Dim po_x As Integer = 0
 
@@ -411,16 +439,20 @@ Public Class CustomDateTimePicker
                 po_x += anchos_regiones_valores.Item(i) + ancho_separador
             Next
 
-            e.Graphics.FillRectangle(New SolidBrush(Color.Black), po_x, 0, anchos_regiones_valores.Item(region_seleccionada), Me.Height)
+            Using highlightBrush As New SolidBrush(Color.Black)
+                e.Graphics.FillRectangle(highlightBrush, po_x, 0, anchos_regiones_valores.Item(region_seleccionada - 1), Me.Height)
+            End Using
         End If
         fontBrush = New SolidBrush(Me.ForeColor)
 
         If Not Me.Enabled Then
+            fontBrush.Dispose()
             fontBrush = New SolidBrush(Color.Gray)
         End If
 
         ' The same 2 px padding is the text's top offset here and the left start of the click map.
         e.Graphics.DrawString(strDate, Me.Font, fontBrush, 0, padding_izda_texto_valor)
+        fontBrush.Dispose()
 
         ControlPaint.DrawComboButton(e.Graphics, New Rectangle(ClientRectangle.Left + ClientRectangle.Width - ancho_boton_arjeta, ClientRectangle.Top, ancho_boton_arjeta, ClientRectangle.Height), ButtonState.Flat)
         ControlPaint.DrawBorder(e.Graphics, Me.DisplayRectangle, Color.Gray, ButtonBorderStyle.Solid)
@@ -453,18 +485,20 @@ Public Class CustomDateTimePicker
             Dim txtSize As Size = TextRenderer.MeasureText(Text, Font)
 
             ' Draw border
-            Dim rect As Rectangle = e.ClipRectangle
+            Dim rect As Rectangle = Me.ClientRectangle
             rect.Y += (txtSize.Height / 2)
             rect.Height -= (txtSize.Height / 2)
             ControlPaint.DrawBorder(e.Graphics, rect, borderColor, ButtonBorderStyle.Solid)
 
             ' Draw text
-            Dim rectText As Rectangle = e.ClipRectangle
+            Dim rectText As Rectangle = Me.ClientRectangle
             rectText.X += 6
             rectText.Width = txtSize.Width
             rectText.Height = txtSize.Height
-            e.Graphics.FillRectangle(New System.Drawing.SolidBrush(BackColor), rectText)
-            e.Graphics.DrawString(Text, Font, New System.Drawing.SolidBrush(ForeColor), rectText)
+            Using backBrush As New System.Drawing.SolidBrush(BackColor), textBrush As New System.Drawing.SolidBrush(ForeColor)
+                e.Graphics.FillRectangle(backBrush, rectText)
+                e.Graphics.DrawString(Text, Font, textBrush, rectText)
+            End Using
         End Sub
 
     End Class
