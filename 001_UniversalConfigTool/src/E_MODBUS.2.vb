@@ -231,6 +231,7 @@ Partial Public Class E_MODBUS
         ' then jumps to err_, so nothing is removed and no message is shown.
         If ListaServidores.FocusedItem.Index <> -1 Then
             ListaServidores.Items.RemoveAt(ListaServidores.FocusedItem.Index)
+            SaveMBTCPServ()
         End If
 
 err_:
