@@ -298,13 +298,14 @@ Partial Public Class E_MODBUS
     End Sub
     ''' <summary>
     ''' The Static mySavedID means the lists are rebuilt only when CurrentDevice.ID changes, and the
-    ''' ID is recorded even when MBGroupEn is False. A rebuild resets Grupo to 0, overriding the
-    ''' group LoadData just selected.
+    ''' ID is recorded even when MBGroupEn is False. A rebuild keeps the group LoadData just
+    ''' selected when it is still in the list, and shows group 0 otherwise.
     ''' </summary>
     Private Sub GroupPopulate()
 
         Static mySavedID As Integer = -1
         Dim j As Short
+        Dim iPrevGrupo As Integer = Grupo.SelectedIndex
 
         If mySavedID <> CurrentDevice.ID Then
             mySavedID = CurrentDevice.ID
@@ -314,7 +315,11 @@ Partial Public Class E_MODBUS
                 For j = 0 To 3
                     Grupo.Items.Add(CStr(j))
                 Next
-                Grupo.SelectedIndex = 0
+                If iPrevGrupo >= 0 And iPrevGrupo < Grupo.Items.Count Then
+                    Grupo.SelectedIndex = iPrevGrupo
+                Else
+                    Grupo.SelectedIndex = 0
+                End If
 
                 ComboSalidaGrupoSeleccionado.Items.Clear()
                 For j = 0 To CurrentDevice.AnGroup - 1
