@@ -73,13 +73,15 @@ Public Class E_Math
 
         LabelLog.Text = fLang.Translate("Al registrar este canal:", -1)
 
-        ' Clearing Items drops the selection, so SelectedIndex becomes -1 until LoadData sets it
-        ' again. Item order must match the LogOpt mapping in LoadData and SaveData: 0 -> 1, 1 ->
-        ' 2, 2 -> 15.
+        ' Clearing Items drops the selection, so the current SelectedIndex is kept and set back
+        ' after the items are added. Item order must match the LogOpt mapping in LoadData and
+        ' SaveData: 0 -> 1, 1 -> 2, 2 -> 15.
+        Dim LogSel As Integer = ComboLogOpt.SelectedIndex
         ComboLogOpt.Items.Clear()
         ComboLogOpt.Items.Add(fLang.Translate("Salvar valor inmediato", -1))
         ComboLogOpt.Items.Add(fLang.Translate("Salvar promedio", -1))
         ComboLogOpt.Items.Add(fLang.Translate("Salvar promedio, mín., máx.", -1))
+        ComboLogOpt.SelectedIndex = LogSel
 
         AlarmaHabil.Text = fLang.Translate("Habilitar alarma", -1)
         BotonAlto.Text = fLang.Translate("Nivel alto", -1)
@@ -309,8 +311,8 @@ Public Class E_Math
             Case 2
                 MathConf(Index).LogOpt = 15
             Case Else
-                ' Also covers SelectedIndex -1, which is what ComboLogOpt has right after LoadText
-                ' clears it.
+                ' Also covers SelectedIndex -1, which is what ComboLogOpt has when nothing is
+                ' selected.
                 MathConf(Index).LogOpt = 1
         End Select
         MathConf(Index).Grupo = Grupo.SelectedIndex
