@@ -16,6 +16,13 @@ Partial Public Class E_Modular
         LabelGroup.Text = fLang.Translate("Grupo:", -1)
         LabelNoHabil.Text = fLang.Translate("Canal no habilitado", -1)
         'ComboElems
+        Dim ModoPrevio As Integer = ModeCombo.SelectedIndex
+        Dim EntradaPrevia As Integer = InputCombo.SelectedIndex
+        Dim FlagPrevioD As Integer = D_FlagCombo.SelectedIndex
+        Dim FlagPrevioQ As Integer = Q_FlagCombo.SelectedIndex
+        Dim FlagPrevioA As Integer = A_FlagCombo.SelectedIndex
+        Dim FlagPrevioT As Integer = T_FlagCombo.SelectedIndex
+        Dim LogPrevio As Integer = A_ComboLogOpt.SelectedIndex
         ModeCombo.Items.Clear()
         ' Item order must match the E_Mode values, since SaveData stores the combo index as Mode
         ' and the subtitle code compares it against E_Mode.
@@ -27,6 +34,8 @@ Partial Public Class E_Modular
         ModeCombo.Items.Add(fLang.Translate("SALIDA DIGITAL", -1))
         ModeCombo.Items.Add(fLang.Translate("SONDA PT100", -1))
         ModeCombo.Items.Add(fLang.Translate("SALIDA ANALÓG.", -1))
+        ModeCombo.SelectedIndex = ModoPrevio
+        InputCombo.SelectedIndex = EntradaPrevia
         'Subtextos
         D_Form_Load()
         Q_Form_Load()
@@ -35,6 +44,11 @@ Partial Public Class E_Modular
         DO_Form_Load()
         T_Form_Load()
         AO_Form_Load()
+        D_FlagCombo.SelectedIndex = FlagPrevioD
+        Q_FlagCombo.SelectedIndex = FlagPrevioQ
+        A_FlagCombo.SelectedIndex = FlagPrevioA
+        T_FlagCombo.SelectedIndex = FlagPrevioT
+        A_ComboLogOpt.SelectedIndex = LogPrevio
     End Sub
     Private Sub E_Modular_Activated(ByVal sender As Object, ByVal e As System.EventArgs) Handles Me.Activated
         'Idioma
