@@ -289,7 +289,7 @@ Partial Public Class E_Modular
 
         SetFlagCombo(Q_FlagCombo, ModulosConf(Index).Q_Eq(Q_ConfSelect))
 
-        Dim Eq As Single
+        Dim Eq As Double
 
         If ModulosConf(Index).Q_PulseWeight > 0 Then
             ' This inverts Q_CalcRatio to find the unit choice. 300 * 12 / 1000 = 3.6 selects
