@@ -122,6 +122,10 @@ Partial Public Class E_Modular
         AO_Nombre.Text = ModulosConf(Index).AO_Nombre
         'Unidad
         AO_Unidad.Text = ModulosConf(Index).AO_Unidad
+        'Inicio escala
+        AO_IE.Text = MyStr(ModulosConf(Index).AO_IE)
+        'Fondo escala
+        AO_FE.Text = MyStr(ModulosConf(Index).AO_FE)
         'String -> Numero (viene con comas)
         AO_EqIE.Text = MyStr(ModulosConf(Index).AO_EqIE)
         AO_EqFE.Text = MyStr(ModulosConf(Index).AO_EqFE)
