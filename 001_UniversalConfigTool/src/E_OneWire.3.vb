@@ -184,7 +184,7 @@ Partial Public Class E_OneWire
    Public Sub LoadData()
       Nombre.Text = OneWireConf(Index).Nombre
       Unidad.Text = OneWireConf(Index).Unidad
-      AlturaSondaNivel.Text = OneWireConf(Index).ProbeHeight
+      AlturaSondaNivel.Text = MyStr(OneWireConf(Index).ProbeHeight)
       ' This needs LoadText to have filled the three filter items first. A Filtering value outside
       ' 0 to 2 (other than -1) throws, and LoadData has no handler for it.
       ComboFiltrado.SelectedIndex = OneWireConf(Index).Filtering
@@ -197,10 +197,12 @@ Partial Public Class E_OneWire
          OptionNoId.Checked = True
       End If
 
-      ' When Address is Nothing, the box keeps whatever text it showed before.
+      ' When Address is Nothing, the box is cleared.
       If Not OneWireConf(Index).Address Is Nothing Then
          ID.Text = ""
          ID.Text = OneWireConf(Index).Address
+      Else
+         ID.Text = ""
       End If
 
       SetFlagCombo(FlagCombo, OneWireConf(Index).Eq(ConfSelect))
