@@ -84,6 +84,7 @@ Public Class Firm
         ' be released by this same thread, which is why acquire and release are both in this
         ' method.
         fComms.CommsSem.WaitOne()
+        Try
         ' Status texts are passed untranslated. ProgressChanged translates them, so they must stay
         ' identical to the translation keys.
         W.ReportProgress(0, "Borrando flash...")
@@ -138,7 +139,9 @@ Public Class Firm
             End If
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
         Return Res
     End Function
 
@@ -161,9 +164,9 @@ Public Class Firm
         wait_ack = 0
         Do
             ' Mid is 1-based, so pos starts at 1. For flen = 2500 the chunks are 1024, 1024 and
-            ' 451, leaving pos at 2049 and then 2500. The next pass gives TrSz = 0, which ends the
+            ' 452, leaving pos at 2049 and then 2501. The next pass gives TrSz = 0, which ends the
             ' loop.
-            TrSz = Math.Min(flen - pos, 1024)
+            TrSz = Math.Min(flen - pos + 1, 1024)
             tmp = Mid(FileContent, pos, TrSz)
             pos += TrSz
 
@@ -261,6 +264,10 @@ Public Class Firm
         StarBut.Enabled = True
         StarBut.Text = fLang.Translate("Iniciar")
         Cursor.Current = Cursors.Default
+        If e.Error IsNot Nothing OrElse Not Success Then
+            If e.Error IsNot Nothing Then LabelInfo.Text = fLang.Translate("Error") & ": " & e.Error.Message
+            MsgBox(fLang.Translate("Error") & vbCrLf & LabelInfo.Text, MsgBoxStyle.OkOnly, CurrentDevice.ModelName)
+        End If
     End Sub
 
     Private Sub Firm_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
