@@ -251,9 +251,9 @@ Public Class Flags
     End Sub
 
     Public Sub RestoreConf()
-        ' Any failure jumps to L0. The remaining flags keep whatever Clear left, and LoadData,
-        ' SaveData and the name refresh are skipped.
-        On Error GoTo L0
+        ' A failing line is skipped and keeps whatever Clear left; the rest are still read, and
+        ' LoadData, SaveData and the name refresh still run.
+        On Error Resume Next
 
         Dim Flag As Short
         Dim Config As Short
@@ -280,10 +280,10 @@ Public Class Flags
                 FlagConf(Flag).Siempre(Config) = StringToBool(CurrentIniFile.GetKeyValue("FLAG " & CStr(Flag), "SIEMPRE( " & CStr(Config) & ")"))
 
                 ' "H:m:s" accepts both "07:05:00", as SaveConf writes it, and "7:5:0". A missing
-                ' or malformed time raises and goes to L0. The date part is today's date.
+                ' or malformed time raises and that line is skipped. The date part is today's date.
                 FlagConf(Flag).StartTime(Config) = Date.ParseExact(CurrentIniFile.GetKeyValue("FLAG " & CStr(Flag), "INICIO( " & CStr(Config) & ")").Trim(), "H:m:s", Nothing)
                 FlagConf(Flag).StopTime(Config) = Date.ParseExact(CurrentIniFile.GetKeyValue("FLAG " & CStr(Flag), "FINAL( " & CStr(Config) & ")").Trim(), "H:m:s", Nothing)
-                ' A stored value above 255 overflows the Byte and also goes to L0.
+                ' A stored value above 255 overflows the Byte and that line is also skipped.
                 FlagConf(Flag).Week(Config) = Val(CurrentIniFile.GetKeyValue("FLAG " & CStr(Flag), "SEMANA( " & CStr(Config) & ")"))
 
                 For Action = 0 To 7
