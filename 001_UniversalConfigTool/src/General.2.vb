@@ -192,13 +192,15 @@ Partial Public Class General
         LabelPrio.Text = fLang.Translate("Acceso a Internet:", True)
         LabelHandover.Text = fLang.Translate("Conmutar a canal secundario:", True)
         ' The item order defines the stored index: 0 is immediate, 1 is 5 minutes, 2 is 15
-        ' minutes, 3 is 60 minutes. Unlike Privilegios, the selection is not saved, so each call
-        ' leaves nothing selected.
+        ' minutes, 3 is 60 minutes. As with Privilegios, the selection is saved and restored
+        ' around the refill.
+        Dim handover As Integer = ComboHandover.SelectedIndex
         ComboHandover.Items.Clear()
         ComboHandover.Items.Add(fLang.Translate("Inmediatamente tras fallo canal principal", True))
         ComboHandover.Items.Add(fLang.Translate("Tras 5 minutos sin comunicación en canal principal", True))
         ComboHandover.Items.Add(fLang.Translate("Tras 15 minutos sin comunicación en canal principal", True))
         ComboHandover.Items.Add(fLang.Translate("Tras 60 minutos sin comunicación en canal principal", True))
+        ComboHandover.SelectedIndex = handover
 
         PrioGSM.Text = fLang.Translate("Prioridad GSM", True)
         PrioLAN.Text = fLang.Translate("Prioridad LAN", True)
