@@ -447,6 +447,7 @@ Partial Public Class General
         ini.SetKeyValue(IPToString(LANConf.DNS2), "LANCONF", "DNS2")
         ini.SetKeyValue(BoolToString(LANConf.WifiOn), "LANCONF", "WIFION")
         ini.SetKeyValue(LANConf.SSID, "LANCONF", "SSID")
+        ini.SetKeyValue(LANConf.Pass, "LANCONF", "PASS")
 
         ' The enum is written as its number.
         ini.SetKeyValue(CStr(GeneralConf.ComChannelPrio), "GENERAL", "COM_CH_PRIO")
