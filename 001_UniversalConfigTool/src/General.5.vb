@@ -280,6 +280,7 @@ Partial Public Class General
 
         LANConf.WifiOn = StringToBool(CurrentInifile.GetKeyValue("LANCONF", "WIFION"))
         LANConf.SSID = CurrentInifile.GetKeyValue("LANCONF", "SSID")
+        LANConf.Pass = CurrentInifile.GetKeyValue("LANCONF", "PASS")
 
         GeneralConf.ComChannelPrio = Val(CurrentInifile.GetKeyValue("GENERAL", "COM_CH_PRIO"))
         GeneralConf.HandoverDelay = Val(CurrentInifile.GetKeyValue("GENERAL", "HANDOVER_DELAY"))
@@ -292,8 +293,8 @@ Partial Public Class General
     End Sub
 
     ''' <summary>
-    ''' Cancelling the dialog changes nothing. Any runtime error jumps to EndAbrir and ends the sub
-    ''' without a message.
+    ''' Cancelling the dialog changes nothing. Any runtime error jumps to EndAbrir, which restores the
+    ''' cursor and shows the error message.
     ''' </summary>
     Sub Abrir()
         On Error GoTo EndAbrir
@@ -319,6 +320,11 @@ Partial Public Class General
         End If
 
 EndAbrir:
+        fPrincipal.Cursor = Cursors.Default
+        Cursor.Current = Cursors.Default
+        If Err.Number <> 0 Then
+            MsgBox(Err.Description, MsgBoxStyle.Critical)
+        End If
     End Sub
 
     ''' <summary>
