@@ -336,6 +336,8 @@ Partial Public Class General
         Dim BTstatus As String
         Dim COMstatus As Short
         Dim XML_Str As StringBuilder
+        ' Kept between ticks, so the reason of a failed connection stays shown until the next try.
+        Static ConnectFailed As Boolean
 
         ' An empty text means no change, so the last message stays visible.
         If ComStatText <> "" Then
@@ -473,6 +475,7 @@ Partial Public Class General
                     fPrincipal.habilitar_deshabilitar_cambio_de_modelo(False)
                 End If
                 ' Cleared on failure too, so a failed connection is not retried on every tick.
+                ConnectFailed = Not fComms.OnLine
                 StartCommsFlag = False
             End If
 
@@ -493,7 +496,9 @@ Partial Public Class General
                 CallNum.Enabled = False
                 ButtonGsmSettings.Enabled = CurrentDevice.NetSetConfig
             Else
-                ComStat.Text = fLang.Translate("No conectado")
+                If Not ConnectFailed Then
+                    ComStat.Text = fLang.Translate("No conectado")
+                End If
                 IniCom.Text = fLang.Translate("Conectar")
                 Puerto.Enabled = True
                 SearchBut.Enabled = True
