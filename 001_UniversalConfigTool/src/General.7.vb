@@ -66,7 +66,7 @@ Partial Public Class General
         ' Battery thresholds apply only to device IDs 3, 11 and 12. For other IDs BatteryColor
         ' keeps whatever value it already had. Comparisons are strict, so 3.66 V is green, 3.63 V
         ' is orange, exactly 3.62 V is red, and exactly 3.0 V is exhausted.
-        If FirmText.Text <> TextAux Then
+        If VBatText.Text <> TextAux Then
             VBatText.Text = TextAux
         End If
 
