@@ -34,7 +34,7 @@ Partial Module Globales
     Public Const FEATURE_GPRS_SNTP As Integer = &H10000000              'Permite definir el servidor horario
     Public Const FEATURE_GEOPOS As Integer = &H20000000                 'Coordenadas geograficas
     Public Const FEATURE_PT100EXP As Integer = &H40000000               'Permite definir que los canales analogicos esten expanexionados
-    Public Const FEATURE_FEATURE2 As Integer = &H80000001
+    Public Const FEATURE_FEATURE2 As Integer = &H80000000
 
 #End Region
 
