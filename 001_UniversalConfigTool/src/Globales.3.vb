@@ -284,7 +284,7 @@ Partial Module Globales
             AuxConf(i) = New TPConfAux
         Next
 
-        For i = 0 To MAX_MODUL_NUM
+        For i = 0 To MAX_MODUL_NUM * MAX_MODUL_CONF
             ModulosConf(i) = New TPConfModulos
         Next
 
@@ -561,10 +561,12 @@ Partial Module Globales
             AnalogPower = 0
             OWPower = 0
             MODBUSPower = 0
+            AlarmPower = 0
             OtherPower = 0
             ZenrilinData = 0
             LogData = 0
             LogRecords = 0
+            AlarmData = 0
             BattLife1 = 0
             BattLife2 = 0
         End Sub
@@ -595,10 +597,12 @@ Partial Module Globales
             Res.AnalogPower = Op1.AnalogPower + Op2.AnalogPower
             Res.OWPower = Op1.OWPower + Op2.OWPower
             Res.MODBUSPower = Op1.MODBUSPower + Op2.MODBUSPower
+            Res.AlarmPower = Op1.AlarmPower + Op2.AlarmPower
             Res.OtherPower = Op1.OtherPower + Op2.OtherPower
             Res.ZenrilinData = Op1.ZenrilinData + Op2.ZenrilinData
             Res.LogData = Op1.LogData + Op2.LogData
             Res.LogRecords = Op1.LogRecords + Op2.LogRecords
+            Res.AlarmData = Op1.AlarmData + Op2.AlarmData
             Return Res
         End Operator
 
