@@ -698,6 +698,7 @@ Partial Module Globales
                 CVERS = "NEMOS_N100+"
                 CurrentDevice.ModelName = NEMOS_N100_PLUS_ALIAS
                 CurrentDevice.FirmwareString = "Nemos N100+"
+                CurrentDevice.voltageOutput = 0
                 CurrentDevice.MaxAI = 3
                 CurrentDevice.SuppAI = 3
                 CurrentDevice.AnGroup = 2
@@ -1022,7 +1023,7 @@ Partial Module Globales
                 device_name = "HERMES LC2"
             Case Globales.HERMES_LC2_PLUS
                 device_name = "HERMES LC2+"
-            Case Globales.HERMES_M100
+            Case Globales.HERMES_M100, Globales.HERMES_M100MB
                 device_name = "HERMES M100"
                 pic_ver = "--------"
             Case Globales.HERMES_M102
@@ -1128,6 +1129,8 @@ Partial Module Globales
         Res = TimeZone.CurrentTimeZone.GetUtcOffset(Nothing).Hours
         If TimeZone.CurrentTimeZone.GetUtcOffset(Nothing).Minutes = 30 Then
             Res += 0.5
+        ElseIf TimeZone.CurrentTimeZone.GetUtcOffset(Nothing).Minutes = -30 Then
+            Res -= 0.5
         End If
 
         Return Res
@@ -1184,14 +1187,16 @@ Partial Module Globales
         TimeSettings.DSTEnabled = TimeZoneInfo.Local.SupportsDaylightSavingTime
 
         If TimeSettings.DSTEnabled Then
-            TimeSettings.DSTSummerWeek = dstrules(0).DaylightTransitionStart.Week
-            TimeSettings.DSTSummerDay = (CInt(dstrules(0).DaylightTransitionStart.DayOfWeek) + 6) Mod 7
-            TimeSettings.DSTSummerMonth = dstrules(0).DaylightTransitionStart.Month
-            TimeSettings.DSTSummerHour = dstrules(0).DaylightTransitionStart.TimeOfDay.Hour
-            TimeSettings.DSTWinterWeek = dstrules(0).DaylightTransitionEnd.Week
-            TimeSettings.DSTWinterDay = (CInt(dstrules(0).DaylightTransitionEnd.DayOfWeek) + 6) Mod 7
-            TimeSettings.DSTWinterMonth = dstrules(0).DaylightTransitionEnd.Month
-            TimeSettings.DSTWinterHour = dstrules(0).DaylightTransitionEnd.TimeOfDay.Hour
+            Dim rule As TimeZoneInfo.AdjustmentRule = Array.Find(dstrules, Function(r) r.DateStart <= CurrentTime.Date AndAlso r.DateEnd >= CurrentTime.Date)
+            If rule Is Nothing Then rule = dstrules(dstrules.Length - 1)
+            TimeSettings.DSTSummerWeek = rule.DaylightTransitionStart.Week
+            TimeSettings.DSTSummerDay = (CInt(rule.DaylightTransitionStart.DayOfWeek) + 6) Mod 7
+            TimeSettings.DSTSummerMonth = rule.DaylightTransitionStart.Month
+            TimeSettings.DSTSummerHour = rule.DaylightTransitionStart.TimeOfDay.Hour
+            TimeSettings.DSTWinterWeek = rule.DaylightTransitionEnd.Week
+            TimeSettings.DSTWinterDay = (CInt(rule.DaylightTransitionEnd.DayOfWeek) + 6) Mod 7
+            TimeSettings.DSTWinterMonth = rule.DaylightTransitionEnd.Month
+            TimeSettings.DSTWinterHour = rule.DaylightTransitionEnd.TimeOfDay.Hour
         Else
             TimeSettings.DSTSummerWeek = 1
             TimeSettings.DSTSummerDay = 1
@@ -1279,7 +1284,7 @@ Partial Module Globales
         Dim ParamPos As Short = InStr(Text, ":")
         If ParamPos Then
             Dim Htemp = Mid(Text, 1, ParamPos - 1)
-            Dim Mtemp = Mid(Text, Text.Length - (ParamPos - 1) + 1, ParamPos - 1)
+            Dim Mtemp = Mid(Text, ParamPos + 1, 2)
             If IsNumeric(Htemp) And IsNumeric(Mtemp) Then
                 If Val(Htemp) >= 0 And Val(Htemp) < 24 And Val(Mtemp) >= 0 And Val(Mtemp) < 60 Then
                     Res = True
@@ -1341,6 +1346,7 @@ Partial Module Globales
             If IsNumeric(Mid(Text, i, 1)) Then
                 Stemp = Stemp + Mid(Text, i, 1)
             ElseIf Mid(Text, i, 1) = "." Or i > Len(Text) Then
+                If i > Len(Text) + 1 And IP <> 0 Then Return False
                 Dtemp = Val(Stemp)
                 If Dtemp > 255 Then Return False 'Verification that value is less than 255
                 IP = IP << 8
@@ -2253,13 +2259,13 @@ L3:     Return False
             Case Channel_IDs.CHANNEL_CNT3
                 Res = RealTime.TotalName(3)
             Case Channel_IDs.CHANNEL_CNT4
-                Res = RealTime.TotalName(0)
+                Res = RealTime.TotalName(4)
             Case Channel_IDs.CHANNEL_CNT5
-                Res = RealTime.TotalName(1)
+                Res = RealTime.TotalName(5)
             Case Channel_IDs.CHANNEL_CNT6
-                Res = RealTime.TotalName(2)
+                Res = RealTime.TotalName(6)
             Case Channel_IDs.CHANNEL_CNT7
-                Res = RealTime.TotalName(3)
+                Res = RealTime.TotalName(7)
             Case Channel_IDs.CHANNEL_FL0
                 Res = RealTime.FlowName(0)
             Case Channel_IDs.CHANNEL_FL1
