@@ -303,6 +303,7 @@ Public Class GsmNetSet
             If Not ShowCATM1.Enabled Then
                 ShowNBIOT.Checked = True
             End If
+            ShowClickHandler(Nothing, Nothing)
 
 
         End If
@@ -572,6 +573,7 @@ SaveDataError:
         'Cerramos si no tenemos configuración general disponible
         If Not CurrentDevice.NetSetConfig Then
             Me.Close()
+            Exit Sub
         End If
 
 
