@@ -199,7 +199,7 @@ Public Class HidroLine
         End If
 
         ' The value is sent with up to four decimals, so 1.23456 goes out as "1.2346".
-        BufTx = ("#674" & SlaveID.ToString("000") & RegAddr.ToString("000000") & Size.ToString("0") & Endian.ToString("0") & Value.ToString("0.####"))
+        BufTx = ("#674" & SlaveID.ToString("000") & RegAddr.ToString("000000") & Size.ToString("0") & Endian.ToString("0") & Value.ToString("0.####", System.Globalization.CultureInfo.InvariantCulture))
         BufRx = "#9841"
         JunoWrite = fComms.TxSerEx(BufTx, BufRx, 20000)
         If Not JunoWrite Then
@@ -256,6 +256,9 @@ Public Class HidroLine
         ' Span is cell current over target chlorine, for example 50 nA and 2 ppm give 25. A target
         ' of 0 makes Spn infinite.
         Dim Spn As Single = Chc / Chl
+        If Chl = 0 Then
+            Exit Function
+        End If
 
         Dim Ndt As String = DateTime.Now().ToString("yyMMddHHmm")
         Idt = Ndt
@@ -267,8 +270,8 @@ Public Class HidroLine
         Dim Span As Single = JunoRead(SlaveID, 40521, mbSize.mbFLOAT, mbEndian.mbLITTLE, mbSign.mbUNSIGNED)
 
         ' Success only if the read-back zero is 0 and the read-back span equals the computed Spn
-        ' exactly.
-        JunoCalClh = ((Res = 0.0) And (Span = Spn))
+        ' as sent with up to four decimals.
+        JunoCalClh = ((Res = 0.0) And (Span = CSng(Val(CDbl(Spn).ToString("0.####", System.Globalization.CultureInfo.InvariantCulture)))))
     End Function
 
     Private Function JunoCalpH(ByVal SlaveID As Integer, ByVal pH As Single) As Boolean
