@@ -425,10 +425,10 @@ Public Class LTimer
         Timer1.Enabled = False
 
         ' Se validan los datos de entrada
-        Call BoxError(_Period_0, "int")
-        Call BoxError(_Period_1, "int")
-        Call BoxError(_Period_2, "int")
-        Call BoxError(_Period_3, "int")
+        Call BoxError(_Period_0, "uint")
+        Call BoxError(_Period_1, "uint")
+        Call BoxError(_Period_2, "uint")
+        Call BoxError(_Period_3, "uint")
 
         ' Se actualizan los LTimers habilitados en el menú de navegación de la pantalla principal
         Call UpdateNavigationIndexName()
