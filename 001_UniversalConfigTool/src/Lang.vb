@@ -24,6 +24,7 @@ Public Class Lang
         Next
         DictLoaded = True
         ' The first entry's columns serve as the language list.
+        If Diccionario_traducciones.Count > 0 Then
         With Diccionario_traducciones.First
             If .Value.Count > 0 Then
                 With Diccionario_traducciones.First
@@ -33,6 +34,7 @@ Public Class Lang
                 End With
             End If
         End With
+        End If
 
         Return True
     End Function
@@ -74,10 +76,11 @@ falla:
         ' Added before writing, so a text is appended at most once per session.
         Diccionario_traducciones.Add(Text, {Text})
         Try
-            Dim writer As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\lang_pack.txt", True, System.Text.Encoding.UTF8)
-            writer.WriteLine("{" & Text & "}")
-            writer.Flush()
-            writer.Close()
+            Using writer As New System.IO.StreamWriter(My.Application.Info.DirectoryPath & "\lang_pack.txt", True, System.Text.Encoding.UTF8)
+                writer.WriteLine("{" & Text.Replace(vbCr, "\r").Replace(vbLf, "\n") & "}")
+                writer.Flush()
+                writer.Close()
+            End Using
         Catch ex As Exception
 
         End Try
