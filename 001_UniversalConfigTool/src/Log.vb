@@ -8,6 +8,7 @@ Public Class Log
     Private DownloadInProgress As Boolean
     Private DownloadPath As String
     Private DownloadDate As Date
+    Private ResultShown As Boolean
 
     Public Sub New()
         InitializeComponent()
@@ -140,6 +141,7 @@ Public Class Log
 
         ' Whatever the outcome, navigation and the inputs are unlocked again.
         DownloadInProgress = False
+        ResultShown = True
         StarBut.Text = fLang.Translate("Iniciar", -1)
 
         fPrincipal.habilitar_deshabilitar_navegacion(True)
@@ -149,9 +151,11 @@ Public Class Log
 
     Private Sub Log_Activated(sender As Object, e As EventArgs) Handles MyBase.Activated
         ' Inicialización del formulario
+        If BackgroundWorkerDownload.IsBusy Then Exit Sub
         LoadText()
-        ' Runs on every activation, so any earlier completion message is replaced.
-        LabelInfo.Text = fLang.Translate("Preparado", -1)
+        ' Runs on every activation; a completion message is kept for the first one after it.
+        If Not ResultShown Then LabelInfo.Text = fLang.Translate("Preparado", -1)
+        ResultShown = False
     End Sub
 
 
