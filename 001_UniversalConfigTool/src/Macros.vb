@@ -59,6 +59,10 @@ Public Class Macros
             Exit Sub
         End If
         temp = "F" & MacroNum.SelectedIndex & "={" & MacroCommand.Text & "}"
+        If temp.Length >= Free Then
+            MsgBox(fLang.Translate("No hay espacio libre suficiente para la nueva macro.", -1), , CurrentDevice.ModelName)
+            Exit Sub
+        End If
         ' Equations carry no name, so the name field is ignored.
         If MacroName.Text <> "" Then MsgBox(fLang.Translate("El campo nombre se descartará", -1), , CurrentDevice.ModelName)
         'inserimento nel pool
@@ -266,7 +270,7 @@ Fin:
         Indice = Tbl.FocusedItem.Index
 
         ' The row above is taken out and reinserted at Indice, which moves the focused row up by
-        ' one. The new order reaches Raw/Conv only when SaveTbl next runs.
+        ' one. The new order is then copied to Raw/Conv by SaveTbl.
         If Not Indice <= 0 Then
             ' se intercambian los registros: el revisado va arriba
             'copio el elemento
@@ -275,6 +279,7 @@ Fin:
             Tbl.Items.RemoveAt(Indice - 1)
             'inserto los dos invertidos
             Tbl.Items.Insert(Indice, Item)
+            SaveTbl(ComboBoxTabla.SelectedIndex)
         End If
 Fin:
     End Sub
@@ -296,6 +301,7 @@ Fin:
             Tbl.Items.RemoveAt(Indice)
             'inserto los dos invertidos
             Tbl.Items.Insert(Indice + 1, Item)
+            SaveTbl(ComboBoxTabla.SelectedIndex)
         End If
 Fin:
     End Sub
