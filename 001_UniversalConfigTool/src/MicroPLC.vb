@@ -202,12 +202,13 @@ Public Class MicroPLC
 
     Private Function AddLine(ByVal Line As String) As Boolean
         AddLine = False
+        Line = Line.Trim
         If (Line <> "") Then
-            Line = Line.Trim
             Dim Msg As String
-            ' Only the trimmed line length is checked against the page's free space. Lines
+            ' The trimmed line length, plus its "$" separator on a non-empty page, is checked
+            ' against the page's free space. Lines
             ' containing "$" are refused because "$" separates lines in the stored page.
-            If Line.Length > Free(Index) Then
+            If Line.Length + If(Script.Items.Count > 0, 1, 0) > Free(Index) Then
                 Msg = fLang.Translate("Sin espacio en la página actual")
                 MsgBox(Msg, vbOKOnly, CurrentDevice.ModelName)
             ElseIf Line.Contains("$") Then
@@ -554,6 +555,7 @@ Public Class MicroPLC
         ' during a job are ignored.
         If Not BackgroundWorkerComms.IsBusy = True Then
             ListBoxVerify.Items.Clear()
+            ErrorCount = 0
 
             PBar.Visible = True
             ' WrBut is not re-enabled on completion. Timer1 sets it each tick from
