@@ -40,6 +40,9 @@ Public Class Monitor
     '-------------------- Temporizador para actualizar los valores y mantener refrescado el monitor de variables --------------------
     Private Sub Timer1_Tick(sender As Object, e As EventArgs) Handles Timer1.Tick
 
+        '. Con la ventana oculta no se transfieren variables ni se refresca el monitor
+        If Not Me.Visible Then Exit Sub
+
         Dim MonVerPLC As Boolean
         Dim IsVerMonitor As Boolean
         Dim OperarEnMonitor As Boolean
