@@ -71,7 +71,7 @@ Public MustInherit Class PerPixelAlphaForm
             blend.BlendFlags = 0
             blend.SourceConstantAlpha = Opacity
             blend.AlphaFormat = Win32.AC_SRC_ALPHA
-            Win32.UpdateLayeredWindow(Handle, screenDC, topPos, New Win32.Size(Size.Width, Size.Height), memDc, pointSource, _
+            Win32.UpdateLayeredWindow(Handle, screenDC, topPos, bitmapSize, memDc, pointSource, _
                 0, blend, Win32.ULW_ALPHA)
 
         Catch ex As Exception
