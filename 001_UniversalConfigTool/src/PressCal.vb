@@ -165,7 +165,9 @@ Public Class PressCal
                 ComStat.Text = fLang.Translate("Escribiendo datos de calibración...", -1)
                 ' PressCalInit reads the table back from the device and resets all three combos to
                 ' their first entry.
-                WriteCalData()
+                If Not WriteCalData() Then
+                    MsgBox(fLang.Translate("Error al escribir los datos de calibración", -1), MsgBoxStyle.Exclamation, CurrentDevice.ModelName)
+                End If
                 PressCalInit()
                 StateMachine = State.READY_TO_START
         End Select
@@ -511,7 +513,9 @@ Public Class PressCal
             ReadInputParameter()
             UpdateForm()
             NewPressCalInitialize()
-            WriteCalData()
+            If Not WriteCalData() Then
+                MsgBox(fLang.Translate("Error al escribir los datos de calibración", -1), MsgBoxStyle.Exclamation, CurrentDevice.ModelName)
+            End If
             PressCalInit()
             StateMachine = State.READY_TO_START
             UpdateForm()
