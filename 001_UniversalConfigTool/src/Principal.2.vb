@@ -344,7 +344,7 @@ Partial Public Class Principal
                 BtnModeloNemosN100.Visible = False
             End If
             If NEMOS_N100_PLUS_ALIAS = "" Then
-                BtnModeloNemosN100.Visible = False
+                BtnModeloNemosN100Plus.Visible = False
             End If
             If NEMOS_N200_ALIAS = "" Then
                 BtnModeloNemosN200.Visible = False
