@@ -41,7 +41,7 @@ Partial Public Class Principal
                 generar_navegacion_temporizadores()
 
             Case "Diagnostico"
-                BtnDiagnostico.BackColor = BtnTemporizadores.FlatAppearance.MouseOverBackColor
+                BtnDiagnostico.BackColor = BtnDiagnostico.FlatAppearance.MouseOverBackColor
                 LineaDiagnostico.BackgroundImage = ImagenLineaCategoriaAsubcategoria.Image
                 generar_navegacion_diagnostico()
         End Select
@@ -229,7 +229,7 @@ Partial Public Class Principal
                 PanelSelectorRangoIndices.Controls.Clear()
                 ' The range selector appears only when the span is over 16 channels. For example,
                 ' LoCh 0 and HiCh 40 give 0-15, 16-31 and 32-40 and show the selector.
-                PanelSelectorRangoIndices.Visible = CurrentDevice.MODBUSHiCh - CurrentDevice.MODBUSLoCh > 16
+                PanelSelectorRangoIndices.Visible = CurrentDevice.MODBUSHiCh - CurrentDevice.MODBUSLoCh >= 16
                 For i As Integer = CurrentDevice.MODBUSLoCh To CurrentDevice.MODBUSHiCh Step 16
                     ' Each block covers 16 channels, and the last one is cut at HiCh. For example,
                     ' i = 32 with HiCh 40 gives 32-40.
@@ -241,7 +241,7 @@ Partial Public Class Principal
                 LabelTituloSeccionActual.Text = "MODBUS"
             Case "Modulo"
                 PanelSelectorRangoIndices.Controls.Clear()
-                PanelSelectorRangoIndices.Visible = CurrentDevice.EXPHiCh - CurrentDevice.EXPLoCh > 16
+                PanelSelectorRangoIndices.Visible = CurrentDevice.EXPHiCh - CurrentDevice.EXPLoCh >= 16
                 For i As Integer = CurrentDevice.EXPLoCh To CurrentDevice.EXPHiCh Step 16
                     Dim max As Integer = If(CurrentDevice.EXPHiCh >= i + 15, i + 15, CurrentDevice.EXPHiCh)
                     anadir_boton_rango_indices("EXP_RANGE_" & i & "_" & max, i & "-" & max)
@@ -254,7 +254,7 @@ Partial Public Class Principal
                 For i As Integer = 0 To CurrentDevice.MaxMath - 1 Step 16
                     ' Here the upper bound is MaxMath - 1, since math channels are counted from
                     ' zero. For example, MaxMath 20 gives 0-15 and 16-19.
-                    Dim max As Integer = If(CurrentDevice.MaxMath >= i + 15, i + 15, CurrentDevice.MaxMath - 1)
+                    Dim max As Integer = If(CurrentDevice.MaxMath - 1 >= i + 15, i + 15, CurrentDevice.MaxMath - 1)
                     anadir_boton_rango_indices("MATH_RANGE_" & i & "_" & max, i & "-" & max)
                 Next
                 Click_en_boton_rango_indices(PanelSelectorRangoIndices.Controls(0), Nothing)
