@@ -207,8 +207,11 @@ Partial Public Class Principal
         cookieClave.Domain = cookieHost.Host
         cookieRequest.Add(cookieClave)
         Try
-            Dim respuesta As System.Net.WebResponse = request.GetResponse()
-            result = (New IO.StreamReader(respuesta.GetResponseStream(), System.Text.Encoding.Default)).ReadToEnd()
+            Using respuesta As System.Net.WebResponse = request.GetResponse()
+                Using lector As New IO.StreamReader(respuesta.GetResponseStream(), System.Text.Encoding.Default)
+                    result = lector.ReadToEnd()
+                End Using
+            End Using
         Catch ex As Exception
             MsgBox(fLang.Translate("La aplicación no tiene permiso de acceso a red", -1))
         End Try
