@@ -64,6 +64,7 @@ Public Class Pub_Sub
         ComboPubPol.Items.Clear()
         ComboPubPol.Items.Add(fLang.Translate("No", -1))
         ComboPubPol.Items.Add(fLang.Translate("Si", -1))
+        ComboPubPol.Items.Add(fLang.Translate("Si, con contraseña", -1))
         ComboPubPol.SelectedIndex = 0
 
         ComboM0.Items.Clear()
@@ -135,11 +136,11 @@ Public Class Pub_Sub
             LoadData()
         End If
 
-        ' The combo index matches the PubPolicy values No = 0 and Yes = 1.
+        ' The combo index matches the PubPolicy values No = 0, Yes = 1 and Yes_WPass = 2.
         Select Case ComboPubPol.SelectedIndex
             Case 0
                 PubInfo.Text = fLang.Translate("Los canales de este equipo no estarán disponibles para otras estaciones en Zenrilin.", -1)
-            Case 1
+            Case 1, 2
                 PubInfo.Text = fLang.Translate("Los canales de este equipo estarán disponibles para otras estaciones en Zenrilin. La publicación se realizará cada vez que se ejecute la acción 'Conectar/refrescar datos en Zenrilin', el comando ‘PUBLISH’ o se genere una alarma con notificación por GPRS.", -1)
         End Select
 
