@@ -37,9 +37,11 @@ Public Class SetPass
             Exit Sub
         End If
 
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
+
         ' The link is checked again here because the label set at load may be stale.
         If fComms.OnLine Then
-            BackgroundWorkerComms.RunWorkerAsync()
+            BackgroundWorkerComms.RunWorkerAsync(ValNum)
         Else
             MsgBox(fLang.Translate("No hay comunicación con el dispositivo"), , CurrentDevice.ModelName)
         End If
@@ -58,7 +60,7 @@ Public Class SetPass
         ' Status keys go out untranslated. ProgressChanged translates them on the UI thread.
         worker.ReportProgress(0, "Escribiendo...")
 
-        If fComms.SetPassword(TextNew.Text) Then
+        If fComms.SetPassword(CStr(e.Argument)) Then
             worker.ReportProgress(0, "Ok")
         Else
             worker.ReportProgress(0, "Error!")
