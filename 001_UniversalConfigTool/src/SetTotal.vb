@@ -43,7 +43,8 @@ Public Class SetTotal
         End If
 
         If fComms.OnLine Then
-            BackgroundWorkerComms.RunWorkerAsync()
+            If BackgroundWorkerComms.IsBusy Then Exit Sub
+            BackgroundWorkerComms.RunWorkerAsync(Val(TextNew.Text))
         Else
             MsgBox(fLang.Translate("No hay comunicación con el dispositivo"), MsgBoxStyle.OkOnly, CurrentDevice.ModelName)
         End If
@@ -60,7 +61,7 @@ Public Class SetTotal
         Dim Done As Boolean
         Dim NewValPacket As Double
 
-        NewValPacket = Val(TextNew.Text)
+        NewValPacket = CDbl(e.Argument)
 
         ' Status texts are sent untranslated and translated on the UI thread in ProgressChanged.
         worker.ReportProgress(0, "Escribiendo...")
