@@ -13,6 +13,9 @@ Public Class SplashScreenAlpha
         ' Drawing into the bitmap itself must come before SetBitmap; 190,171 are pixel coordinates
         ' within the image.
         tempGraph.DrawString("v" & My.Application.Info.Version.Major & "." & My.Application.Info.Version.Minor & "." & My.Application.Info.Version.Build, tempFont, tempBrush, 190.0F, 171.0F)
+        tempBrush.Dispose()
+        tempFont.Dispose()
+        tempGraph.Dispose()
 
         ' Set first because Me.Size below copies SplashScreen's size.
         My.Forms.SplashScreen.Size = useBackground.Size
