@@ -49,9 +49,9 @@ Public Class TableWiz
 
     Private Sub OKButton_Click(sender As Object, e As EventArgs) Handles OKButton.Click
 
-        ' Empty boxes skip the format check.
+        ' Empty boxes skip the format check, except n, which must not be empty.
         Dim check As Boolean = (nBox.Text <> "")
-        If check And (Not CheckNum(nBox.Text)) Then
+        If (Not check) Or (Not CheckNum(nBox.Text)) Then
             MsgBox(fLang.Translate("Por favor, introduzca un valor correcto para", -1) + " 'n'", MsgBoxStyle.Exclamation, CurrentDevice.ModelName)
             nBox.Focus()
             Return
@@ -150,7 +150,7 @@ Public Class TableWiz
             t.SubItems.Add(Q.ToString("0.0000").Replace(",", "."))
             fMacros.Tbl.Items.Add(t)
 
-            y += Add
+            y = Math.Min(y + Add, P)
 
         Next
 
