@@ -46,7 +46,7 @@ Public Class Terminal
     End Sub
 
     Private Sub SaveBut_Click(sender As Object, e As EventArgs) Handles SaveBut.Click
-        ' Any failure ends the save with no message.
+        ' Any failure ends the save with a message.
         On Error GoTo Finish
 
         CurrentFile = FreeFile()
@@ -60,7 +60,9 @@ Public Class Terminal
             ' Saved as plain text, so colours and formatting are lost.
             TextWin.SaveFile(CurrentFileName, RichTextBoxStreamType.PlainText)
         End If
+        Exit Sub
 Finish:
+        MsgBox(Err.Description, MsgBoxStyle.Exclamation)
     End Sub
 
     ''' <summary>
