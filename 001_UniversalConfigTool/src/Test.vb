@@ -67,6 +67,7 @@ Public Class Test
         ' inside keep it held until the operator answers. Each WaitOne must be paired with a
         ' ReleaseMutex on this thread.
         fComms.CommsSem.WaitOne()
+        Try
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41VO0=0;VO1=0;VO2=0;VO3=0", 1000)
 
@@ -349,10 +350,14 @@ Public Class Test
             End Select
 
             ' The value must lie between 0 and 32, the Maximum set in the designer.
-            ProgressBar1.Value = CurrentDevice.RSSI
+            ProgressBar1.Value = If(Diag.RSSI >= ProgressBar1.Minimum And Diag.RSSI <= ProgressBar1.Maximum, Diag.RSSI, ProgressBar1.Minimum)
 
+        Else
+            ErrorDetected = True
         End If
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ' Verifica que la electronica está funcionando y también ha verificado la calibración.
         StringToChk = TestErrorLogCheck()
@@ -427,7 +432,7 @@ Public Class Test
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
-            ' If the reply does not start with "#0B", Diag keeps the values of the previous read.
+            ' If the reply does not start with "#0B", Diag is cleared to zero values.
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
             Diag.ADC0 = Val(fComms.GetField(4, "")) * Ratio
@@ -438,6 +443,8 @@ Public Class Test
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
