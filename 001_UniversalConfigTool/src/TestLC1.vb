@@ -34,13 +34,14 @@ Public Class TestLC1
     End Sub
 
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
-        ' Diag is updated only when the reply starts with "#0B". Otherwise it keeps the values
-        ' from the previous read. Fields 2 to 11 map to the TPDiag members in declaration order.
+        ' Diag is updated only when the reply starts with "#0B". Otherwise it is cleared to zero
+        ' values. Fields 2 to 11 map to the TPDiag members in declaration order.
         If Mid$(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -52,7 +53,17 @@ Public Class TestLC1
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
+    End Sub
+
+    Private Sub ShowRSSI()
+        ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
+    End Sub
+
+    Private Sub ShowSerial()
+        DigitSerial.Text = CurrentDevice.Serial
     End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         LabelStatID.Text = "STATION ID: " & GetSetting("TestHermes", "STATION_ID", "STATION_ID", 0)
@@ -90,6 +101,7 @@ Public Class TestLC1
         ' The device exchange runs under CommsSem. Both branches of the If below reach the
         ' release, and it happens before TestErrorLogCheck runs.
         fComms.CommsSem.WaitOne()
+        Try
         fComms.Delay(2000)
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41ONEWCONF0=,UNIT=,ONEWADD=000.000.000.000.000.000.000.000,1WTEMP", 1000)
@@ -212,9 +224,11 @@ Public Class TestLC1
                     backgroundWorker.ReportProgress(1, "Error, estado GSM inesperado")
                     ErrorString = True
             End Select
-            ProgressBar1.Value = CurrentDevice.RSSI
+            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf ShowRSSI))
         End If
+        Finally
         fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ErrorLogRaw = TestErrorLogCheck()
 
@@ -260,7 +274,7 @@ Public Class TestLC1
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf ShowSerial))
 
         If ErrorString Then
             backgroundWorker.ReportProgress(0, "Control de calidad NO SUPERADO")
