@@ -22,7 +22,7 @@ Public Class TestLC2Plus
         Public RSSI As Short
     End Class
     ''' <summary>
-    ''' Shared by every ReadTest call. Each check reads whatever the last successful reply left
+    ''' Shared by every ReadTest call. Each check reads whatever the last ReadTest call left
     ''' here.
     ''' </summary>
     Dim Diag As New TPDiag
@@ -46,6 +46,7 @@ Public Class TestLC2Plus
     End Sub
 
     Private Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
@@ -63,8 +64,9 @@ Public Class TestLC2Plus
         Else
             fComms.TxSer("#F40", 1000)
         End If
-        ' Diag is only updated when the reply starts with #0B. Otherwise it keeps the previous
-        ' values, so a check may judge an older reading.
+        ' Diag is cleared first and only filled when the reply starts with #0B, so a failed
+        ' read leaves zeros rather than an older reading.
+        Diag = New TPDiag
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -87,8 +89,8 @@ Public Class TestLC2Plus
             ' settings.
             DigitVin.Text = CStr(CurrentDevice.VBat).Replace(",", ".")
             DigitSerial.Text = CurrentDevice.Serial
-            ' ProgressBar1.Maximum is 32. An RSSI outside 0..32 makes this assignment throw.
-            ProgressBar1.Value = (CurrentDevice.RSSI)
+            ' ProgressBar1.Maximum is 32. An RSSI outside 0..32 is shown as the minimum.
+            ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
         Else
             Command1.Enabled = False
         End If
@@ -120,7 +122,9 @@ Public Class TestLC2Plus
         '+++++++++++++++++++++++++++++++++++++++++++++++++
         'Intercambio de datos via comunicaciones serie
         '+++++++++++++++++++++++++++++++++++++++++++++++++
+        Dim i As Short
         fComms.CommsSem.WaitOne()
+        Try
         ' CommsSem is released with ReleaseMutex, so it is a Mutex. Every WaitOne must be matched
         ' by a release on this same worker thread.
         fComms.Delay(2000)
@@ -132,7 +136,6 @@ Public Class TestLC2Plus
         '-------------------------------------------
         fComms.TxSer("#41OUT0=0;OUT1=0;OUT2=0;OUT3=0", 1000)
 
-        Dim i As Short
         ' The hardware checks run only if the outputs-off command is answered with #BE1. The
         ' mains-failure check below runs in either case.
         If Mid(fComms.RxBuf, 1, 4) = "#BE1" Then
@@ -146,7 +149,7 @@ Public Class TestLC2Plus
                 ' above 4.15 V. Each loop polls at most 21 times.
                 If Diag.Vin < 3.9 And Diag.Vin > 3.7 Then Exit For
             Next i
-            If i >= 20 Then
+            If i > 20 Then
                 Fail = True
                 Bw.ReportProgress(1, "Error en circuito de carga, tension flotante fuera de rango: " & Str(Diag.Vin) & "v")
             End If
@@ -155,7 +158,7 @@ Public Class TestLC2Plus
                 ReadTest(False)
                 If Diag.Vin > 4.15 Then Exit For
             Next i
-            If i >= 20 Then
+            If i > 20 Then
                 Fail = True
                 Bw.ReportProgress(1, "Error en circuito de carga, la tension no alcanza 4.2v")
             End If
@@ -330,7 +333,9 @@ Public Class TestLC2Plus
             Bw.ReportProgress(1, "Error en deteccion fallo de red")
             Fail = True
         End If
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
         '+++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++++
         ' Get application log, 
         ' Se muestran todos los errores acumulados en percepcion, estos errores pueden ser esperados
@@ -385,7 +390,7 @@ Public Class TestLC2Plus
         ' Leer el numero de serie por que COMM llama a una rutina que desactiva el watchdog y limpia
         ' el buffer de la APP_LOG, esto borra todos los errores en el buffer de LOG
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New Action(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If Fail Then
             Bw.ReportProgress(0, "Control de calidad NO SUPERADO")
