@@ -21,7 +21,7 @@ Public Class TestLPPlus
     Private TestTHOR7 As Boolean
 
     ''' <summary>
-    ''' Holds the fields of the last "#0B" reply parsed by ReadTest. They keep their old values when
+    ''' Holds the fields of the last "#0B" reply parsed by ReadTest. They are cleared to zero when
     ''' a read gets no "#0B" reply.
     ''' </summary>
     Private Class TPDiag
@@ -63,6 +63,7 @@ Public Class TestLPPlus
     ''' finish before Command1 starts another.
     ''' </summary>
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
@@ -80,8 +81,8 @@ Public Class TestLPPlus
             Writer.TxSer("#F40000", 5000)
         End If
 
-        ' A reply without the "#0B" prefix leaves Diag untouched, so later checks see the previous
-        ' step's readings.
+        ' A reply without the "#0B" prefix clears Diag, so later checks see zero values rather
+        ' than the previous step's readings.
         If Mid(Reader.RxBuf, 1, 3) = "#0B" Then
             ' Val gives 0 for an empty or non-numeric field, so a short reply reads as zero on its
             ' missing fields.
@@ -98,6 +99,8 @@ Public Class TestLPPlus
             Diag.Vin = Val(Reader.GetField(9, ""))
             Diag.GSMStatus = Val(Reader.GetField(10, ""))
             Diag.RSSI = Val(Reader.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -481,6 +484,9 @@ Public Class TestLPPlus
                     WithErrors = True
             End Select
 
+        Else
+            Call BackWorker.ReportProgress(1, "Error, respuesta inesperada del equipo")
+            WithErrors = True
         End If
 
         fComms.CommsSem.ReleaseMutex()
@@ -529,7 +535,7 @@ Public Class TestLPPlus
         fComms.CommsSem.ReleaseMutex()
         ' Reads the device again so the label shows the serial it now holds.
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New Action(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         BackWorker.ReportProgress(0, "Comprobacion de consumo en modo idle")
         fComms.CommsSem.WaitOne()
