@@ -29,6 +29,7 @@ Public Class TestLQ
         ' The comms lock is held for the whole test so no other traffic interleaves with these
         ' commands; every exit path must reach ReleaseMutex below.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#41DISPOF", 1000)
 
@@ -140,14 +141,16 @@ Public Class TestLQ
                     FailFlag = True
             End Select
 
-            ' The bar's Maximum is 32; a value outside 0 to 32 throws.
-            ProgressBar1.Value = CurrentDevice.RSSI
+            ' The bar's Maximum is 32; a value outside 0 to 32 is shown as the minimum.
+            ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
 
+        Else
+            FailFlag = True
         End If
 
-        ' NuevoSerial is only set when the first reply started with "#BE1"; otherwise this sends
-        ' "#F6" with nothing after it.
-        If CurrentDevice.Serial = "0" Then
+        ' NuevoSerial is only set when the first reply started with "#BE1"; otherwise no serial
+        ' is written.
+        If CurrentDevice.Serial = "0" AndAlso NuevoSerial <> "" Then
             fComms.TxSer("#F6" & NuevoSerial, 1000)
         End If
 
@@ -167,14 +170,16 @@ Public Class TestLQ
         Else
             LabelTest.Text = "Control de calidad superado con exito"
         End If
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
 
-        ' Fields are parsed only from a "#0B" reply; otherwise Diag keeps the previous values.
+        ' Fields are parsed only from a "#0B" reply; otherwise Diag is cleared to zero values.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -187,6 +192,8 @@ Public Class TestLQ
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
 
     End Sub
