@@ -39,12 +39,13 @@ Public Class TestM100
     End Sub
 
     Private Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Return
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
-        ' On any other reply Diag keeps the values from the previous read.
+        ' On any other reply Diag is cleared to zero values.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -56,6 +57,8 @@ Public Class TestM100
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -91,6 +94,7 @@ Public Class TestM100
         ' matches the command just sent; it is released on the same worker thread, as a Mutex
         ' requires.
         fComms.CommsSem.WaitOne()
+        Try
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41OUT0=0", 1000)
         ' Every hardware check below depends on this reply; without it only the error log check
@@ -187,10 +191,13 @@ Public Class TestM100
                     worker.ReportProgress(1, "Error, estado GSM inesperado")
                     NumError = True
             End Select
-            ProgressBar1.Value = CurrentDevice.RSSI
+            Dim Rssi As Integer = CInt(CurrentDevice.RSSI)
+            Me.BeginInvoke(New MethodInvoker(Sub() ProgressBar1.Value = If(Rssi >= ProgressBar1.Minimum And Rssi <= ProgressBar1.Maximum, Rssi, ProgressBar1.Minimum)))
 
         End If
+        Finally
         fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ErrorLog = TestErrorLogCheck()
         Dim Lin() As String = ErrorLog.ToString.Split(vbLf)
@@ -229,7 +236,8 @@ Public Class TestM100
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Dim NewSerial As String = CurrentDevice.Serial
+        Me.BeginInvoke(New MethodInvoker(Sub() DigitSerial.Text = NewSerial))
 
         If NumError Then
             worker.ReportProgress(0, "Control de calidad NO SUPERADO")
