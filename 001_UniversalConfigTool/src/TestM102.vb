@@ -60,12 +60,12 @@ Public Class TestM102
     End Sub
 
     Private Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
-        BackgroundWorkerComms.RunWorkerAsync()
+        If Not BackgroundWorkerComms.IsBusy Then BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     ''' <summary>
-    ''' Diag is only updated when the reply starts with "#0B". Any other reply leaves the previous
-    ''' values in place, so later checks may judge stale data.
+    ''' Diag is only updated when the reply starts with "#0B". Any other reply clears it to zero
+    ''' values, so later checks do not judge stale data.
     ''' </summary>
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
@@ -81,6 +81,8 @@ Public Class TestM102
             Diag.Vin = Val((fComms.GetField(9, "")))
             Diag.GSMStatus = Val((fComms.GetField(10, "")))
             Diag.RSSI = Val((fComms.GetField(11, "")))
+        Else
+            Diag = New TPDiag
         End If
 
     End Sub
@@ -319,7 +321,7 @@ Public Class TestM102
 
         'Prevent eventual error: we need the serial to save the profile
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If errorfound Then
             wk.ReportProgress(0, "Control de calidad NO SUPERADO")
@@ -327,7 +329,7 @@ Public Class TestM102
         Else
             wk.ReportProgress(0, "Control de calidad superado con exito")
             ' The final label is produced only when no check failed.
-            GenerateStickerFileForDevice(False, "RALTEFEN", LabelAlias.Text)
+            GenerateStickerFileForDevice(False, "RALTEFEN", CStr(Me.Invoke(New Func(Of String)(Function() LabelAlias.Text))))
         End If
         fGeneral.StartStopComRequest()
 
