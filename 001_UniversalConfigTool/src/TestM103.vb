@@ -51,12 +51,13 @@ Public Class TestM103
     End Sub
 
     Private Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Return
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
-        ' Diag is only updated on a "#0B" reply. Otherwise it keeps the previous values, and the
+        ' Diag is only updated on a "#0B" reply. Otherwise it is cleared to zero values, and the
         ' checks after this call run on them.
         If Mid$(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
@@ -69,6 +70,8 @@ Public Class TestM103
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -132,6 +135,7 @@ Public Class TestM103
         ' CommsSem is a mutex owned by this worker thread. Every WaitOne must be paired with a
         ' ReleaseMutex on the same thread, so keep the pairs balanced when moving steps.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41ONEWCONF0=,UNIT=,ONEWADD=000.000.000.000.000.000.000.000,1WTEMP", 1000)
@@ -197,8 +201,11 @@ Public Class TestM103
             Worker.ReportProgress(0, "Comprobando One Wire...")
             ' The lock is released around ReadRealTime and taken back after it.
             fComms.CommsSem.ReleaseMutex()
-            fComms.ReadRealTime()
-            fComms.CommsSem.WaitOne()
+            Try
+                fComms.ReadRealTime()
+            Finally
+                fComms.CommsSem.WaitOne()
+            End Try
 
 
             ' Probe readings from 10 to 40 inclusive pass.
@@ -224,6 +231,9 @@ Public Class TestM103
                     Worker.ReportProgress(1, "Error MODBUS")
                     ErrorFailTest = True
                 End If
+            Else
+                Worker.ReportProgress(1, "Error MODBUS, respuesta no valida")
+                ErrorFailTest = True
             End If
 
             Worker.ReportProgress(0, "Comprobando GSM...")
@@ -268,6 +278,9 @@ Public Class TestM103
                     ErrorFailTest = True
             End Select
 
+        Else
+            Worker.ReportProgress(1, "Error en configuracion, respuesta no valida, lectura=" & Mid$(fComms.RxBuf, 1, 4))
+            ErrorFailTest = True
         End If
 
         If TestEnet Then
@@ -278,7 +291,9 @@ Public Class TestM103
             End If
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ErrorStickerLog = TestErrorLogCheck()
         ' Empty pieces, such as the one after a trailing line feed, are not counted as errors.
@@ -292,6 +307,7 @@ Public Class TestM103
         Next
 
         fComms.CommsSem.WaitOne()
+        Try
 
         ' A serial is written only when the unit reports "0". Existing serials are kept.
         If CurrentDevice.Serial = "0" Then
@@ -315,11 +331,13 @@ Public Class TestM103
             End If
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         fComms.ReadInfo()
 
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New Action(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If ErrorFailTest Then
             Worker.ReportProgress(0, "Control de calidad NO SUPERADO")
