@@ -416,8 +416,8 @@ Public Class TestN100Plus
     Private Sub ReadTest()
         fComms.TxSer("#F4", 5000)
 
-        ' Diag is updated only when the reply starts with #0B; otherwise it keeps the previous
-        ' values, which the waiting loops then read again.
+        ' Diag is updated only when the reply starts with #0B; otherwise it is cleared to zero
+        ' values, which the waiting loops then read.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.subModel = Val(fComms.GetField(2, ""))
             Diag.DIN = Val(fComms.GetField(3, ""))
@@ -429,6 +429,8 @@ Public Class TestN100Plus
             Diag.AI0 = Val(fComms.GetField(9, ""))
             Diag.AI1 = Val(fComms.GetField(10, ""))
 
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -453,8 +455,8 @@ Public Class TestN100Plus
     Private Function ADC2Pressure(ADC As Integer, PressureFE As Double) As Double
         Dim pressure As Double
 
-        ' Maps the raw reading linearly, so 3500 becomes 2.5 and 0 becomes -1.
-        pressure = ((ADC / 1000.0) - 1.0)
+        ' Maps the raw reading linearly, scaled by full scale; with full scale 10, 3500 becomes 2.5 and 0 becomes -1.
+        pressure = ((ADC / 1000.0) - 1.0) * (PressureFE / 10.0)
 
 
         Return (pressure)
