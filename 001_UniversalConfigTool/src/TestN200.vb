@@ -90,6 +90,7 @@ Public Class TestN200
     Private Sub Command1_Click(sender As System.Object, e As System.EventArgs) Handles Command1.Click
         ' RunWorkerAsync throws if a run is still in progress. Command1 is enabled only while the
         ' device is online.
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
@@ -99,10 +100,11 @@ Public Class TestN200
         Else
             fComms.TxSer("#F40", 1000)
         End If
-        ' Diag is only updated when the reply starts with "#0B". Any other reply leaves the
-        ' previous readings in place, and the checks that follow use those.
+        ' Diag is cleared first and only filled when the reply starts with "#0B". Any other reply
+        ' leaves zero readings, and the checks that follow use those.
+        Diag = New TPDiag()
         If (Mid(fComms.RxBuf, 1, 3) <> "#0B") Then Exit Sub
-        ' Fields are taken by position 2 to 11. Val returns 0 for an empty or non-numeric field,
+        ' Fields are taken by position 2 to 12. Val returns 0 for an empty or non-numeric field,
         ' so a short reply reads as zeros rather than failing.
         Diag.DIN = Val(fComms.GetField(2, ""))
         Diag.ADC0 = Val(fComms.GetField(3, "")) * Ratio
@@ -117,7 +119,7 @@ Public Class TestN200
         Diag.Vin1 = Val(fComms.GetField(9, ""))
         Diag.Vin2 = Val(fComms.GetField(10, ""))
         Diag.GSMStatus = Val(fComms.GetField(11, ""))
-        Diag.RSSI = Val(fComms.GetField(11, ""))
+        Diag.RSSI = Val(fComms.GetField(12, ""))
     End Sub
 
     Private Sub Timer1_Tick(sender As Object, e As System.EventArgs) Handles Timer1.Tick
@@ -129,9 +131,9 @@ Public Class TestN200
             ' settings.
             DigitVin.Text = CStr(CurrentDevice.VBat).Replace(",", ".")
             DigitSerial.Text = CurrentDevice.Serial
-            ' ProgressBar1 accepts only 0..32, its Maximum. Any value outside that range makes the
-            ' assignment throw.
-            ProgressBar1.Value = CurrentDevice.RSSI
+            ' ProgressBar1 accepts only 0..32, its Maximum. Any value outside that range is shown
+            ' as the minimum.
+            ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
         Else
             Command1.Enabled = False
         End If
@@ -540,7 +542,7 @@ Public Class TestN200
 
         fComms.ReadInfo()
 
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
         bw.ReportProgress(0, "Comprobacion de consumo en modo idle")
         fComms.CommsSem.WaitOne()
         fComms.TxSer("#FB", 1000)
