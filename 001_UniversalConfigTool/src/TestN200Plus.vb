@@ -181,6 +181,11 @@ Public Class TestN200Plus
         '       N212: doble flujo (2 sensores)
 
 
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
+
+        TestPresion0 = False
+        TestPresion1 = False
+
         If ComboBoxModel.Text.Contains("N21") Then
             TestPresion0 = True
             TestPresion1 = False
@@ -239,12 +244,13 @@ Public Class TestN200Plus
 
         TestMODBUS = CheckTestMODBUS.Checked
 
-        ' RunWorkerAsync throws if the worker is still busy, so a second click during a run raises
-        ' an exception.
+        ' RunWorkerAsync throws if the worker is still busy, so a click during a run returns early
+        ' above.
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub Button1_Click(sender As Object, e As EventArgs) Handles Button1.Click
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         TestTHOR7 = True
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
@@ -263,8 +269,8 @@ Public Class TestN200Plus
             fComms.TxSer("#F40", 5000)
         End If
 
-        ' If the reply does not start with #0B, Diag keeps its previous values. Every check that
-        ' follows then reads the last good sample.
+        ' If the reply does not start with #0B, Diag is cleared to zero values. Every check that
+        ' follows then reads those.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
 
             Diag.DIN = Val(fComms.GetField(2, ""))
@@ -279,7 +285,9 @@ Public Class TestN200Plus
             Diag.Vin1 = Val(fComms.GetField(9, ""))
             Diag.Vin2 = Val(fComms.GetField(10, ""))
             Diag.GSMStatus = Val(fComms.GetField(11, ""))
-            Diag.RSSI = Val(fComms.GetField(11, ""))
+            Diag.RSSI = Val(fComms.GetField(12, ""))
+        Else
+            Diag = New TPDiag
         End If
 
     End Sub
@@ -877,7 +885,7 @@ Public Class TestN200Plus
 
             worker.ReportProgress(0, "Comprobando GSM...")
             cancelWait = False
-            ButtonCancel.Visible = True
+            Me.Invoke(New MethodInvoker(Sub() ButtonCancel.Visible = True))
 
             ' Up to 61 polls 3 s apart, so about 183 s at most. Waiting continues only while the
             ' status is 0 or 4. Any other status ends it early, as does the cancel button.
@@ -893,7 +901,7 @@ Public Class TestN200Plus
                 If cancelWait = True Then Exit For
             Next
 
-            ButtonCancel.Visible = False
+            Me.Invoke(New MethodInvoker(Sub() ButtonCancel.Visible = False))
 
             Select Case Diag.GSMStatus
 
@@ -983,7 +991,7 @@ Public Class TestN200Plus
         fComms.CommsSem.ReleaseMutex()
 
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         worker.ReportProgress(0, "Comprobacion de consumo en modo idle")
 
