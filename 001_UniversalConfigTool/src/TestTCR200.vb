@@ -64,12 +64,12 @@ Public Class TestTCR200
 
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
         ' RunWorkerAsync throws if the worker is still busy with a previous run.
-        BackgroundWorkerComms.RunWorkerAsync()
+        If Not BackgroundWorkerComms.IsBusy Then BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
-        ' If the reply does not start with "#0B", Diag keeps the values from the previous read.
+        ' If the reply does not start with "#0B", Diag is cleared to zero values.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -81,6 +81,8 @@ Public Class TestTCR200
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -122,6 +124,7 @@ Public Class TestTCR200
         ' CommsSem is held for the whole output sequence, so no other exchange can interleave with
         ' it. It must be released on every path.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         ' All outputs are switched off first. The I/O, Modbus and GSM checks run only when this
@@ -282,12 +285,17 @@ Public Class TestTCR200
                 Case Else : worker.ReportProgress(1, "Error, estado GSM inesperado") : error_polling = True
             End Select
 
-            ' ProgressBar1.Maximum is 32, so RSSI must be 0–32 or setting Value throws.
-            ProgressBar1.Value = CurrentDevice.RSSI
+            ' ProgressBar1.Maximum is 32; an RSSI outside 0 to 32, such as 99, is shown as the minimum.
+            Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
+        Else
+            worker.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            error_polling = True
         End If
 
+        Finally
         ' The lock is released before the error log is read.
         fComms.CommsSem.ReleaseMutex()
+        End Try
 
         'Recupera logs de error
         log = TestErrorLogCheck()
@@ -326,7 +334,7 @@ Public Class TestTCR200
         'Reread device data
         fComms.ReadInfo()
         ' Shows the serial as re-read from the device, not the value that was sent.
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         ' The sticker file is generated with False only when every check passed.
         If error_polling Then
