@@ -89,7 +89,9 @@ Public Class TestTCR200Plus
     End Sub
 
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
-        BackgroundWorkerComms.RunWorkerAsync()
+        If Not BackgroundWorkerComms.IsBusy Then
+            BackgroundWorkerComms.RunWorkerAsync(LabelAlias.Text)
+        End If
     End Sub
 
     Private Sub ReadTest(ByRef CurrentMode0 As Boolean, ByRef CurrentMode1 As Boolean, ByRef CurrentMode2 As Boolean, ByRef CurrentMode3 As Boolean)
@@ -107,8 +109,8 @@ Public Class TestTCR200Plus
             fComms.TxSer("#F40000", 1000)
         End If
 
-        ' On any other reply Diag keeps its previous values, so a failed read is checked against
-        ' stale data.
+        ' On any other reply Diag is cleared to zero values, so a failed read is not checked
+        ' against stale data.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2))
             Diag.DOUT = Val(fComms.GetField(3))
@@ -121,6 +123,8 @@ Public Class TestTCR200Plus
             Diag.GSMStatus = Val(fComms.GetField(10))
             Diag.RSSI = Val(fComms.GetField(11))
 
+        Else
+            Diag = New TPDiag
         End If
 
     End Sub
@@ -137,8 +141,6 @@ Public Class TestTCR200Plus
     Private Sub BackgroundWorkerComms_DoWork(ByVal sender As System.Object, ByVal e As System.ComponentModel.DoWorkEventArgs) Handles BackgroundWorkerComms.DoWork
         Dim wkrWorker As BackgroundWorker = CType(sender, BackgroundWorker)
         Dim TestError As Boolean
-        Dim AverageV As Single
-        Dim AverageI As Single
 
         Dim TestErrorList As New StringBuilder
         Dim SerText As String = ""
@@ -379,6 +381,9 @@ Public Class TestTCR200Plus
             wkrWorker.ReportProgress(100 + CurrentDevice.RSSI, "") 'mantener el valor RSSI
 
 
+        Else
+            wkrWorker.ReportProgress(1, "Error, respuesta inesperada al iniciar la prueba")
+            TestError = True
         End If
         fComms.CommsSem.ReleaseMutex()
 
@@ -426,7 +431,7 @@ Public Class TestTCR200Plus
         Else
             wkrWorker.ReportProgress(0, "Control de calidad superado con exito")
             ' A label file is produced only when no check failed.
-            GenerateStickerFileForDevice(False, "RALTEFEN", LabelAlias.Text)
+            GenerateStickerFileForDevice(False, "RALTEFEN", CStr(e.Argument))
         End If
         ' Communication is stopped at the end whether the unit passed or failed.
         fGeneral.StartStopComRequest() 'Detener Comunicaciones
@@ -458,7 +463,7 @@ Public Class TestTCR200Plus
         ' raises an alarm box, and 0 updates the status text. The readings above are refreshed on
         ' every report.
         If (e.ProgressPercentage >= 100) Then
-            ProgressBar1.Value = e.ProgressPercentage - 100
+            ProgressBar1.Value = If(e.ProgressPercentage - 100 <= ProgressBar1.Maximum, e.ProgressPercentage - 100, ProgressBar1.Minimum)
         ElseIf (e.ProgressPercentage > 0) Then
             MsgBox(e.UserState) 'Mensaje alarma
         Else
