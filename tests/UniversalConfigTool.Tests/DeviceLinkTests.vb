@@ -269,6 +269,25 @@ Namespace UniversalConfigTool.Tests
         End Sub
 
         <Fact>
+        Public Sub IoNamesOfANemosWithMoreThan32ModbusChannelsFollowTheirOwnReplies()
+            Dim id = CurrentDevice.ID, mb = CurrentDevice.SuppMB
+            Assert.Equal("OK", fComms.StartComs(0, "", ""))
+            Try
+                ' Five name blocks are asked for, so five replies come before the digital names.
+                CurrentDevice.ID = NEMOS_N200
+                CurrentDevice.SuppMB = 40
+                RealTime.DIGName(0) = ""
+                Assert.True(fComms.ReadIOParameter())
+                Assert.Equal("Bomba", RealTime.DIGName(0))
+                Assert.Equal("Caudal 1", RealTime.FlowName(0))
+            Finally
+                fComms.CloseComs()
+                CurrentDevice.ID = id
+                CurrentDevice.SuppMB = mb
+            End Try
+        End Sub
+
+        <Fact>
         Public Sub ModemAnswerEditedInTheProfileIsSeenByTheNextDial()
             dev.Edit("dial", "dial=NO CARRIER")
             Try
