@@ -30,6 +30,7 @@ Public Class ConfigFileTests
             AdvConf.ntpServer = "ntp.example"
             ConvTableConf.Raw(1, 5) = "12.5"
             PubSubConf.SubZID(1) = "Z-77"
+            PubSubConf.PubPolicy = Pub_Sub.PubPolicy.Yes_WPass
             ConfAutVoz.PhoneList(0) = "600111222"
             AnalogConf(2).Maximo(1) = 12.75F
             OneWireConf(3).Nombre = "Sonda 3"
@@ -61,6 +62,7 @@ Public Class ConfigFileTests
             Assert.Equal("ntp.example", AdvConf.ntpServer)
             Assert.Equal("12.5", ConvTableConf.Raw(1, 5))
             Assert.Equal("Z-77", PubSubConf.SubZID(1))
+            Assert.Equal(Pub_Sub.PubPolicy.Yes_WPass, CType(PubSubConf.PubPolicy, Pub_Sub.PubPolicy))
             Assert.Equal("600111222", ConfAutVoz.PhoneList(0))
             Assert.Equal(12.75F, AnalogConf(2).Maximo(1))
             Assert.Equal("Sonda 3", OneWireConf(3).Nombre)
@@ -123,6 +125,20 @@ Public Class ConfigFileTests
             t.Start()
             Abrir(p, file)
             Assert.Equal("", FlagConf(1).Nombre)
+        End Using
+    End Sub
+
+    <Fact>
+    Public Sub Abrir_FileWithoutSomeKeys_KeepsTheirDefaultsAndReadsTheRest()
+        Using p = StartTests.StartPrincipal("1", "Hermes M102")
+            Dim file = TempHcf()
+            Dim f As New IniFile
+            f.SetKeyValue("HERMES_M102", "General", "VERSION")
+            f.SetKeyValue("Bomba", "FLAG 5", "NOMBRE")
+            f.Save(file)
+            Abrir(p, file)
+            Assert.Equal(16S, AdvConf.MODBUS_EXP_Split)
+            Assert.Equal("Bomba", FlagConf(5).Nombre)
         End Using
     End Sub
 
