@@ -80,6 +80,25 @@ Public Class StartTests
     End Sub
 
     <Fact>
+    Public Sub PageActivatedAgain_KeepsWhatItShows()
+        Using p = StartPrincipal("1", "Hermes M102")
+            OpenPage(p.BtnGeneral, "Avanzada")
+            Dim a = formulario_Avanzada
+            a.RestoreText.Text = "VUELTA"
+            a.ComboNtpServer.SelectedIndex = Avanzada.ntpServer.NTP_ORG
+            GetType(Avanzada).GetMethod("Avanzada_Activated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(a, {Nothing, EventArgs.Empty})
+            Assert.Equal("VUELTA", a.RestoreText.Text)
+            Assert.Equal(Avanzada.ntpServer.NTP_ORG, CType(a.ComboNtpServer.SelectedIndex, Avanzada.ntpServer))
+
+            OpenPage(p.BtnEntradasSalidas, "E_Math")
+            Dim m = formulario_E_Math
+            m.ComboLogOpt.SelectedIndex = 2
+            GetType(E_Math).GetMethod("E_Math_Activated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(m, {Nothing, EventArgs.Empty})
+            Assert.Equal(2, m.ComboLogOpt.SelectedIndex)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub MouseDetector_RaisesButtonPressesAndLetsThemThrough()
         Dim seen As New List(Of String)
         Using md As New MouseDetector
