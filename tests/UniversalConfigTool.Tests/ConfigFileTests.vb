@@ -50,6 +50,7 @@ Public Class ConfigFileTests
             MTimerConf(0).StartTime = Today.AddHours(7).AddMinutes(5)
             MTimerConf(0).Mes = 2147483649.0 ' days 1 and "last of the month" (bit 31)
             MTimerConf(9).Act(3) = 21
+            LANConf.Pass = "clave wifi"
             CurrentFileName = file
             p.SaveConf()
 
@@ -79,6 +80,7 @@ Public Class ConfigFileTests
             Assert.Equal(2.5F, CTimerConf(5).Period)
             Assert.Equal(CByte(65), WTimerConf(6).Week)
             Assert.Equal(21S, MTimerConf(9).Act(3))
+            Assert.Equal("clave wifi", fGeneral.BoxWifiPass.Text)
             With formulario_MTimer
                 Assert.True(._TimerHabil_0.Checked)
                 Assert.Equal("07:05", ._HoraInicio_0.Value.ToString("HH:mm"))
@@ -87,6 +89,38 @@ Public Class ConfigFileTests
                 Assert.True(._Check32_0.Checked)
             End With
             Assert.Equal(2147483649.0, MTimerConf(0).Mes)
+        End Using
+    End Sub
+
+    ''' <summary>
+    ''' Expansiones: each module keeps its own values when the user goes from module to module and
+    ''' when the page is activated again (back from another window) before the next save.
+    ''' </summary>
+    <Fact>
+    Public Sub ExpansionPage_SwitchingModulesAndActivatingAgain_KeepsEachModulesValues()
+        Using p = StartTests.StartPrincipal("1", "Hermes M100")
+            ModulosConf(1).Mode = MDL_MODE_ANALOG_OUT
+            ModulosConf(1).AO_IE = 4
+            ModulosConf(1).AO_FE = 20
+            ModulosConf(2).Mode = MDL_MODE_ANALOG_OUT
+            ModulosConf(2).AO_IE = 0
+            ModulosConf(2).AO_FE = 10
+            ModulosConf(3).Mode = MDL_MODE_ANALOG
+            ModulosConf(3).InputIndex = 3
+            ModulosConf(3).LogOpt = 2
+            ModulosConf(3).A_Eq(0) = 3
+            StartTests.OpenPage(p.BtnEntradasSalidas, "Modulo")
+            Dim modulo = Sub(i As Integer) CType(p.PanelNavegacionIndice.Controls.Find("Modulo_" & i, True)(0), Button).PerformClick()
+            modulo(1)
+            modulo(2)
+            modulo(3)
+            GetType(E_Modular).GetMethod("E_Modular_Activated", BindingFlags.NonPublic Or BindingFlags.Instance).Invoke(formulario_E_Modular, {formulario_E_Modular, EventArgs.Empty})
+            modulo(1)
+            Assert.Equal({4.0F, 20.0F, 0.0F, 10.0F}, {ModulosConf(1).AO_IE, ModulosConf(1).AO_FE, ModulosConf(2).AO_IE, ModulosConf(2).AO_FE})
+            Assert.Equal(MDL_MODE_ANALOG, ModulosConf(3).Mode)
+            Assert.Equal(3S, ModulosConf(3).InputIndex)
+            Assert.Equal(2, ModulosConf(3).LogOpt)
+            Assert.Equal(3S, ModulosConf(3).A_Eq(0))
         End Using
     End Sub
 
