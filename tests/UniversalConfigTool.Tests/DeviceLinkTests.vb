@@ -292,6 +292,14 @@ Namespace UniversalConfigTool.Tests
             dev.Edit("dial", "dial=NO CARRIER")
             Try
                 Assert.Equal("NO CARRIER", fComms.StartComs(0, "600123123", ""))
+                ' Dialled from General, the reason stays shown after the attempt.
+                fGeneral.SearchBut.PerformClick()
+                fGeneral.ShowModem.Checked = True
+                fGeneral.CallNum.Text = "600123123"
+                fGeneral.IniCom.PerformClick()
+                Dim sinPortadora = fLang.Translate("Sin portadora")
+                Assert.True(StandIn.Wait(Function() fGeneral.ComStat.Text = sinPortadora))
+                Assert.False(StandIn.Wait(Function() fGeneral.ComStat.Text <> sinPortadora, 2))
             Finally
                 dev.Edit("dial", "dial=CONNECT 9600")
             End Try
