@@ -33,6 +33,7 @@ Public Class PinUnlock
         If fComms.OnLine Then
             ' RunWorkerAsync throws InvalidOperationException if a second click arrives while the
             ' worker is busy.
+            If BackgroundWorkerComms.IsBusy Then Exit Sub
             BackgroundWorkerComms.RunWorkerAsync()
         Else
             MsgBox(fLang.Translate("No hay comunicación con el dispositivo"), , CurrentDevice.ModelName)
