@@ -258,6 +258,54 @@ Namespace UniversalConfigTool.Tests
         End Sub
 
         <Fact>
+        Public Sub MicroPlcPageKeepsItsLinesWithinTheSpaceOfAPage()
+            ' 204 lines of 4 characters and their separators: 1019 of the 1024 characters.
+            ScriptConf.Page(0) = String.Join("$", Enumerable.Repeat("M0=1", 204))
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "MicroPLC")
+            Try
+                For i = 1 To 3
+                    fMicroPLC.ButtonWLine.PerformClick()
+                Next
+                Assert.Contains(fLang.Translate("Sin espacio en la página actual"), messages)
+                Assert.Equal(1023, ScriptConf.Page(0).Length)
+            Finally
+                StartTests.OpenPage(fPrincipal.BtnGeneral, "General")
+                ScriptConf.Page(0) = ""
+            End Try
+        End Sub
+
+        <Fact>
+        Public Sub ManningWizardAsksForNAndFillsTheTableUpToTheFullPipe_AMovedRowStaysMoved()
+            StartTests.OpenPage(fPrincipal.BtnGeneral, "Macros")
+            Dim t As New Windows.Forms.Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   ' "Otra": n is typed by hand, and first left empty.
+                                   fTableWiz.ComboBoxRugosidad.SelectedIndex = 4
+                                   fTableWiz.nBox.Text = ""
+                                   fTableWiz.DBox.Text = "0.3"
+                                   fTableWiz.hBox.Text = "0.3"
+                                   fTableWiz.SBox.Text = "0.01"
+                                   fTableWiz.OKButton.PerformClick()
+                                   fTableWiz.nBox.Text = "0.013"
+                                   fTableWiz.OKButton.PerformClick()
+                               End Sub
+            t.Start()
+            fMacros.ButtonWiz.PerformClick()
+            Assert.Contains(fLang.Translate("Por favor, introduzca un valor correcto para", -1) & " 'n'", messages)
+            Assert.Equal(32, fMacros.Tbl.Items.Count)
+            Assert.Equal("0.3000", fMacros.Tbl.Items(31).Text)
+            ' Full pipe: (1 / n)·π·0.15²·(0.3 / 4)^(2/3)·√S
+            Assert.Equal("0.0967", fMacros.Tbl.Items(31).SubItems(1).Text)
+            ' The full-pipe row moved up one stays there when the other table is shown and this one again.
+            fMacros.Tbl.FocusedItem = fMacros.Tbl.Items(31)
+            fMacros.BtnDesplazarAccionArriba.PerformClick()
+            fMacros.ComboBoxTabla.SelectedIndex = 1
+            fMacros.ComboBoxTabla.SelectedIndex = 0
+            Assert.Equal("0.3000", fMacros.Tbl.Items(30).Text)
+        End Sub
+
+        <Fact>
         Public Sub OneWireReadIdFillsTheProbeId()
             StartTests.OpenPage(fPrincipal.BtnEntradasSalidas, "E_OneWire")
             formulario_E_OneWire.OptionId.Checked = True
