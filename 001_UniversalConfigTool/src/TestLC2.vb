@@ -43,13 +43,14 @@ Public Class TestLC2
     End Sub
 
     Private Sub Command1_Click(sender As Object, e As EventArgs) Handles Command1.Click
+        If BackgroundWorkerComms.IsBusy Then Exit Sub
         BackgroundWorkerComms.RunWorkerAsync()
     End Sub
 
     Private Sub ReadTest()
         fComms.TxSer("#F4", 1000)
-        ' Only a reply starting with "#0B" updates Diag. Any other reply leaves the values from
-        ' the previous read in place.
+        ' Only a reply starting with "#0B" updates Diag. Any other reply clears it to zero
+        ' values.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
             Diag.DIN = Val(fComms.GetField(2, ""))
             Diag.DOUT = Val(fComms.GetField(3, ""))
@@ -61,6 +62,8 @@ Public Class TestLC2
             Diag.Vin = Val(fComms.GetField(9, ""))
             Diag.GSMStatus = Val(fComms.GetField(10, ""))
             Diag.RSSI = Val(fComms.GetField(11, ""))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -204,7 +207,7 @@ Public Class TestLC2
                     TestError = True
             End Select
 
-            ProgressBar1.Value = CurrentDevice.RSSI
+            Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
         End If
 
         Bw.ReportProgress(1, "Desconecte la tension de red")
@@ -264,7 +267,7 @@ Public Class TestLC2
         fComms.CommsSem.ReleaseMutex()
 
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If TestError Then
             Bw.ReportProgress(0, "Control de calidad NO SUPERADO")
