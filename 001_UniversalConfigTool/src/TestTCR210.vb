@@ -57,13 +57,14 @@ Public Class TestTCR210
     Private Sub Command1_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Command1.Click
 
         ' RunWorkerAsync throws if the worker is still busy from a previous click.
+        If Me.BackgroundWorkerComms.IsBusy Then Exit Sub
         Me.BackgroundWorkerComms.RunWorkerAsync()
     End Sub
     'Test CONNECTOR Read the DiAG_TP info
     Private Sub ReadTest()
         fComms.TxSer("#F40", 1000)
-        ' Diag is updated only when the reply starts with "#0B". Otherwise the previous readings
-        ' remain, so loops may re-test old values.
+        ' Diag is updated only when the reply starts with "#0B". Otherwise it is cleared to zero
+        ' values.
         If Mid(fComms.RxBuf, 1, 3) = "#0B" Then
 
             Diag.DIN = CShort(Val(fComms.GetField(2, "")))
@@ -72,6 +73,8 @@ Public Class TestTCR210
             Diag.Vin = CSng(Val(fComms.GetField(5, "")))
             Diag.GSMStatus = CShort(Val(fComms.GetField(6, "")))
             Diag.RSSI = CShort(Val(fComms.GetField(7, "")))
+        Else
+            Diag = New TPDiag
         End If
     End Sub
 
@@ -84,9 +87,8 @@ Public Class TestTCR210
             DigitVin.Text = CStr(CurrentDevice.VBat).Replace(",", ".")
             DigitSerial.Text = CurrentDevice.Serial
 
-            ' ProgressBar1.Maximum is 32. An RSSI outside 0 to 32 makes the Value assignment
-            ' throw.
-            ProgressBar1.Value = CurrentDevice.RSSI
+            ' ProgressBar1.Maximum is 32. An RSSI outside 0 to 32 is shown as the minimum.
+            ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
         Else
             Command1.Enabled = False
         End If
@@ -365,7 +367,7 @@ fin:
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        DigitSerial.Text = CurrentDevice.Serial
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         ' Any single failure suppresses the sticker file.
         If Fallo Then
