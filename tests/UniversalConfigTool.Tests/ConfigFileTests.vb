@@ -208,6 +208,39 @@ Public Class ConfigFileTests
         End Using
     End Sub
 
+    ''' <summary>A server address is sent as an IP only when all four parts are typed; the page's default "0" stays 0.0.0.0.</summary>
+    <Fact>
+    Public Sub ServerAddress_IsAnIpOnlyWithItsFourParts()
+        Dim ip As UInteger
+        Assert.True(StringToIP("192.168.1.7", ip))
+        Assert.Equal("192.168.001.007", IPToString(ip))
+        Assert.False(StringToIP("192.168.1", ip))
+        Assert.True(StringToIP("0", ip))
+        Assert.Equal(0UI, ip)
+    End Sub
+
+    ''' <summary>A timer holding the same action twice: moving the later copy up keeps the other actions in place.</summary>
+    <Fact>
+    Public Sub TimerActions_MovingTheLaterOfTwoEqualActionsUp()
+        Using p = StartTests.StartPrincipal("1", "Nemos N200")
+            CTimerConf(0).HabilTimer = True
+            StartTests.OpenPage(p.BtnTemporizadores, "CTimer")
+            CTimerConf(0).Act(0) = 53
+            CTimerConf(0).Act(1) = 54
+            CTimerConf(0).Act(2) = 53
+            Dim t As New Timer With {.Interval = 300}
+            AddHandler t.Tick, Sub()
+                                   t.Stop()
+                                   fActEdit.DeviceList.SelectedIndex = 2
+                                   fActEdit.BtnDesplazarAccionArriba.PerformClick()
+                                   fActEdit.OKButton.PerformClick()
+                               End Sub
+            t.Start()
+            formulario_CTimer._BotonEditar_0.PerformClick()
+            Assert.Equal({53S, 53S, 54S, 0S}, CTimerConf(0).Act.Take(4).ToArray())
+        End Using
+    End Sub
+
     <Fact>
     Public Sub IniFile_MissingKeyIsEmpty_SectionsIgnoreCase_OrderIsKept()
         Dim file = TempHcf()
