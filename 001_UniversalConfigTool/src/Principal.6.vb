@@ -1,6 +1,6 @@
 Imports System, System.IO.Ports
 Imports System.Threading
-Imports wclCommon, wclBluetoothFramework, wclCommunication
+Imports wclCommon, wclBluetooth, wclCommunication
 Imports System.Web
 Imports System.Web.HttpUtility
 
