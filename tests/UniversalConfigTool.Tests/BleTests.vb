@@ -7,7 +7,7 @@ Imports UniversalConfigTool.Globales
 Namespace UniversalConfigTool.Tests
 
     ''' <summary>
-    ''' Issue 7: the Bluetooth LE link (BLE.vb) through the Bluetooth stand-in (stubs/wclBluetooth),
+    ''' The Bluetooth LE link (BLE.vb) through the Bluetooth stand-in (stubs/wclBluetooth),
     ''' whose UART characteristic is piped to the device stand-in on a loopback TCP port.
     ''' </summary>
     <Collection("UI")>

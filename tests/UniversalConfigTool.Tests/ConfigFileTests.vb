@@ -3,7 +3,7 @@ Imports System.IO
 Imports System.Reflection
 
 ''' <summary>
-''' Issue 3: .hcf configuration files (IniFile) and the pages that save and restore them, through
+''' .hcf configuration files (IniFile) and the pages that save and restore them, through
 ''' Principal's SaveConf / PreNewConfClean / RestoreConf / PostNewConfChecks as Guardar and Abrir
 ''' call them.
 ''' </summary>

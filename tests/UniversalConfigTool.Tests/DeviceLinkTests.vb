@@ -73,7 +73,7 @@ Namespace UniversalConfigTool.Tests
         End Sub
     End Class
 
-    ''' <summary>Issue 4: connect, status, clock, read, write and commands against the device stand-in.</summary>
+    ''' <summary>Connect, status, clock, read, write and commands against the device stand-in.</summary>
     <Collection("UI")>
     Public Class DeviceLinkTests
         Implements IClassFixture(Of StandIn), IDisposable

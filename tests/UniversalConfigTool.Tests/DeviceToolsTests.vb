@@ -23,7 +23,7 @@ Namespace UniversalConfigTool.Tests
         End Function
     End Class
 
-    ''' <summary>Issues 5 and 6: the device tools and the pages' device actions against the stand-in.</summary>
+    ''' <summary>The device tools and the pages' device actions against the stand-in.</summary>
     <Collection("UI")>
     Public Class DeviceToolsTests
         Implements IClassFixture(Of ToolsStandIn), IDisposable
@@ -71,7 +71,7 @@ Namespace UniversalConfigTool.Tests
             Return Path.Combine(dev.Dir, name)
         End Function
 
-        ' ---- Issue 5 ----
+        ' ---- The device tools ----
 
         <Fact>
         Public Sub RealTimeViewRefreshesTogglesAnOutputAndAsksForFreshReadings()
@@ -183,7 +183,7 @@ Namespace UniversalConfigTool.Tests
             Assert.True(StandIn.Wait(Function() CurrentDevice.GsmStatus = "GSM_READY"))
         End Sub
 
-        ' ---- Issue 6 ----
+        ' ---- The pages' device actions ----
 
         <Fact>
         Public Sub PressureTableIsReadCapturedWrittenAndDeleted()

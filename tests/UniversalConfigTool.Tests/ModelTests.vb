@@ -1,5 +1,5 @@
 ''' <summary>
-''' Issue 2, job 2: the model chosen in the model drop-down sets the device capabilities
+''' The model chosen in the model drop-down sets the device capabilities
 ''' (TargetDeviceChange / DeviceNameToDeviceId) and the navigation follows them.
 ''' </summary>
 <Collection("UI")>
@@ -68,7 +68,7 @@ Public Class ModelTests
         End Using
     End Sub
 
-    ''' <summary>Issue 12, job 3: E.Analógicas' "Asistente sonda nivel" lists the probes and fills the scale.</summary>
+    ''' <summary>E.Analógicas' "Asistente sonda nivel" lists the probes and fills the scale.</summary>
     <Fact>
     Public Sub LevelWizard_ComputesTheScaleIntoTheAnalogInput()
         Using p = StartTests.StartPrincipal("1", "Nemos N200")
@@ -89,7 +89,7 @@ Public Class ModelTests
         End Using
     End Sub
 
-    ''' <summary>Issue 12, job 4: a timer's time box draws the time that is set.</summary>
+    ''' <summary>A timer's time box draws the time that is set.</summary>
     <Fact>
     Public Sub TimeBox_DrawsTheTimeThatIsSet()
         Using p = StartTests.StartPrincipal("1", "")

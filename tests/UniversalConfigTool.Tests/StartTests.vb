@@ -1,7 +1,7 @@
 Imports System.Reflection
 
 ''' <summary>
-''' Issue 2: start, model, language, navigation and quit, through Principal as the program
+''' Start, model, language, navigation and quit, through Principal as the program
 ''' starts it (My.Settings, Principal_Load, the page forms and their resources).
 ''' </summary>
 <Collection("UI")>
@@ -136,7 +136,7 @@ Public Class StartTests
     End Sub
 
     ''' <summary>
-    ''' Issue 12: under Mono's font autoscale the header buttons stay inside the window, and every
+    ''' Under Mono's font autoscale the header buttons stay inside the window, and every
     ''' index button of the page opened, in rows of four, lies inside the index panel.
     ''' </summary>
     <Fact>

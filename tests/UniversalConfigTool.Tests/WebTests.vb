@@ -5,7 +5,7 @@ Imports System.Reflection
 Imports System.Threading
 
 ''' <summary>
-''' Issue 8: the version check, the Zenrilin portal session and the channel tags, against the web
+''' The version check, the Zenrilin portal session and the channel tags, against the web
 ''' stand-ins (stubs/web) on loopback ports. The program's fixed https://updates.example/ requests
 ''' are handed to a plain python3 http.server through WebRequest.RegisterPrefix.
 ''' </summary>
