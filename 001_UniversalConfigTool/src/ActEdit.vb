@@ -863,7 +863,7 @@ Public Class ActEdit
         ' Only a single left click starts the drag.
         If (e.Clicks = 1 And e.Button = Windows.Forms.MouseButtons.Left) Then
             BarraTituloVentana.Capture = False
-            Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msg As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub
@@ -874,7 +874,7 @@ Public Class ActEdit
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If (e.Clicks = 1 And e.Button = Windows.Forms.MouseButtons.Left) Then
             TituloVentana.Capture = False
-            Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msg As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub

@@ -74,7 +74,7 @@ Public Class Alertas
         If e.Clicks = 1 AndAlso e.Button = System.Windows.Forms.MouseButtons.Left Then
             BarraTituloVentana.Capture = False
             Dim msg As System.Windows.Forms.Message
-            msg = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            msg = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub
@@ -83,7 +83,7 @@ Public Class Alertas
         If e.Clicks = 1 AndAlso e.Button = System.Windows.Forms.MouseButtons.Left Then
             TituloVentana.Capture = False
             Dim msg As System.Windows.Forms.Message
-            msg = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            msg = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub

@@ -47,7 +47,7 @@ Public Class BT_Debug
             BarraTituloVentana.Capture = False
             ' WM_NCLBUTTONDOWN with HTCAPTION makes Windows treat the press as a title-bar press,
             ' so the borderless form is dragged by the system.
-            Dim m As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub
@@ -55,7 +55,7 @@ Public Class BT_Debug
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If e.Clicks = 1 And e.Button = MouseButtons.Left Then
             TituloVentana.Capture = False
-            Dim m As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

@@ -147,7 +147,7 @@ Public Class CalWizard
             Me.BarraTituloVentana.Capture = False
             ' 0xA1 with 2 is a non-client left click on the caption. This lets the borderless
             ' window be dragged, and capture is released first so the system can take the mouse.
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub
@@ -155,7 +155,7 @@ Public Class CalWizard
     Private Sub TituloVentana_MouseDown(sender As System.Object, e As System.Windows.Forms.MouseEventArgs) Handles TituloVentana.MouseDown
         If (e.Clicks = 1 And e.Button = System.Windows.Forms.MouseButtons.Left) Then
             Me.TituloVentana.Capture = False
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

@@ -52,7 +52,7 @@ Public Class ConfReview
                 ' Mouse capture is released, then WM_NCLBUTTONDOWN on HTCAPTION is sent, so the
                 ' borderless window drags like a title bar.
                 BarraTituloVentana.Capture = False
-                Dim objMensaje As Message = Message.Create(Me.Handle, &HA1, New IntPtr(&H2), IntPtr.Zero)
+                Dim objMensaje As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 MyBase.DefWndProc(objMensaje)
             End If
         End If
@@ -64,7 +64,7 @@ Public Class ConfReview
             'Click Izquierdo
             If e.Button = MouseButtons.Left Then
                 TituloVentana.Capture = False
-                Dim objMensaje As Message = Message.Create(Me.Handle, &HA1, New IntPtr(&H2), IntPtr.Zero)
+                Dim objMensaje As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 MyBase.DefWndProc(objMensaje)
             End If
         End If

@@ -651,7 +651,7 @@ SaveDataError:
                 ' WM_NCLBUTTONDOWN (&HA1) with HTCAPTION (2) makes Windows drag the borderless
                 ' form as if its caption were clicked. Capture is released first so the message
                 ' takes effect.
-                DefWndProc(Message.Create(Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero))
+                DefWndProc(Message.Create(Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero))
             End If
         End If
     End Sub
@@ -660,7 +660,7 @@ SaveDataError:
         If e.Clicks = 1 Then
             If e.Button = MouseButtons.Left Then
                 TituloVentana.Capture = False
-                DefWndProc(Message.Create(Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero))
+                DefWndProc(Message.Create(Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero))
             End If
         End If
     End Sub

@@ -61,13 +61,13 @@ Public Class InfoV9
             BarraTituloVentana.Capture = False
             ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION: releasing capture and sending a caption
             ' click lets Windows drag this borderless form.
-            DefWndProc(Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            DefWndProc(Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero))
         End If
     End Sub
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If e.Clicks = 1 AndAlso e.Button = MouseButtons.Left Then
             TituloVentana.Capture = False
-            DefWndProc(Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            DefWndProc(Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero))
         End If
     End Sub
 End Class

@@ -231,14 +231,14 @@ Public Class LevelWizard
         ' move.
         If e.Clicks = 1 AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             BarraTituloVentana.Capture = False
-            Dim wpm As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim wpm As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(wpm)
         End If
     End Sub
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If e.Clicks = 1 AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             TituloVentana.Capture = False
-            Dim wpm As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim wpm As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(wpm)
         End If
     End Sub

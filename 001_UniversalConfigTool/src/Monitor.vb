@@ -257,7 +257,7 @@ Public Class Monitor
                 ' Posts a non-client left button down on the caption area (WM_NCLBUTTONDOWN,
                 ' HTCAPTION), so Windows drags the borderless form as if its title bar were
                 ' grabbed.
-                Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim msg As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(msg)
             End If
         End If
@@ -267,7 +267,7 @@ Public Class Monitor
             If e.Button = Windows.Forms.MouseButtons.Left Then
                 ' Same drag handling as the bar, so the title label does not block dragging.
                 TituloVentana.Capture = False
-                Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim msg As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(msg)
             End If
         End If

@@ -96,7 +96,7 @@ Public Class NameWizard
             ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. With mouse capture released, the system
             ' drags the borderless form as if its caption were pressed.
             Me.BarraTituloVentana.Capture = False
-            Dim m As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub
@@ -104,7 +104,7 @@ Public Class NameWizard
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If (e.Clicks = 1 AndAlso (e.Button = MouseButtons.Left)) Then
             Me.TituloVentana.Capture = False
-            Dim m As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

@@ -56,7 +56,7 @@ Public Class PWForm
                 BarraTituloVentana.Capture = False
                 ' WM_NCLBUTTONDOWN with HTCAPTION makes Windows drag the borderless form as if its
                 ' caption were grabbed.
-                Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim msg As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 DefWndProc(msg)
             End If
         End If
@@ -69,7 +69,7 @@ Public Class PWForm
         If e.Clicks = 1 Then
             If e.Button = System.Windows.Forms.MouseButtons.Left Then
                 TituloVentana.Capture = False
-                Dim msg As Message = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim msg As Message = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 DefWndProc(msg)
             End If
         End If

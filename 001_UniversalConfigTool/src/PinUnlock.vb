@@ -65,7 +65,7 @@ Public Class PinUnlock
             Me.BarraTituloVentana.Capture = False
             ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so Windows drags the window as if its
             ' title bar were pressed. The form has no border or system caption of its own.
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub
@@ -74,7 +74,7 @@ Public Class PinUnlock
         If e.Clicks = 1 AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             ' The label sits over the bar and takes its own mouse events, so it repeats the drag.
             Me.TituloVentana.Capture = False
-            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim m As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(m)
         End If
     End Sub

@@ -570,7 +570,7 @@ Public Class PressCal
             Me.BarraTituloVentana.Capture = False
             ' &HA1 (WM_NCLBUTTONDOWN) with 2 (HTCAPTION) lets the borderless form be dragged as if
             ' by its caption. Capture is released first so the system move loop gets the mouse.
-            DefWndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            DefWndProc(Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero))
         End If
     End Sub
 
@@ -580,7 +580,7 @@ Public Class PressCal
     Private Sub TituloVentana_MouseDown(ByVal sender As Object, ByVal e As System.Windows.Forms.MouseEventArgs) Handles TituloVentana.MouseDown
         If e.Clicks = 1 AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             Me.TituloVentana.Capture = False
-            DefWndProc(Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero))
+            DefWndProc(Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero))
         End If
     End Sub
 #End Region

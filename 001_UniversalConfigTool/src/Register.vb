@@ -107,7 +107,7 @@ Public Class Register
                 BarraTituloVentana.Capture = False
                 ' 0xA1 is WM_NCLBUTTONDOWN and wParam 2 is HTCAPTION. Releasing mouse capture and
                 ' then sending this lets Windows drag the borderless form as if by its title bar.
-                Dim m As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
         End If
@@ -119,7 +119,7 @@ Public Class Register
                 TituloVentana.Capture = False
                 ' Same drag as the title bar, so the label over it does not block moving the
                 ' window.
-                Dim m As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Dim m As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
         End If

@@ -124,7 +124,7 @@ Public Class ResUsePieChart
             ' this press as a press on a caption bar. That lets the user drag the borderless form.
             ' Mouse capture must be released first, or the panel keeps the mouse and the drag
             ' never starts.
-            Dim msgc As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msgc As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msgc)
         End If
     End Sub
@@ -134,7 +134,7 @@ Public Class ResUsePieChart
             TituloVentana.Capture = False
             ' This uses the same caption-drag message as the title bar, so dragging on the title
             ' label also moves the form.
-            Dim msgc As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msgc As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msgc)
         End If
     End Sub

@@ -88,7 +88,7 @@ Public Class SetPass
             ' 0xA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. Sending them makes Windows drag this
             ' borderless form as if its caption were grabbed. Capture must be released first or
             ' the drag does not start.
-            m = Message.Create(Handle, &HA1, CType(2, System.IntPtr), System.IntPtr.Zero)
+            m = Message.Create(Handle, WM_NCLBUTTONDOWN, CType(HTCAPTION, System.IntPtr), System.IntPtr.Zero)
             DefWndProc(m)
         End If
 
@@ -99,7 +99,7 @@ Public Class SetPass
         If e.Clicks = 1 AndAlso e.Button = Windows.Forms.MouseButtons.Left Then
             TituloVentana.Capture = False
             Dim m As Message
-            m = Message.Create(Handle, &HA1, CType(2, System.IntPtr), System.IntPtr.Zero)
+            m = Message.Create(Handle, WM_NCLBUTTONDOWN, CType(HTCAPTION, System.IntPtr), System.IntPtr.Zero)
             DefWndProc(m)
         End If
 

@@ -94,14 +94,14 @@ Public Class SetTotal
             ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION, so Windows drags this borderless form
             ' as if its caption were clicked. Mouse capture is released first so the message is
             ' not swallowed by the control.
-            Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msg As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub
     Private Sub TituloVentana_MouseDown(sender As Object, e As MouseEventArgs) Handles TituloVentana.MouseDown
         If e.Clicks = 1 AndAlso e.Button = MouseButtons.Left Then
             TituloVentana.Capture = False
-            Dim msg As Message = Message.Create(Me.Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+            Dim msg As Message = Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
             Me.DefWndProc(msg)
         End If
     End Sub

@@ -308,7 +308,7 @@ Public Class TableWiz
                 Me.BarraTituloVentana.Capture = False
                 ' &HA1 with wParam 2 reports a left-button press on the caption, which lets the
                 ' borderless form be dragged by its title bar.
-                Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+                Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
                 Me.DefWndProc(msg)
             End If
         End If
@@ -318,7 +318,7 @@ Public Class TableWiz
         If e.Clicks = 1 Then
             If e.Button = MouseButtons.Left Then
                 Me.TituloVentana.Capture = False
-                Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, &HA1, New System.IntPtr(2), System.IntPtr.Zero)
+                Dim msg As System.Windows.Forms.Message = System.Windows.Forms.Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New System.IntPtr(HTCAPTION), System.IntPtr.Zero)
                 Me.DefWndProc(msg)
             End If
         End If

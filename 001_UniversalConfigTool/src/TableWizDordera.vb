@@ -198,8 +198,8 @@ Public Class TableWizDordera
                 ' caption drag, which lets this borderless form be moved. Mouse capture is
                 ' released first so the press is not kept by the control.
                 Dim m As Message = _
-                    Message.Create(Me.Handle, &HA1, New _
-                    IntPtr(CInt(2)), IntPtr.Zero)
+                    Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New _
+                    IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
         End If
@@ -213,8 +213,8 @@ Public Class TableWizDordera
                 ' Simular que se hizo click en la barra de titulo para poder mover la ventana
                 TituloVentana.Capture = False
                 Dim m As Message = _
-                    Message.Create(Me.Handle, &HA1, New _
-                    IntPtr(CInt(2)), IntPtr.Zero)
+                    Message.Create(Me.Handle, WM_NCLBUTTONDOWN, New _
+                    IntPtr(HTCAPTION), IntPtr.Zero)
                 Me.DefWndProc(m)
             End If
         End If

@@ -357,7 +357,7 @@ Public Class TimeZoneSet
                 Dim Msg As Message = Nothing
                 ' &HA1 is WM_NCLBUTTONDOWN and 2 is HTCAPTION. The form has no border, so telling
                 ' Windows the caption was pressed lets the user drag the window by this bar.
-                Msg = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Msg = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 DefWndProc(Msg)
             End If
         End If
@@ -370,7 +370,7 @@ Public Class TimeZoneSet
                 ' the panel.
                 TituloVentana.Capture = False
                 Dim Msg As Message = Nothing
-                Msg = Message.Create(Handle, &HA1, New IntPtr(2), IntPtr.Zero)
+                Msg = Message.Create(Handle, WM_NCLBUTTONDOWN, New IntPtr(HTCAPTION), IntPtr.Zero)
                 DefWndProc(Msg)
             End If
         End If
