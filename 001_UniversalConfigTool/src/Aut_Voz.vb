@@ -163,7 +163,7 @@ Public Class Aut_Voz
 
         If BackgroundWorkerComms.IsBusy Then Exit Sub
 
-        If ((CurrentDevice.Features And (1 << 12)) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
+        If ((CurrentDevice.Features And FEATURE_MACRO_ON_VOICE_CALL) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
 
         Cursor.Current = Cursors.WaitCursor
 
@@ -184,7 +184,7 @@ Public Class Aut_Voz
 
         If BackgroundWorkerComms.IsBusy Then Exit Sub
 
-        If ((CurrentDevice.Features And (1 << 12)) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
+        If ((CurrentDevice.Features And FEATURE_MACRO_ON_VOICE_CALL) = 0) Then MsgBox(fLang.Translate("ATENCIÓN: El firmware de su dispositivo no soporta la función de ejecución de macro por llamada perdida."), MsgBoxStyle.Exclamation, CurrentDevice.ModelName) : Exit Sub
 
         ' This copies the screen into ConfAutVoz and recomputes Size and CRC before the worker
         ' sends them.
@@ -299,7 +299,7 @@ Public Class Aut_Voz
         ' second whether the device is online and has feature bit 12.
         Timer1.Enabled = False
 
-        If fComms.OnLine = True And ((CurrentDevice.Features And (1 << 12)) = (1 << 12)) Then
+        If fComms.OnLine = True And ((CurrentDevice.Features And FEATURE_MACRO_ON_VOICE_CALL) = FEATURE_MACRO_ON_VOICE_CALL) Then
 
             WriteBut.Enabled = True
 

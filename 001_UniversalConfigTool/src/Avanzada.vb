@@ -153,7 +153,7 @@ Public Class Avanzada
             ButtonPass.Enabled = False
         End If
         ' Bit 0 of Features3 gates calibration, which also needs an open connection.
-        If (CurrentDevice.Features3 And 1) <> 0 Then
+        If (CurrentDevice.Features3 And FEATURE3_PRESS_CAL_SUP) <> 0 Then
             If fComms.OnLine Then
                 ButtonCal.Enabled = True
             Else

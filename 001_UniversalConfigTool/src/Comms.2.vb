@@ -198,7 +198,7 @@ Partial Public Class Comms
                         GeneralConf.Privilegios(A) = Val(.GetField(5, ""))
                         ' Feature bit &H10000 selects the list format: mask mode in field 7 and 16
                         ' channel ids in fields 8-23. Otherwise field 6 holds a channel bitmask.
-                        If (CurrentDevice.Features And &H10000) Then
+                        If (CurrentDevice.Features And FEATURE_EXTENDED_MASK) Then
                             GeneralConf.MaskMode(A) = Val(.GetField(7, ""))
                             For j = 0 To 15
                                 GeneralConf.Mascaras(A, j) = Val(.GetField(8 + j, ""))
@@ -206,7 +206,7 @@ Partial Public Class Comms
                         Else
                             u = Val(.GetField(6, ""))
                             'si dispositivo con teclado dos 16 digitales, p=-1, sino p=65535
-                            If (CurrentDevice.Features And &H100) Then c = -1 Else c = 65535
+                            If (CurrentDevice.Features And FEATURE_32BIT_MASK) Then c = -1 Else c = 65535
                             ' c is the "all channels" value for this device: -1 with feature
                             ' &H100, otherwise 65535. A bitmask equal to it sets mask mode 0 and
                             ' leaves the list at 255.
@@ -523,22 +523,22 @@ Partial Public Class Comms
                     MODBUSConf(A).SlaveAddres = Val(.GetField(5, ""))
                     MODBUSConf(A).RegAddres = Val(.GetField(6, ""))
                     MODBUSConf(A).Multiplier = Val(.GetField(7, ""))
-                    If (CurrentDevice.Features And &H20) Then
+                    If (CurrentDevice.Features And FEATURE_DIG_MB) Then
                         MODBUSConf(A).Constant = Val(.GetField(8, ""))
                         MODBUSConf(A).Mask = Val(.GetField(9, ""))
                         MODBUSConf(A).Negate = (Val(.GetField(10, "")) <> 0)
                     End If
-                    If (CurrentDevice.Features And &H200) Then
+                    If (CurrentDevice.Features And FEATURE_32BIT_MODBUS) Then
                         MODBUSConf(A).Type = Val(.GetField(11, ""))
                     Else
                         MODBUSConf(A).Type = 0
                     End If
-                    If (CurrentDevice.Features And &H100) Then
+                    If (CurrentDevice.Features And FEATURE_32BIT_MASK) Then
                         MODBUSConf(A).Unsigned = (Val(.GetField(15, "")) <> 0)
                     Else
                         MODBUSConf(A).Unsigned = False
                     End If
-                    If (CurrentDevice.Features And &H1000000) Then 'little endian option on modbus lines
+                    If (CurrentDevice.Features And FEATURE_LITTLEEND_MODBUS) Then 'little endian option on modbus lines
                         MODBUSConf(A).LittleEndian = (Val(.GetField(12, "")) <> 0)
                     Else
                         MODBUSConf(A).LittleEndian = False
@@ -564,7 +564,7 @@ Partial Public Class Comms
                     GeneralConf.MODBUSBaud = Val(.GetField(2, ""))
                     ' Without feature &H2000 the unit is always master, and the slave address
                     ' keeps its earlier value. With it, field 3 = 0 means master.
-                    If (CurrentDevice.Features And &H2000) Then
+                    If (CurrentDevice.Features And FEATURE_SLAVE_MODBUS) Then
                         If Val(.GetField(3, "")) = 0 Then
                             GeneralConf.MODBUSMaster = True
                         Else
@@ -595,7 +595,7 @@ Partial Public Class Comms
                     MODBUSConf(A).Eq(p) = Val(.GetField(12, ""))
                     ' Persistence is read only with feature &H20; otherwise it keeps its earlier
                     ' value.
-                    If (CurrentDevice.Features And &H20) Then
+                    If (CurrentDevice.Features And FEATURE_DIG_MB) Then
                         MODBUSConf(A).Persist(p) = Val(.GetField(13, ""))
                     End If
                     'Resetea canales de comunicación

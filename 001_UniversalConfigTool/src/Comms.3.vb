@@ -37,7 +37,7 @@ Repeat:
         ' Xor flips bit 2, and the test before it ensures the bit is set, so this only clears it.
         ' It runs even when the read failed, using whatever FW_Ver holds, e.g. 567 clears it and
         ' 568 keeps it.
-        If (CurrentDevice.Features2 And 2) <> 0 And CurrentDevice.FW_Ver < 568 Then CurrentDevice.Features2 = CurrentDevice.Features2 Xor 2
+        If (CurrentDevice.Features2 And FEATURE2_16MATH_CH) <> 0 And CurrentDevice.FW_Ver < 568 Then CurrentDevice.Features2 = CurrentDevice.Features2 Xor FEATURE2_16MATH_CH
         Return Fin
     End Function
     '#BB<IP-F0>FIELD<TAB>VALUE<CrLf>
@@ -159,7 +159,7 @@ Repeat:
         ReadDeviceIONumberInfo = False
         ' Without bit 32 of Features2 nothing is sent, and the Supp counts keep their previous
         ' values.
-        If (CurrentDevice.Features2 And 32) = 0 Then Exit Function
+        If (CurrentDevice.Features2 And FEATURE2_IO_NUM_READABLE) = 0 Then Exit Function
         CommsSem.WaitOne()
         TxSer("#60", TimeOut)
         ReadDeviceIONumberInfo = ParseDeviceIONumberInfo()
@@ -228,19 +228,19 @@ Repeat:
             Next
         End If
         If AdvConf.ACKByDTMF Then
-            If (CurrentDevice.HW_Features And 1) = 0 Then fConfReview.Anadir(fLang.Translate("Avanzado: Seleccionó la opción de acuse de recibo en llamadas de voz mediante tecla # pero el hardware de su equipo no lo soporta. Alternativamente puede acusar recibo de alarmas enviando un SMS con el comando ALMREC.", -1))
+            If (CurrentDevice.HW_Features And HWFEATURE_DTMF_DECO) = 0 Then fConfReview.Anadir(fLang.Translate("Avanzado: Seleccionó la opción de acuse de recibo en llamadas de voz mediante tecla # pero el hardware de su equipo no lo soporta. Alternativamente puede acusar recibo de alarmas enviando un SMS con el comando ALMREC.", -1))
         End If
         If SearchAction(159, True, True, True) = True Then
-            If (CurrentDevice.HW_Features And 4) = 0 Then fConfReview.Anadir(fLang.Translate("Está haciendo uso de la acción de localización por triangulación GSM, pero su dispositivo no lo soporta.", -1))
+            If (CurrentDevice.HW_Features And HWFEATURE_GSM_LOC) = 0 Then fConfReview.Anadir(fLang.Translate("Está haciendo uso de la acción de localización por triangulación GSM, pero su dispositivo no lo soporta.", -1))
         End If
         ' Either action 79 or action 89 satisfies this check.
         If GPRSConf.GPRSEnabled AndAlso SearchAction(79, True, True, True) = False And SearchAction(89, True, True, True) = False Then fConfReview.Anadir(fLang.Translate("No se encontró la acción 79 para envío de datos al servidor Zenrilin en ningún temporizador, quizás olvido añadirla.", -1))
         If GPRSConf.GPRSEnabled AndAlso SearchAction(42, True, True, True) = True Then fConfReview.Anadir(fLang.Translate("El uso de la acción 42 para sincronizar el reloj a través de SMS es redundante cuando el uso de datos móviles está habilitado, se recomienda eliminarlo.", -1))
         ' Actions 168 to 175 need bit 65536 of Features3, and actions 176 and 177 below need bit
         ' 8388608.
-        If (CurrentDevice.Features3 And 65536) = 0 AndAlso _
+        If (CurrentDevice.Features3 And FEATURE3_MATH_GROUP_SUPPORT) = 0 AndAlso _
             (SearchAction(168, True, True, True) Or SearchAction(169, True, True, True) Or SearchAction(170, True, True, True) Or SearchAction(171, True, True, True) Or SearchAction(172, True, True, True) Or SearchAction(173, True, True, True) Or SearchAction(174, True, True, True) Or SearchAction(175, True, True, True)) Then fConfReview.Anadir(fLang.Translate("Está haciendo uso de la acción de registro de grupos matemáticos, pero su dispositivo no lo soporta.", -1))
-        If (CurrentDevice.Features3 And 8388608) = 0 AndAlso (SearchAction(176, True, True, True) Or SearchAction(177, True, True, True)) Then fConfReview.Anadir(fLang.Translate("Está haciendo uso de la acción de registro de flags, pero su dispositivo no lo soporta.", -1))
+        If (CurrentDevice.Features3 And FEATURE3_SAVE_FLAG_SUPPORT) = 0 AndAlso (SearchAction(176, True, True, True) Or SearchAction(177, True, True, True)) Then fConfReview.Anadir(fLang.Translate("Está haciendo uso de la acción de registro de flags, pero su dispositivo no lo soporta.", -1))
 
         If CurrentDevice.BatteryPowered Then
             If GPRSConf.APNAlwaysCon Then fConfReview.Anadir(fLang.Translate("General: Seleccionó la opción de conexión permanente, esto limitara dramáticamente la autonomía del equipo, desactívelo si realmente no lo necesita.", -1))

@@ -68,7 +68,7 @@ Partial Public Class Comms
         End If
 
         'Las tablas de conversión se mandan como macros
-        If CurrentDevice.Features2 And &H80000 Then
+        If CurrentDevice.Features2 And FEATURES2_LUT Then
             For i = 0 To 1
                 ' Assigning 0 here means False. A table counts as programmed only if some raw
                 ' entry is neither empty nor "0".
@@ -119,7 +119,7 @@ Partial Public Class Comms
         confB.AppendLine("ID=" & RaltefenTrim(GeneralConf.Nombre))
         ' 1048576 is bit &H100000 of Features2. Without it ZID is omitted, and the warning appears
         ' only when a ZID was entered.
-        If CurrentDevice.Features2 And 1048576 Then
+        If CurrentDevice.Features2 And FEATURES2_ZID_SUPPORT Then
             confB.AppendLine("ZID=" & GeneralConf.ZID)
         ElseIf GeneralConf.ZID <> "" Then
             fConfReview.Anadir(fLang.Translate("General: Configuró el Zenrilin ID, pero el firmware en su dispositivo no lo soporta.", -1))
@@ -129,13 +129,13 @@ Partial Public Class Comms
 
         confB.AppendLine("REST=" & RaltefenTrim(GeneralConf.RestText))
 
-        If CurrentDevice.Features And 1 Then
+        If CurrentDevice.Features And FEATURE_RETRY Then
             confB.AppendLine("RETRYMAX=" & (GeneralConf.ReenvNum)) '24/10/2016
             ' ReenvTime is sent multiplied by 60, so 5 becomes RETRYTIME=300.
             confB.AppendLine("RETRYTIME=" & (GeneralConf.ReenvTime * 60)) '24/10/2016+
         End If
 
-        If CurrentDevice.Features2 And 4 Then
+        If CurrentDevice.Features2 And FEATURE2_SMS_AND_VOICE_PAR_CONFIGURABLE Then
             'Delay en envio de sms
             If AdvConf.DelayOnSMSTx Then
                 ' The delay is a fixed 300 when enabled and 0 otherwise; there is no user value.
@@ -161,15 +161,15 @@ Partial Public Class Comms
 
         'Manejo de robo
 
-        If CurrentDevice.Features2 And 16 Then confB.AppendLine("MAXSMSDAY=" & AdvConf.MaxSMSDay)
+        If CurrentDevice.Features2 And FEATURE2_MAX_SMS_DAY_CONFIGURABLE Then confB.AppendLine("MAXSMSDAY=" & AdvConf.MaxSMSDay)
 
         'Zona horaria
-        If CurrentDevice.Features And 268435456 Then
+        If CurrentDevice.Features And FEATURE_GPRS_SNTP Then
             ' Half-hour zones are found by the fractional part, and Int rounds down, so both 5.5
             ' and -3.5 give 0.5 (-3.5 minus -4). A half-hour zone on firmware without the
             ' 30-minute bit sends no TZ line at all.
             If GeneralConf.TZ - Int(GeneralConf.TZ) = 0.5 Then
-                If CurrentDevice.Features2 And 16777216 Then
+                If CurrentDevice.Features2 And FEATURES2_TZ_30MIN Then
                     ' ToString follows the PC's culture, so a comma decimal separator is replaced:
                     ' 5.5 may read "5,5" and goes out as "5.5". The same Replace is applied to
                     ' every decimal value below.
@@ -189,14 +189,14 @@ Partial Public Class Comms
             End If
         End If
 
-        If CurrentDevice.Features3 And 2048 Then
+        If CurrentDevice.Features3 And FEATURE3_NTP_SERVER Then
             ' NTPSERVER is sent only with the feature; without it the server setting is dropped
             ' and no warning is raised.
             confB.AppendLine("NTPSERVER=" & AdvConf.ntpServer)
         End If
 
         'Lenguaje
-        If CurrentDevice.Features2 And 268435456 Then
+        If CurrentDevice.Features2 And FEATURES2_LANG_EN Then
             Select Case fLang.LangSel
                 Case 1
                     ' Only language selection 1 maps to LANG=1; every other selection sends 0.
@@ -207,7 +207,7 @@ Partial Public Class Comms
         End If
 
         'Cambio horario verano/invierno
-        If CurrentDevice.Features2 And 256 Then
+        If CurrentDevice.Features2 And FEATURE2_DST_READ Then
             If AdvConf.DSTDisabled Then
                 ' When DST is disabled only DSTDIS is sent, and the stored DST rule fields are not
                 ' transmitted.
@@ -233,7 +233,7 @@ Partial Public Class Comms
         End If
 
         'Macro power up
-        If CurrentDevice.Features2 And 1024 Then
+        If CurrentDevice.Features2 And FEATURE2_POWER_ON_MACRO Then
             ' A negative PowerUpMacro means none; "-POWERUPMACRO" removes any macro the device
             ' already had.
             If (PowerUpMacro >= 0) Then
@@ -251,7 +251,7 @@ Partial Public Class Comms
         If CurrentDevice.BatteryPowered Then
             ' The wake-up macro is handled only on battery-powered devices; on other devices
             ' nothing is sent and no warning is raised.
-            If CurrentDevice.Features3 And 128 Then
+            If CurrentDevice.Features3 And FEATURE3_WAKEUP_MACRO Then
                 If (WakeUpMacro >= 0) Then
                     confB.AppendLine("WAKEUPMACRO=" & WakeUpMacro)
                 Else
@@ -265,7 +265,7 @@ Partial Public Class Comms
         End If
 
         'Coordenadas geograficas
-        If CurrentDevice.Features And 536870912 Then
+        If CurrentDevice.Features And FEATURE_GEOPOS Then
             confB.AppendLine("LATITUDE=" & GeneralConf.Latitude.ToString.Replace(",", "."))
             confB.AppendLine("LONGITUDE=" & GeneralConf.Longitude.ToString.Replace(",", "."))
         Else
@@ -276,7 +276,7 @@ Partial Public Class Comms
         End If
 
         'Velocidad de muestreo
-        If CurrentDevice.VarSampleRateSupport And CurrentDevice.Features And 524288 Then
+        If CurrentDevice.VarSampleRateSupport And CurrentDevice.Features And FEATURE_VAR_SAMPLE_RATE Then
             ' Only Seg_256 maps to 1; Seg_64 and any other value send 0.
             Select Case GeneralConf.SampleRate
                 Case SampleRate.Seg_64
@@ -289,7 +289,7 @@ Partial Public Class Comms
         End If
 
         'tarjeta super
-        If (CurrentDevice.ID = DeviceType.Zenrilin3_Ext Or CurrentDevice.ID = DeviceType.Zenrilin_5_ext_G2 Or CurrentDevice.ID = DeviceType.Zenrilin_5_ntc_ext) And (CurrentDevice.Features3 And 512) Then
+        If (CurrentDevice.ID = DeviceType.Zenrilin3_Ext Or CurrentDevice.ID = DeviceType.Zenrilin_5_ext_G2 Or CurrentDevice.ID = DeviceType.Zenrilin_5_ntc_ext) And (CurrentDevice.Features3 And FEATURE3_OUTDEV) Then
             ' Only these three device types with Features3 bit 512 get OUTDEV. Elsewhere a THOR7
             ' selection raises a warning and a THOR2 selection is dropped without one.
             Select Case GeneralConf.OutputDevice
@@ -307,7 +307,7 @@ Partial Public Class Comms
         End If
 
         'DIA
-        If (CurrentDevice.ID = DeviceType.Zenrilin3_Ext Or CurrentDevice.ID = DeviceType.Zenrilin_5_ext_G2) And (CurrentDevice.Features2 And 8192) Then
+        If (CurrentDevice.ID = DeviceType.Zenrilin3_Ext Or CurrentDevice.ID = DeviceType.Zenrilin_5_ext_G2) And (CurrentDevice.Features2 And FEATURE2_DIAF_COMMAND) Then
             ' DIAF is sent only on these two device types with the feature; no warning is raised
             ' otherwise.
             confB.AppendLine("DIAF=" & GeneralConf.DIAF)
@@ -319,7 +319,7 @@ Partial Public Class Comms
         ' give BDFL=5. Bit 1 is never set here.
         If GeneralConf.Bidir0 Then ttt = ttt + 1
         If GeneralConf.Bidir2 Then ttt = ttt + 4
-        If Feature3(&H100000) Then
+        If Feature3(FEATURE3_BIDIR_FLOW) Then
             confB.AppendLine("BDFL=" & ttt)
         Else
             If ttt > 0 Then
@@ -343,7 +343,7 @@ Partial Public Class Comms
         'Telefonos
         For tel = 0 To 19
             If Len(GeneralConf.Telefonos(tel)) > 0 Then
-                If CurrentDevice.Features And 65536 Then
+                If CurrentDevice.Features And FEATURE_EXTENDED_MASK Then
 
                     Text = "+TLF=" & GeneralConf.Telefonos(tel)
                     Text = Text & ",Prio=" & GeneralConf.Prioridades(tel)
@@ -447,7 +447,7 @@ Partial Public Class Comms
                     Text = Text & ",WEEK=" & IntToWeek(CTimerConf(ii).Week)
                 End If
                 'Condiciones
-                If IsFlagComboNot(CTimerConf(ii).Eq) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                If IsFlagComboNot(CTimerConf(ii).Eq) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                     fConfReview.Anadir(fLang.Translate("T.Cíclicos: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(ii, 0))
                 Else
                     Text = Text & ",EQ=" & CTimerConf(ii).Eq
@@ -477,7 +477,7 @@ Partial Public Class Comms
         Next
 
         'Timers por mes (En desuso)
-        If CurrentDevice.Features And 2048 Then
+        If CurrentDevice.Features And FEATURE_MONTH_TIMER Then
             For ii = 0 To 15
                 If MTimerConf(ii).HabilTimer Then
                     Text = "MT" & ii.ToString("0") & "=" & MTimerConf(ii).StartTime.ToString("HH\:mm")
@@ -499,7 +499,7 @@ Partial Public Class Comms
             ' DINAME is sent for every supported digital input, whether or not it has alarms.
             Text = "DINAME" & channel.ToString("0") & "=" & RaltefenTrim(DigitalConf(channel).Nombre)
 
-            If CurrentDevice.Features And 128 Then
+            If CurrentDevice.Features And FEATURE_DIG_NC Then
                 If DigitalConf(channel).NC Then Text = Text & ",NC"
             Else
                 If DigitalConf(channel).NC Then
@@ -544,7 +544,7 @@ Partial Public Class Comms
                         Text = Text & ",STOP=" & DigitalConf(channel).StopTime(hi).ToString("HH\:mm")
                         Text = Text & ",WEEK=" & IntToWeek(DigitalConf(channel).Week(hi))
                     End If
-                    If IsFlagComboNot(DigitalConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                    If IsFlagComboNot(DigitalConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                         fConfReview.Anadir(fLang.Translate("E.Digitales: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                     Else
                         Text = Text & ",EQ=" & DigitalConf(channel).Eq(hi)
@@ -589,7 +589,7 @@ Partial Public Class Comms
                     Text = Text & ",FSUNIT=" & AnalogConf(channel).EqFE.ToString.Replace(",", ".")
                     Text = Text & ",GROUP=" & AnalogConf(channel).Grupo
 
-                    If CurrentDevice.Features2 And 32768 Then
+                    If CurrentDevice.Features2 And FEATURES2_MIN_MAX_MEAN_SAVE Then
                         ' LogOpt is raised to at least 1 and stored back into AnalogConf, so a 0
                         ' is both sent and kept as 1.
                         AnalogConf(channel).LogOpt = Math.Max(AnalogConf(channel).LogOpt, 1)
@@ -621,7 +621,7 @@ Partial Public Class Comms
 
                         ' P is sent only with Features bit 8. Otherwise a non-zero persistence
                         ' raises a warning and is dropped.
-                        If CurrentDevice.Features And 8 Then
+                        If CurrentDevice.Features And FEATURE_AN_PERSIST Then
                             Text = Text & ",P=" & AnalogConf(channel).Persistencia(hi)
                         Else
                             If AnalogConf(channel).Persistencia(hi) <> 0 Then
@@ -659,7 +659,7 @@ Partial Public Class Comms
                             Text = Text & ",WEEK=" & IntToWeek(AnalogConf(channel).Week(hi))
                         End If
                         'Si la habilitacion condicional se hace con lógica negada
-                        If IsFlagComboNot(AnalogConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                        If IsFlagComboNot(AnalogConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                             fConfReview.Anadir(fLang.Translate("E.Analógicas: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                         Else
                             Text = Text & ",EQ=" & AnalogConf(channel).Eq(hi)
@@ -682,8 +682,8 @@ Partial Public Class Comms
         If CurrentDevice.PressTransientLogSupport Then
             ' channel is reused here for the input that logs pressure transients.
             channel = CurrentDevice.PressTransientChannel
-            If CurrentDevice.Features2 And &H800 Then
-                If CurrentDevice.HW_Features And 2 Then '15/10/2018
+            If CurrentDevice.Features2 And FEATURE2_PRESS_TRANSIENT Then
+                If CurrentDevice.HW_Features And HWFEATURE_PRESS_TRAN Then '15/10/2018
                     auxbool4 = 0
                     ' A disabled sensitivity, or a full-scale EqFE below 1, switches transient
                     ' logging off with PTLEN=0.
@@ -729,7 +729,7 @@ Partial Public Class Comms
                     End If
                     ' PTAONT is sent whenever the hardware branch above ran, whether or not
                     ' logging was switched off.
-                    If CurrentDevice.Features2 And &H200000 Then
+                    If CurrentDevice.Features2 And FEATURES2_PTAONT_SUPPORT Then
                         confB.AppendLine("PTAONT=" & AdvConf.PTAONT)
                     End If
                 Else
@@ -765,7 +765,7 @@ Partial Public Class Comms
 
             ' TOTALRATIO is sent for every meter, used or not. Without the feature, a ratio other
             ' than 1 raises a warning.
-            If CurrentDevice.Features And 1048576 Then
+            If CurrentDevice.Features And FEATURE_VAR_TOTAL_RATIO Then
                 Text = "TOTALRATIO" & channel.ToString("0") & "=" & MyStr(CaudalConf(channel).TotalRatio)
                 confB.AppendLine(Text)
             Else
@@ -775,7 +775,7 @@ Partial Public Class Comms
             End If
             ' The comparison binds tighter than And, so this needs both Features2 bit 0 and a
             ' FW_Ver of at least 640.
-            If CurrentDevice.Features2 And &H1 And CurrentDevice.FW_Ver >= 640 Then
+            If CurrentDevice.Features2 And FEATURE2_TOTAL_NAME And CurrentDevice.FW_Ver >= 640 Then
                 Text = "TOTALCONF" & channel.ToString("0") & "=" & RaltefenTrim(CaudalConf(channel).TotalNombre)
                 confB.AppendLine(Text)
             Else
@@ -826,7 +826,7 @@ Partial Public Class Comms
                     End If
 
                     'Si la habilitacion condicional se hace con lógica negada
-                    If IsFlagComboNot(CaudalConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                    If IsFlagComboNot(CaudalConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                         fConfReview.Anadir(fLang.Translate("Caudalímetros: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                     Else
                         Text = Text & ",EQ=" & CaudalConf(channel).Eq(hi)
@@ -855,7 +855,7 @@ Partial Public Class Comms
                 ' Without Features3 bit 64 the warm-up time is capped at 6000, the one-minute
                 ' limit named in the warning, and the cap is stored back in GruposConf.
                 If GruposConf(channel).Tiempo > 6000 Then
-                    If (CurrentDevice.Features3 And 64) = 0 Then
+                    If (CurrentDevice.Features3 And FEATURE3_WARMUP_10M) = 0 Then
                         fConfReview.Anadir(fLang.Translate("E.Analógicas: El firmware en su dispositivo no soporta tiempo de calentamiento de más de 1 minuto en las entradas analógicas.", -1) & ChannelConfString(channel, 0))
                         GruposConf(channel).Tiempo = 6000
                     End If
@@ -864,7 +864,7 @@ Partial Public Class Comms
                 ' A voltage of 100 selects V_EXT. Without hardware bit 8 the group falls back to
                 ' 0, and that value is also stored back.
                 If GruposConf(channel).Voltaje = 100 Then
-                    If (CurrentDevice.HW_Features And 8) = 0 Then
+                    If (CurrentDevice.HW_Features And HWFEATURE_VO_VEXT) = 0 Then
                         fConfReview.Anadir(fLang.Translate("E.Analógicas: El firmware en su dispositivo no soporta la alimentación de sondas externas desde V_EXT.", -1) & ChannelConfString(channel, 0))
                         GruposConf(channel).Voltaje = 0
                     End If
@@ -882,7 +882,7 @@ Partial Public Class Comms
         For channel = 0 To 15
             ' Flag names need Features3 bit &H4000. Without it a non-empty name raises a warning
             ' and the name is dropped.
-            If (CurrentDevice.Features3 And &H4000) Then
+            If (CurrentDevice.Features3 And FEATURE3_FLAG_NAME) Then
                 Text = "FLAGNAME" & channel.ToString("0") & "=" & RaltefenTrim(FlagConf(channel).Nombre)
                 confB.AppendLine(Text)
             Else
@@ -892,7 +892,7 @@ Partial Public Class Comms
             End If
             ' Flags have a single alarm slot, index 0.
             For hi = 0 To 0
-                If CurrentDevice.Features And 4 Then
+                If CurrentDevice.Features And FEATURE_FLAGS Then
                     If FlagConf(channel).HabilAlarma(hi) Then
                         Text = "+ALMF" & channel.ToString("0") & "=" & RaltefenTrim(FlagConf(channel).TextoAlarma(hi))
                         Text = Text & ",INDEX=" & hi
@@ -933,7 +933,7 @@ Partial Public Class Comms
 
                         ' On flag alarms PC and PO follow the actions, whereas digital inputs put
                         ' them right after INDEX.
-                        If CurrentDevice.Features And 4194304 Then
+                        If CurrentDevice.Features And FEATURE_FLAG_PERSIST Then
                             Text = Text & ",PC=" & FlagConf(channel).Persist(hi)
                             Text = Text & ",PO=" & FlagConf(channel).Rearm(hi)
                         Else
@@ -963,7 +963,7 @@ Partial Public Class Comms
         'server ip modbus tcp
         Dim mbtcpsip As String
 
-        If CurrentDevice.MBTCP_En And Feature3(&H40000) Then
+        If CurrentDevice.MBTCP_En And Feature3(FEATURE3_MODBUS_TCP_SUPPORT) Then
             For channel = 0 To 13
                 mbtcpsip = GeneralConf.mbtcpServIP(channel)
                 If mbtcpsip = "" Then
@@ -1011,14 +1011,14 @@ Partial Public Class Comms
             mobnum = mobnum & ",STOPBITS=" & GeneralConf.MODBUSStopBits
             ' FeatureHelper is given the feature test, whether the option is in use, the text to
             ' append, the warning and the channel suffix.
-            Text = Text & FeatureHelper(Feature(&H2000000), (GeneralConf.MODBUSParity <> 0) Or (GeneralConf.MODBUSStopBits <> 0), mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de parámetros de línea en MODBUS.", "")
+            Text = Text & FeatureHelper(Feature(FEATURE_MODBUS_LINE_PAR), (GeneralConf.MODBUSParity <> 0) Or (GeneralConf.MODBUSStopBits <> 0), mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de parámetros de línea en MODBUS.", "")
 
             mobnum = mobnum & ",TO=" & GeneralConf.MODBUSTimeout
-            Text = Text & FeatureHelper(Feature3(&H2000000), (GeneralConf.MODBUSTimeout > 1), mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de timeout en MODBUS", "")
+            Text = Text & FeatureHelper(Feature3(FEATURE3_MODBUS_TO_CONF), (GeneralConf.MODBUSTimeout > 1), mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de timeout en MODBUS", "")
 
 
             confB.AppendLine(Text)
-            If CurrentDevice.Features And 8192 Then
+            If CurrentDevice.Features And FEATURE_SLAVE_MODBUS Then
                 If GeneralConf.MODBUSMaster = True Then
                     ' MBSLAVE is the inverse of MODBUSMaster: a master sends 0.
                     Text = "MBSLAVE=0"
@@ -1037,7 +1037,7 @@ Partial Public Class Comms
             End If
 
             'modbus serv
-            If CurrentDevice.MBTCP_En And Feature3(&H200000) Then
+            If CurrentDevice.MBTCP_En And Feature3(FEATURE3_MBTCPSRV_SUPPORT) Then
                 confB.AppendLine("MBTCPSRVMD=" & GeneralConf.mbtcpSrvMode)
             End If
 
@@ -1064,14 +1064,14 @@ Partial Public Class Comms
                             If MODBUSConf(channel).TCP_RTU Then
 
                                 If MODBUSConf(channel).Server Then
-                                    Text = Text & FeatureHelper(Feature3(&H200000), True, ",TCP,SERVER", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo TCP servidor.", ChannelConfString(channel, 0))
+                                    Text = Text & FeatureHelper(Feature3(FEATURE3_MBTCPSRV_SUPPORT), True, ",TCP,SERVER", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo TCP servidor.", ChannelConfString(channel, 0))
                                 Else
                                     ' ttt is reused here for the server index. A negative index
                                     ' means the named server is not in the list, so the TCP tokens
                                     ' are left out and a warning is raised.
                                     ttt = formulario_E_MODBUS.mbtcpServNameToServIndex(MODBUSConf(channel).mbtcpServerName)
                                     If ttt >= 0 Then
-                                        Text = Text & FeatureHelper(Feature3(&H40000), True, ",TCP,SERVINDEX=" & ttt, "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo TCP.", ChannelConfString(channel, 0))
+                                        Text = Text & FeatureHelper(Feature3(FEATURE3_MODBUS_TCP_SUPPORT), True, ",TCP,SERVINDEX=" & ttt, "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo TCP.", ChannelConfString(channel, 0))
                                     Else
                                         fConfReview.Anadir(fLang.Translate("MODBUS: El servidor MODBUS-TCP seleccionado no existe.", -1) & ChannelConfString(channel, 0))
                                     End If
@@ -1083,22 +1083,22 @@ Partial Public Class Comms
                         ' Type values not listed, including 0, add no type token.
                         Select Case MODBUSConf(channel).Type
                             Case 1
-                                Text = Text & FeatureHelper(Feature(512), True, ",32BIT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo 32 bits.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature(FEATURE_32BIT_MODBUS), True, ",32BIT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo 32 bits.", ChannelConfString(channel, 0))
                             Case 6
-                                Text = Text & FeatureHelper(Feature3(4194304), True, ",64BIT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo 64 bits.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature3(FEATURE3_64BIT_MODBUS), True, ",64BIT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo 64 bits.", ChannelConfString(channel, 0))
                             Case 2
-                                Text = Text & FeatureHelper(Feature(512), True, ",FLOAT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo float.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature(FEATURE_32BIT_MODBUS), True, ",FLOAT", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo float.", ChannelConfString(channel, 0))
                             Case 3
-                                Text = Text & FeatureHelper(Feature2(64), True, ",DOUBLE", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo double.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature2(FEATURE2_MODBUS_DOUBLE), True, ",DOUBLE", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo double.", ChannelConfString(channel, 0))
                             Case 4
-                                Text = Text & FeatureHelper(Feature2(4194304), True, ",M8TOTAL", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo MAG8000 TotalType.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature2(FEATURES2_MODBUS_MAG8000), True, ",M8TOTAL", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo MAG8000 TotalType.", ChannelConfString(channel, 0))
                             Case 5
-                                Text = Text & FeatureHelper(Feature2(4194304), True, ",M8DATE", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo MAG8000 Date.", ChannelConfString(channel, 0))
+                                Text = Text & FeatureHelper(Feature2(FEATURES2_MODBUS_MAG8000), True, ",M8DATE", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo MAG8000 Date.", ChannelConfString(channel, 0))
 
                         End Select
 
-                        Text = Text & FeatureHelper(Feature3(256), MODBUSConf(channel).Unsigned, ",UNSIGNED", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo UINT16 o UINT32.", ChannelConfString(channel, 0))
-                        Text = Text & FeatureHelper(Feature(&H1000000), MODBUSConf(channel).LittleEndian, ",LITTLEENDIAN", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo little endian.", ChannelConfString(channel, 0))
+                        Text = Text & FeatureHelper(Feature3(FEATURE3_MODBUS_UINT), MODBUSConf(channel).Unsigned, ",UNSIGNED", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo UINT16 o UINT32.", ChannelConfString(channel, 0))
+                        Text = Text & FeatureHelper(Feature(FEATURE_LITTLEEND_MODBUS), MODBUSConf(channel).LittleEndian, ",LITTLEENDIAN", "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo little endian.", ChannelConfString(channel, 0))
 
                         ' Analogue mode sends RATIO and CONST. Digital mode sends MASK, an
                         ' optional NEGATE and RATIO=0, and needs Features bit &H20.
@@ -1114,11 +1114,11 @@ Partial Public Class Comms
                             mobnum = ",MASK=" & MODBUSConf(channel).Mask
                             If MODBUSConf(channel).Negate Then mobnum = mobnum & ",NEGATE"
                             mobnum = mobnum & ",RATIO=0"
-                            Text = Text & FeatureHelper(Feature(&H20), True, mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo digital.", ChannelConfString(channel, 0))
+                            Text = Text & FeatureHelper(Feature(FEATURE_DIG_MB), True, mobnum, "MODBUS: El firmware en su dispositivo no soporta la configuración de canales MODBUS en modo digital.", ChannelConfString(channel, 0))
 
                         End If
 
-                        Text = Text & FeatureHelper(Feature2(&H8000), MODBUSConf(channel).LogOpt <> 1, ",SAVE=" & MODBUSConf(channel).LogOpt, "MODBUS: El firmware en su dispositivo no soporta la selección de registro de promedios, máximos y mínimos.", ChannelConfString(channel, 0))
+                        Text = Text & FeatureHelper(Feature2(FEATURES2_MIN_MAX_MEAN_SAVE), MODBUSConf(channel).LogOpt <> 1, ",SAVE=" & MODBUSConf(channel).LogOpt, "MODBUS: El firmware en su dispositivo no soporta la selección de registro de promedios, máximos y mínimos.", ChannelConfString(channel, 0))
 
                     Else
                         Text = "" 'No envio nada a los canales modbus apagados
@@ -1144,7 +1144,7 @@ Partial Public Class Comms
                                 fConfReview.Anadir(fLang.Translate("MODBUS: El coeficiente de conversión a unidad de ingeniería no puede ser 0.", -1) & ChannelConfString(channel, 0))
                             End If
                         Else
-                            If CurrentDevice.Features And 32 Then
+                            If CurrentDevice.Features And FEATURE_DIG_MB Then
                                 Text = Text & ",MASK=" & MODBUSConf(channel).Mask
                                 If MODBUSConf(channel).Negate Then
                                     Text = Text & ",NEGATE"
@@ -1155,7 +1155,7 @@ Partial Public Class Comms
                             End If
                         End If
 
-                        If CurrentDevice.Features2 And &H8000 Then
+                        If CurrentDevice.Features2 And FEATURES2_MIN_MAX_MEAN_SAVE Then
                             MODBUSConf(channel).LogOpt = Math.Max(MODBUSConf(channel).LogOpt, 1)
                             Text = Text & ",SAVE=" & MODBUSConf(channel).LogOpt
                         Else
@@ -1180,7 +1180,7 @@ Partial Public Class Comms
                         Text = Text & ",HIST=" & MODBUSConf(channel).Histeresis(hi).ToString.Replace(",", ".")
                         ' P needs Features bit 32; without it persistence is dropped and no
                         ' warning is raised.
-                        If CurrentDevice.Features And 32 Then
+                        If CurrentDevice.Features And FEATURE_DIG_MB Then
                             Text = Text & ",P=" & MODBUSConf(channel).Persist(hi)
                         End If
                         If MODBUSConf(channel).HabilRest(hi) Then
@@ -1208,7 +1208,7 @@ Partial Public Class Comms
                             Text = Text & ",STOP=" & MODBUSConf(channel).StopTime(hi).ToString("HH\:mm")
                             Text = Text & ",WEEK=" & IntToWeek(MODBUSConf(channel).Week(hi))
                         End If
-                        If IsFlagComboNot(MODBUSConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                        If IsFlagComboNot(MODBUSConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                             fConfReview.Anadir(fLang.Translate("MODBUS: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                         Else
                             Text = Text & ",EQ=" & MODBUSConf(channel).Eq(hi)
@@ -1233,16 +1233,16 @@ Partial Public Class Comms
             ' There are four fixed MODBUS power groups, sent only on battery-powered units with
             ' MBGroupEn.
             For channel = 0 To 3
-                If CurrentDevice.Features2 And &H40000000 Then
+                If CurrentDevice.Features2 And FEATURES2_MB_GRP_PWR Then
                     If MBGruposConf(channel).Tiempo > 6000 Then
-                        If (CurrentDevice.Features3 And 64) = 0 Then
+                        If (CurrentDevice.Features3 And FEATURE3_WARMUP_10M) = 0 Then
                             fConfReview.Anadir(fLang.Translate("MODBUS: El firmware en su dispositivo no soporta tiempo de calentamiento de más de 1 minuto en los canales MODBUS.", -1) & ChannelConfString(channel, 0))
                             MBGruposConf(channel).Tiempo = 6000
                         End If
                     End If
 
                     If MBGruposConf(channel).Voltaje = 100 Then
-                        If (CurrentDevice.HW_Features And 8) = 0 Then
+                        If (CurrentDevice.HW_Features And HWFEATURE_VO_VEXT) = 0 Then
                             fConfReview.Anadir(fLang.Translate("MODBUS: El firmware en su dispositivo no soporta la alimentación de sondas externas desde V_EXT.", -1) & ChannelConfString(channel, 0))
                             MBGruposConf(channel).Voltaje = 0
                         End If
@@ -1280,7 +1280,7 @@ Partial Public Class Comms
                             Case INT_1W_HUM
                                 Text = Text & ",1WHUM"
                             Case INT_1W_LEVEL
-                                If CurrentDevice.Features2 And &H4000 Then
+                                If CurrentDevice.Features2 And FEATURE2_Y100 Then
                                     Text = Text & ",1WLEVEL"
                                     Text = Text & ",HEIGHT=" & OneWireConf(channel).ProbeHeight
                                     'Si la sonda esta conectada por MODBUS el filtrado lo hace la sonda, no el micro
@@ -1339,7 +1339,7 @@ Partial Public Class Comms
                                 Text = Text & ",WEEK=" & IntToWeek(OneWireConf(channel).Week(hi))
                             End If
                             'Si la habilitacion condicional se hace con lógica negada
-                            If IsFlagComboNot(OneWireConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                            If IsFlagComboNot(OneWireConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                                 fConfReview.Anadir(fLang.Translate("Sondas: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                             Else
                                 Text = Text & ",EQ=" & OneWireConf(channel).Eq(hi)
@@ -1432,7 +1432,7 @@ Partial Public Class Comms
                                         Text = Text & ",WEEK=" & IntToWeek(ModulosConf(channel).D_Week(hi))
                                     End If
                                     'Si la habilitacion condicional se hace con lógica negada
-                                    If IsFlagComboNot(ModulosConf(channel).D_Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                                    If IsFlagComboNot(ModulosConf(channel).D_Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                                         fConfReview.Anadir(fLang.Translate("Expansiones: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                                     Else
                                         Text = Text & ",EQ=" & ModulosConf(channel).D_Eq(hi)
@@ -1496,7 +1496,7 @@ Partial Public Class Comms
                                         Text = Text & ",WEEK=" & IntToWeek(ModulosConf(channel).Q_Week(hi))
                                     End If
                                     'Si la habilitacion condicional se hace con lógica negada
-                                    If IsFlagComboNot(ModulosConf(channel).Q_Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                                    If IsFlagComboNot(ModulosConf(channel).Q_Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                                         fConfReview.Anadir(fLang.Translate("Expansiones: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                                     Else
                                         Text = Text & ",EQ=" & ModulosConf(channel).Q_Eq(hi)
@@ -1532,7 +1532,7 @@ Partial Public Class Comms
                             Text = Text & ",FSVAL=" & ModulosConf(channel).A_FE.ToString.Replace(",", ".")
                             Text = Text & ",BSUNIT=" & ModulosConf(channel).A_EqIE.ToString.Replace(",", ".")
                             Text = Text & ",FSUNIT=" & ModulosConf(channel).A_EqFE.ToString.Replace(",", ".")
-                            If CurrentDevice.Features2 And &H8000 Then
+                            If CurrentDevice.Features2 And FEATURES2_MIN_MAX_MEAN_SAVE Then
                                 ' LogOpt is raised to at least 1 and stored back in ModulosConf.
                                 ModulosConf(channel).LogOpt = Math.Max(ModulosConf(channel).LogOpt, 1)
                                 Text = Text & ",SAVE=" & ModulosConf(channel).LogOpt
@@ -1581,7 +1581,7 @@ Partial Public Class Comms
                                         Text = Text & ",WEEK=" & IntToWeek(ModulosConf(channel).A_Week(hi))
                                     End If
                                     'Si la habilitacion condicional se hace con lógica negada
-                                    If IsFlagComboNot(ModulosConf(channel).A_Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                                    If IsFlagComboNot(ModulosConf(channel).A_Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                                         fConfReview.Anadir(fLang.Translate("Expansiones: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                                     Else
                                         Text = Text & ",EQ=" & ModulosConf(channel).A_Eq(hi)
@@ -1602,7 +1602,7 @@ Partial Public Class Comms
                         Case MDL_MODE_PT100
                             ' PT100 channels need Features bit &H40000000. Without it nothing is
                             ' sent for the channel, not even a removal.
-                            If CurrentDevice.Features And &H40000000 Then
+                            If CurrentDevice.Features And FEATURE_PT100EXP Then
                                 Text = "EXPINPUTTCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).T_Nombre)
                                 Text = Text & ",UNIT=" & RaltefenTrim(ModulosConf(channel).T_Unidad)
                                 Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
@@ -1646,7 +1646,7 @@ Partial Public Class Comms
                                             Text = Text & ",WEEK=" & IntToWeek(ModulosConf(channel).T_Week(hi))
                                         End If
                                         'Si la habilitacion condicional se hace con lógica negada
-                                        If IsFlagComboNot(ModulosConf(channel).T_Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                                        If IsFlagComboNot(ModulosConf(channel).T_Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                                             fConfReview.Anadir(fLang.Translate("Expansiones: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                                         Else
                                             Text = Text & ",EQ=" & ModulosConf(channel).T_Eq(hi)
@@ -1667,7 +1667,7 @@ Partial Public Class Comms
                         Case MDL_MODE_ANALOG_OUT
                             ' Linear outputs need Features bit 524288; without it they only raise
                             ' a warning.
-                            If CurrentDevice.Features And 524288 Then
+                            If CurrentDevice.Features And FEATURE_VAR_SAMPLE_RATE Then
                                 Text = "EXPINPUTLCONF" & channel.ToString("0") & "=" & RaltefenTrim(ModulosConf(channel).AO_Nombre)
                                 Text = Text & ",UNIT=" & RaltefenTrim(ModulosConf(channel).AO_Unidad)
                                 Text = Text & ",ADRS=" & ModulosConf(channel).Address & ",chanel=" & ModulosConf(channel).InputIndex & ",group=" & ModulosConf(channel).Group
@@ -1685,11 +1685,11 @@ Partial Public Class Comms
         End If
 
         'ahora envio la configuracion de canales matematicos, que siempre tienen la ultima prioridad de envio
-        If CurrentDevice.Features And &H40 Then 'Si se permiten canales matematicos
+        If CurrentDevice.Features And FEATURE_MATH_CHANEL Then 'Si se permiten canales matematicos
             ' Math channel count is SuppMath when Features2 bit 2 is set, otherwise 4, or 0
             ' without math support. With SuppMath 8 and the bit clear, channels 4 to 7 only raise
             ' a warning.
-            If CurrentDevice.Features2 And 2 Then
+            If CurrentDevice.Features2 And FEATURE2_16MATH_CH Then
                 maxMCreal = CurrentDevice.SuppMath
             Else
                 maxMCreal = 4
@@ -1703,13 +1703,13 @@ Partial Public Class Comms
                     Text = "MCCONF" & channel.ToString("0") & "=" & RaltefenTrim(MathConf(channel).Nombre)
                     Text = Text & ",UNIT=" & RaltefenTrim(MathConf(channel).Unidad)
                     Text = Text & ",EQ=" & RaltefenTrim(MathConf(channel).Ecuacion)
-                    If CurrentDevice.Features3 And &H10000 Then
+                    If CurrentDevice.Features3 And FEATURE3_MATH_GROUP_SUPPORT Then
                         Text = Text & ",GROUP=" & MathConf(channel).Grupo
                     End If
                     ' LogOpt is raised to 1 before the feature test, so a stored 0 never triggers
                     ' the warning; the raised value stays in MathConf.
                     MathConf(channel).LogOpt = Math.Max(MathConf(channel).LogOpt, 1)
-                    Text = Text & FeatureHelper(Feature3(&H8000), MathConf(channel).LogOpt <> 1, ",SAVE=" & MathConf(channel).LogOpt, "C.Matemáticos: El firmware en su dispositivo no soporta la selección de registro de promedios, máximos y mínimos.", ChannelConfString(channel, 0))
+                    Text = Text & FeatureHelper(Feature3(FEATURE3_MATH_MIN_MAX_MEAN_SAVE), MathConf(channel).LogOpt <> 1, ",SAVE=" & MathConf(channel).LogOpt, "C.Matemáticos: El firmware en su dispositivo no soporta la selección de registro de promedios, máximos y mínimos.", ChannelConfString(channel, 0))
                 Else
                     Text = ""
                     If FirstExecCh Then Text = "DISMC" & channel.ToString("0")
@@ -1757,7 +1757,7 @@ Partial Public Class Comms
                             Text = Text & ",WEEK=" & IntToWeek(MathConf(channel).Week(hi))
                         End If
                         'Si la habilitacion condicional se hace con lógica negada
-                        If IsFlagComboNot(MathConf(channel).Eq(hi)) And (CurrentDevice.Features2 And 134217728) = 0 Then
+                        If IsFlagComboNot(MathConf(channel).Eq(hi)) And (CurrentDevice.Features2 And FEATURES2_NOTFLAG_ENABLES) = 0 Then
                             fConfReview.Anadir(fLang.Translate("C.Matemáticos: El firmware en su dispositivo no soporta la habilitación condicional con lógica negada (Fx = FALSE).", -1) & ChannelConfString(channel, hi))
                         Else
                             Text = Text & ",EQ=" & MathConf(channel).Eq(hi)
@@ -1786,7 +1786,7 @@ Partial Public Class Comms
         Next
 
         'publicacion suscripcion
-        If Feature3(&H2) Then
+        If Feature3(FEATURE3_PUB_SUB) Then
 
             'pub subs
             confB.AppendLine("PUBPOL=" & PubSubConf.PubPolicy)
@@ -1829,7 +1829,7 @@ Partial Public Class Comms
 
 
         'GPRS
-        If Feature(&H2) Then
+        If Feature(FEATURE_GPRS) Then
 
 
             'APN
@@ -1850,10 +1850,10 @@ Partial Public Class Comms
             ' An address that parses as an IP is re-formatted by IPToString before sending.
             ' Anything else is sent as typed, and only when Features bit &H8000000 is set.
             If StringToIP(GPRSConf.ServerIP, ipBST) Then
-                confB.AppendLine("SERVERIP=" & IPToString(ipBST) & FeatureHelper(Feature2(&H800000), GPRSConf.TLSEnabled, ",TSL", "General: El firmware en su dispositivo no soporta la comunicación cifrada mediante TLS.", ""))
+                confB.AppendLine("SERVERIP=" & IPToString(ipBST) & FeatureHelper(Feature2(FEATURES2_TSL_SOCKETS), GPRSConf.TLSEnabled, ",TSL", "General: El firmware en su dispositivo no soporta la comunicación cifrada mediante TLS.", ""))
             Else
-                If Feature(&H8000000) Then
-                    confB.AppendLine("SERVERIP=" & GPRSConf.ServerIP & FeatureHelper(Feature2(&H800000), GPRSConf.TLSEnabled, ",TSL", "General: El firmware en su dispositivo no soporta la comunicación cifrada mediante TLS.", ""))
+                If Feature(FEATURE_GPRS_DNS) Then
+                    confB.AppendLine("SERVERIP=" & GPRSConf.ServerIP & FeatureHelper(Feature2(FEATURES2_TSL_SOCKETS), GPRSConf.TLSEnabled, ",TSL", "General: El firmware en su dispositivo no soporta la comunicación cifrada mediante TLS.", ""))
                 Else
                     fConfReview.Anadir(fLang.Translate("General: El firmware en su dispositivo no soporta la dirección de Zenrilin Server en formato URL.", -1))
                 End If
@@ -1869,11 +1869,11 @@ Partial Public Class Comms
             End If
 
             'FTP
-            If Feature(&H10) Then
+            If Feature(FEATURE_FTP) Then
 
 
                 ' The port is added only when it differs from 21.
-                confB.AppendLine("FTPIP=" & GPRSConf.FTP_IP & FeatureHelper(Feature3(8), (GPRSConf.FTP_Port <> 21), ",PORT=" & GPRSConf.FTP_Port, "General: El firmware en su dispositivo no soporta la configuración del puerto ftp, se usará el puerto 21.", "") & FeatureHelper(Feature3(&H20000), GPRSConf.FTPS_En, ",TSL", "General: El firmware en su dispositivo no soporta el protocolo FTPS.", ""))
+                confB.AppendLine("FTPIP=" & GPRSConf.FTP_IP & FeatureHelper(Feature3(FEATURE3_FTP_PORT), (GPRSConf.FTP_Port <> 21), ",PORT=" & GPRSConf.FTP_Port, "General: El firmware en su dispositivo no soporta la configuración del puerto ftp, se usará el puerto 21.", "") & FeatureHelper(Feature3(FEATURE3_FTPS_SUPPORT), GPRSConf.FTPS_En, ",TSL", "General: El firmware en su dispositivo no soporta el protocolo FTPS.", ""))
                 confB.AppendLine("FTPPATH=" & GPRSConf.FTP_Path)
                 confB.AppendLine("FTPUSER=" & GPRSConf.FTP_User)
                 confB.AppendLine("FTPPASS=" & GPRSConf.FTP_Pass)

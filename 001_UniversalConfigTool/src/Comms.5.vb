@@ -57,14 +57,14 @@ Partial Public Class Comms
         Dim PLC As Boolean
         Dim Index As Integer
 
-        If (CurrentDevice.Features3 And &H2000) Then
+        If (CurrentDevice.Features3 And FEATURE3_MICROPLC2) Then
             ConfString.AppendLine("PLCVER=" & ScriptConf.Ver)
         End If
 
         ' Each supported page is framed by PGMSTART<n>/PGMEND. Its "$"-terminated commands are
         ' split, empties are dropped, and the "$" is added back. For example, "A$B$" gives
         ' PGM={A$} and PGM={B$}.
-        If CurrentDevice.Features2 And &H2000000 Then
+        If CurrentDevice.Features2 And FEATURES2_MICROPLC Then
             For Index = 0 To CurrentDevice.SuppPlcPage - 1
                 Page = ScriptConf.Page(Index).Split("$")
                 ConfString.AppendLine("PGMSTART" & Index)
@@ -150,7 +150,7 @@ Partial Public Class Comms
 
         ' Actions &HA0-&HA7 need Features3 bit &H10. Each unsupported action adds its own review
         ' entry.
-        If ((CurrentDevice.Features3 And &H10) = 0) Then
+        If ((CurrentDevice.Features3 And FEATURE3_FLAG_ACT) = 0) Then
             Select Case Action
                 Case &HA0, &HA1, &HA2, &HA3, &HA4, &HA5, &HA6, &HA7
                     GoTo ActNotSupp
@@ -361,7 +361,7 @@ ActNotSupp:
             Estado = Estado & ",FSUNIT=" & CStr(AnalogConf(Index).EqFE).Replace(",", ".")
             Estado = Estado & ",GROUP=" & CStr(CInt(AnalogConf(Index).Grupo))
 
-            If (CurrentDevice.Features2 And &H8000) Then
+            If (CurrentDevice.Features2 And FEATURES2_MIN_MAX_MEAN_SAVE) Then
                 ' LogOpt is raised to at least 1 and written back into AnalogConf, not only into
                 ' the command.
                 AnalogConf(Index).LogOpt = Math.Max(AnalogConf(Index).LogOpt, 1)
@@ -568,7 +568,7 @@ ContinueWhile:
         W.ReportProgress(CInt((FrameIndex / 400) * 100), "")
 
         ' Units with this feature bit get a 40 wait instead of 200.
-        If (CurrentDevice.Features And &H400) Then
+        If (CurrentDevice.Features And FEATURE_FAST_WRITE) Then
             'Version muy antigua del produco
             RxSer(40)
         Else

@@ -54,12 +54,12 @@ Partial Public Class Comms
         End If
 
         'ok
-        If (CurrentDevice.Features And 64) Then
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then
             TxSer("#" & "2A", 0)
         End If
 
         'NewFw Feature In/Out
-        If CurrentDevice.Features2 And 1 Then
+        If CurrentDevice.Features2 And FEATURE2_TOTAL_NAME Then
             ' Hex$(13) is "D", so the "0" pads it to two digits, giving "#2B040D".
             TxSer("#" & "2B04" & "0" & Hex$(13), 0)
         End If
@@ -179,7 +179,7 @@ Partial Public Class Comms
         End If
 
         'NO-R3-NOTRANS ************
-        If (CurrentDevice.Features And 64) Then
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then
             'RxBuf= #D51004001Math1uMag14uFund
             RxSer(TimeOut)
             If Mid$(RxBuf, 1, 3) = "#D5" Then
@@ -191,7 +191,7 @@ Partial Public Class Comms
         End If
         '**************************
 
-        If CurrentDevice.Features2 And 1 Then
+        If CurrentDevice.Features2 And FEATURE2_TOTAL_NAME Then
             'RxBuf= #D5010407MLast
             RxSer(TimeOut)
             If Mid$(RxBuf, 1, 3) = "#D4" Then
@@ -261,9 +261,9 @@ Partial Public Class Comms
         TxSer("#" & "20", 0) 'DIGITAL I/O
         TxSer("#" & "22", 0) 'TOTALIZER <- NewFw
         TxSer("#" & "23", 0) 'FLOW
-        If (CurrentDevice.Features And 64) Then TxSer("#" & "29", 0) 'Math reg
-        If (CurrentDevice.Features And 64) Then TxSer("#" & "28", 0) 'M reg from plc
-        If CurrentDevice.Features3 And &H1000000 Then
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then TxSer("#" & "29", 0) 'Math reg
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then TxSer("#" & "28", 0) 'M reg from plc
+        If CurrentDevice.Features3 And FEATURE3_ENH_DIAG Then
             TxSer("#" & "2E", 0) 'Boosters
         End If
 
@@ -413,7 +413,7 @@ Partial Public Class Comms
         End If
 
         'NEWFW-NO-NOTRANS
-        If (CurrentDevice.Features And 64) Then
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then
             If Not errore Then
                 If RxSer(TimeOut) Then
                     'RxBuf= #D61015253845563456290
@@ -428,7 +428,7 @@ Partial Public Class Comms
             End If
         End If
 
-        If (CurrentDevice.Features And 64) Then
+        If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then
             If Not errore Then
                 If RxSer(TimeOut) Then
                     'RxBuf= #D7135533|0
@@ -450,7 +450,7 @@ Partial Public Class Comms
             End If
         End If
 
-        If CurrentDevice.Features3 And &H1000000 Then
+        If CurrentDevice.Features3 And FEATURE3_ENH_DIAG Then
             If Not errore Then
                 If RxSer(TimeOut) Then
                     'RxBuf= #D1010002.3100000000000000000

@@ -16,7 +16,7 @@ Partial Public Class General
         If (fComms.OnLine = False) Then Exit Sub
 
         ' Registration needs firmware feature bit &H100000 in Features2.
-        If (CurrentDevice.Features2 And &H100000) = 0 Then
+        If (CurrentDevice.Features2 And FEATURES2_ZID_SUPPORT) = 0 Then
             MsgBox(fLang.Translate("El firmware de su dispositivo no soporta esta función."), vbExclamation, CurrentDevice.ModelName)
             Exit Sub
         End If

@@ -281,7 +281,7 @@ Partial Public Class General
 
         ' Bit 13 of Features3 (mask 8192) enables the run/stop indicator. When the bit is clear
         ' both labels are hidden, whatever plcRun holds.
-        If CurrentDevice.Features3 And (1 << 13) Then
+        If CurrentDevice.Features3 And FEATURE3_MICROPLC2 Then
             If CurrentDevice.plcRun = True Then
                 LabelRun.Visible = True
                 LabelStop.Visible = False

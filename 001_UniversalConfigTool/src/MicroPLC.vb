@@ -679,7 +679,7 @@ Public Class MicroPLC
 
         ' Only with this Features3 bit set is the version frame enabled. The control panel also
         ' needs version 2 and an online link.
-        If (CurrentDevice.Features3 And 8192) Then
+        If (CurrentDevice.Features3 And FEATURE3_MICROPLC2) Then
             MicroPLC = True
             If (ScriptConf.Ver = 2) Then
                 MicroPLC2 = True

@@ -48,7 +48,7 @@ Public Class Monitor
         Dim OperarEnMonitor As Boolean
 
         '. Comprobamos si el dispositivo soporta monitor y primera versión
-        If (CurrentDevice.Features3 And 8192) <> 0 Then
+        If (CurrentDevice.Features3 And FEATURE3_MICROPLC2) <> 0 Then
             IsVerMonitor = True
             ' The monitor counts as usable only when the feature bit is set and the script version
             ' is exactly 2; otherwise both flags stay False.

@@ -499,8 +499,8 @@ Partial Public Class Principal
 
         ' The busy indicator appears only when bit &H1000000 of Features3 is set and the device is
         ' battery powered.
-        LabelBusy.Visible = (CurrentDevice.Features3 And &H1000000) <> 0 And CurrentDevice.BatteryPowered
-        LedBusy.Visible = (CurrentDevice.Features3 And &H1000000) <> 0 And CurrentDevice.BatteryPowered
+        LabelBusy.Visible = (CurrentDevice.Features3 And FEATURE3_ENH_DIAG) <> 0 And CurrentDevice.BatteryPowered
+        LedBusy.Visible = (CurrentDevice.Features3 And FEATURE3_ENH_DIAG) <> 0 And CurrentDevice.BatteryPowered
         If CurrentDevice.Busy Then
             LedBusy.BackColor = PatronLedEncendido.BackColor
         Else

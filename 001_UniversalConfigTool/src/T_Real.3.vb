@@ -405,7 +405,7 @@ Partial Class T_Real
         End If
 
         'Salidas de tensión
-        If (CurrentDevice.Features3 And &H1000000) <> 0 And CurrentDevice.voltageOutput > 0 Then
+        If (CurrentDevice.Features3 And FEATURE3_ENH_DIAG) <> 0 And CurrentDevice.voltageOutput > 0 Then
             FrameVO.Visible = True
             If CurrentDevice.voltageOutput >= 1 Then
                 Me._Label_VO_Name_0.Visible = True
@@ -621,7 +621,7 @@ Partial Class T_Real
             Me.UpdateANBut.Visible = True
             Me.Update1WBut.Visible = True
             ' The MODBUS refresh button uses the same Features3 bit as the voltage outputs above.
-            Me.UpdateMBBut.Visible = (CurrentDevice.Features3 And &H1000000) <> 0
+            Me.UpdateMBBut.Visible = (CurrentDevice.Features3 And FEATURE3_ENH_DIAG) <> 0
         Else
             Me.UpdateANBut.Visible = False
             Me.Update1WBut.Visible = False

@@ -1405,7 +1405,7 @@ Partial Public Class T_Real
                 End If
             End If
 
-            If (CurrentDevice.Features And 64) Then
+            If (CurrentDevice.Features And FEATURE_MATH_CHANEL) Then
                 If CurrentDevice.MaxMath >= 1 Then
                     If _Digit_MAT_0.Text <> CStr(RealTime.MathIn(0)).Replace(",", ".") Then
                         _Digit_MAT_0.Text = CStr(RealTime.MathIn(0)).Replace(",", ".")

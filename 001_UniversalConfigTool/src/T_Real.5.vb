@@ -252,7 +252,7 @@ Partial Public Class T_Real
 
         ' Bit 8192 (0x2000) of Features3 decides whether the PLC run/stop indicator applies at
         ' all; without it both labels are hidden.
-        If (CurrentDevice.Features3 And 8192) Then
+        If (CurrentDevice.Features3 And FEATURE3_MICROPLC2) Then
             If CurrentDevice.plcRun Then
                 LabelRun.Visible = True
                 LabelStop.Visible = False

@@ -126,7 +126,7 @@ Public Class T_Real_Telrolio
             _Led_F_15.BackColor = If(RealTime.Flag And 32768, PatronLedEncendido.BackColor, PatronLedApagado.BackColor)
 
             'Canales matemáticos
-            If CurrentDevice.Features And 64 Then
+            If CurrentDevice.Features And FEATURE_MATH_CHANEL Then
                 ' Channels at or above MaxMath are skipped and keep their previous text. For
                 ' example, MaxMath = 2 updates only channels 0 and 1.
                 If CurrentDevice.MaxMath >= 1 Then
