@@ -287,9 +287,7 @@ Public Class Firm
             Dim binaryData As Byte() = ConvertHexFileToBinary(Path)
 
             ' Buscar la cadena en los datos binarios
-            Dim res1 As Boolean = SearchStringInBinary(binaryData, DeviceString)
-
-            Res = res1
+            Res = SearchStringInBinary(binaryData, DeviceString)
         Catch ex As Exception
             Console.WriteLine("Error: " & ex.Message)
         End Try
