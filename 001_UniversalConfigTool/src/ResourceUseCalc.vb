@@ -25,10 +25,10 @@ Module ResourceUseCalc
     Dim ResourceUsePerAct As New TPResourceUse
     ' These four tables are indexed by AdvConf.PTAONT, so only values 0 to 8 are valid. Any other
     ' value raises an error that is skipped, and no transducer power is added.
-    Dim x() As Double = {0.000054, 0.000064, 0.000074, 0.000084, 0.000094, 0.000104, 0.000114, 0.000124, 0.000134}
-    Dim y() As Double = {0.000078, 0.000099, 0.00012, 0.000141, 0.000162, 0.000183, 0.000204, 0.000225, 0.000246}
-    Dim z() As Double = {0.000129, 0.000172, 0.000215, 0.000258, 0.000301, 0.000344, 0.000387, 0.00043, 0.000473}
-    Dim zz() As Double = {0.000443, 0.000603, 0.000783, 0.000923, 0.001063, 0.001203, 0.001343, 0.001483, 0.001623}
+    Dim PresTranSlow() As Double = {0.000054, 0.000064, 0.000074, 0.000084, 0.000094, 0.000104, 0.000114, 0.000124, 0.000134}
+    Dim PresTranMedium() As Double = {0.000078, 0.000099, 0.00012, 0.000141, 0.000162, 0.000183, 0.000204, 0.000225, 0.000246}
+    Dim PresTranFast() As Double = {0.000129, 0.000172, 0.000215, 0.000258, 0.000301, 0.000344, 0.000387, 0.00043, 0.000473}
+    Dim PresTranOff() As Double = {0.000443, 0.000603, 0.000783, 0.000923, 0.001063, 0.001203, 0.001343, 0.001483, 0.001623}
     Dim VarMin1_OneW As Double = 0.000068 '0,2448 A/hora
     Dim VarMin5_OneW As Double = 0.000075 '0,2700 A/hora
     Dim VarMin10_OneW As Double = 0.000091 '0,3276 A/hora
@@ -123,13 +123,13 @@ Module ResourceUseCalc
           Case 1
             ' The baseline added just above is subtracted again, so the two together equal the
             ' table value times 3.6. For example, index 0 gives 0.000054 × 3.6 = 0.0001944.
-            ResourceUse.PresTranPower += x(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
+            ResourceUse.PresTranPower += PresTranSlow(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
           Case 2
-            ResourceUse.PresTranPower += y(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
+            ResourceUse.PresTranPower += PresTranMedium(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
           Case 3
-            ResourceUse.PresTranPower += z(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
+            ResourceUse.PresTranPower += PresTranFast(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
           Case 0
-            If AnalogConf(2).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
+            If AnalogConf(2).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += PresTranOff(AdvConf.PTAONT) * 3.6 - VarMin30_OneW
         End Select
 
       ' DF9 reads the transducer settings from analog channel 0, while DF1 uses channel 2.
@@ -142,13 +142,13 @@ Module ResourceUseCalc
         'AnalogIn power of PT sensor taken as constant
         Select Case AnalogConf(0).TransientSensitivity
           Case 1
-            ResourceUse.PresTranPower += x(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
+            ResourceUse.PresTranPower += PresTranSlow(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
           Case 2
-            ResourceUse.PresTranPower += y(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
+            ResourceUse.PresTranPower += PresTranMedium(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
           Case 3
-            ResourceUse.PresTranPower += z(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
+            ResourceUse.PresTranPower += PresTranFast(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
           Case 0
-            If AnalogConf(0).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += zz(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
+            If AnalogConf(0).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += PresTranOff(AdvConf.PTAONT) * 3.6 - VarMinFSKV23_OneW
         End Select
 
       Case HWID_DB7
