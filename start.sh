@@ -5,8 +5,8 @@
 # scripts in stubs/ end here.
 set -e
 root=$(cd "$(dirname "$0")" && pwd)
-out=$root/001_UniversalConfigTool/src/bin/Debug/net48
-[ -n "${NO_APP_BUILD:-}" ] || dotnet build "$root/001_UniversalConfigTool/src/App.vbproj" -nologo -v q
+out=$root/UniversalConfigTool/src/bin/Debug/net48
+[ -n "${NO_APP_BUILD:-}" ] || dotnet build "$root/UniversalConfigTool/src/App.vbproj" -nologo -v q
 gcc -shared -fPIC -O2 -o "$out/libwin32.so" "$root/stubs/win32/win32.c"
 cd "$out"
 export MONO_IOMAP=all

@@ -11,7 +11,7 @@ set -e
 root=$(cd "$(dirname "$0")/../.." && pwd)
 here=$root/stubs/device
 run=$here/run
-out=$root/001_UniversalConfigTool/src/bin/Debug/net48
+out=$root/UniversalConfigTool/src/bin/Debug/net48
 mkdir -p "$run"
 gcc -shared -fPIC -O2 -o "$run/libptyfix.so" "$here/ptyfix.c" -ldl
 dotnet build "$here/DeviceStandIn.vbproj" -o "$run/standin" -nologo -v q
