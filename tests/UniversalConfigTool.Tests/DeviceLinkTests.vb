@@ -55,7 +55,7 @@ Namespace UniversalConfigTool.Tests
         End Sub
 
         Public Function Value(key As String) As String
-            Return File.ReadAllLines(Path.Combine(Dir, "profile.ini")).First(Function(l) l.StartsWith(key & "=")).Substring(key.Length + 1)
+            Return File.ReadAllLines(Path.Combine(Dir, "profile.ini")).FirstOrDefault(Function(l) l.StartsWith(key & "="))?.Substring(key.Length + 1)
         End Function
 
         Public Function Profile() As String
