@@ -57,14 +57,6 @@ Public Class TestLC1
             Diag = New TPDiag
         End If
     End Sub
-
-    Private Sub ShowRSSI()
-        ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)
-    End Sub
-
-    Private Sub ShowSerial()
-        DigitSerial.Text = CurrentDevice.Serial
-    End Sub
     Private Sub Timer1_Tick(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles Timer1.Tick
         LabelStatID.Text = "STATION ID: " & GetSetting("TestHermes", "STATION_ID", "STATION_ID", 0)
         If fComms.OnLine Then
@@ -224,7 +216,7 @@ Public Class TestLC1
                     backgroundWorker.ReportProgress(1, "Error, estado GSM inesperado")
                     ErrorString = True
             End Select
-            Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf ShowRSSI))
+            Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
         End If
         Finally
         fComms.CommsSem.ReleaseMutex()
@@ -274,7 +266,7 @@ Public Class TestLC1
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        Me.Invoke(New System.Windows.Forms.MethodInvoker(AddressOf ShowSerial))
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If ErrorString Then
             backgroundWorker.ReportProgress(0, "Control de calidad NO SUPERADO")

@@ -191,8 +191,7 @@ Public Class TestM100
                     worker.ReportProgress(1, "Error, estado GSM inesperado")
                     NumError = True
             End Select
-            Dim Rssi As Integer = CInt(CurrentDevice.RSSI)
-            Me.BeginInvoke(New MethodInvoker(Sub() ProgressBar1.Value = If(Rssi >= ProgressBar1.Minimum And Rssi <= ProgressBar1.Maximum, Rssi, ProgressBar1.Minimum)))
+            Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
 
         End If
         Finally
@@ -236,8 +235,7 @@ Public Class TestM100
         End If
         fComms.CommsSem.ReleaseMutex()
         fComms.ReadInfo()
-        Dim NewSerial As String = CurrentDevice.Serial
-        Me.BeginInvoke(New MethodInvoker(Sub() DigitSerial.Text = NewSerial))
+        Me.Invoke(New MethodInvoker(Sub() DigitSerial.Text = CurrentDevice.Serial))
 
         If NumError Then
             worker.ReportProgress(0, "Control de calidad NO SUPERADO")
