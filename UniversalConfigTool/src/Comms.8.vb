@@ -340,7 +340,7 @@ L0:
         Dim FechaH As String
         Dim Limite As String
         Dim ParamNom As String
-        ' The array has eleven entries, indices 0 to 10.
+        ' The array starts with eleven entries, indices 0 to 10, and grows when more arrive.
         Dim Error_Flags_num(10) As Integer
         Dim ErrIndex As Integer = 0
 
@@ -357,8 +357,9 @@ L0:
             FlushRxSer()
             ' With timeout 0, replies are read by the loop below. A bare "#9A00" ends the log with
             ' success, and longer "#9A00" frames are entries. Anything else, including a timeout,
-            ' restarts the request.
+            ' restarts the request, which resends the log from its first entry.
             TxSer("#650", 0)
+            ErrIndex = 0
 
             While True
                 RxSer(TimeOut)
@@ -375,6 +376,7 @@ L0:
                         Limite = Mid(RxBuf, 13, 5)
                         ParamNom = Mid(RxBuf, 19, 3)
 
+                        If ErrIndex > UBound(Error_Flags_num) Then ReDim Preserve Error_Flags_num(ErrIndex)
                         Error_Flags_num(ErrIndex) = Val(Limite)
                         ErrIndex = ErrIndex + 1
                     End If
@@ -397,7 +399,8 @@ L0:
     Private Function DownloadLog2G(ByRef Estacion As String, ByRef Modelo As String, ByRef Fecha As Date, ByRef Succes As Boolean, ByVal NombreUsuario As String, ByRef FechaInicioLeidos As DateTime, ByRef FechaFinLeidos As DateTime, W As System.ComponentModel.BackgroundWorker, ByRef Cancel As Boolean) As List(Of TPHistor)
 
         ' Any runtime error, such as ParseExact rejecting a bad date, resumes at the next
-        ' statement, so the download continues with that value unset.
+        ' statement, so the download continues with that value unset, and its end is then not
+        ' reported as a success.
         On Error GoTo L1
 
         Dim Historico_Bloque_array() As TPHistor
@@ -646,12 +649,12 @@ L0:
                             End If
                         End If
                     Case "#19"
-                        ' "#19" outside state 2 ends the download with Succes set, and state 6
-                        ' returns the list on the next pass.
+                        ' "#19" outside state 2 ends the download, a success if no error was skipped, and
+                        ' state 6 returns the list on the next pass.
                         If Senalizacion = 2 Then
                             Senalizacion = 3
                         Else
-                            Succes = True
+                            Succes = Not ErrorComServidor
                             Num_Registros_a_Descargar = 0
                             Senalizacion = 6
                         End If

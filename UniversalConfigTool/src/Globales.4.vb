@@ -465,6 +465,7 @@ Partial Module Globales
                 CurrentDevice.MicroPLCEn = True
                 CurrentDevice.MaxPlcPage = 8
                 CurrentDevice.SuppPlcPage = 4
+                formulario_Avanzada.UpdateMD_EXP_HiLoCh()
 
                 CurrentDevice.PressTransientLogSupport = False
                 CurrentDevice.PressTransientChannel = 0
@@ -507,6 +508,7 @@ Partial Module Globales
                 CurrentDevice.MicroPLCEn = True
                 CurrentDevice.MaxPlcPage = 8
                 CurrentDevice.SuppPlcPage = 4
+                formulario_Avanzada.UpdateMD_EXP_HiLoCh()
                 CurrentDevice.PressTransientLogSupport = False
                 CurrentDevice.PressTransientChannel = 0
                 CurrentDevice.DigitalInternalPSens = False

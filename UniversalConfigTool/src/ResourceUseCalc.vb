@@ -167,7 +167,7 @@ Module ResourceUseCalc
           Case 3
             ResourceUse.PresTranPower += VarMin30_OneW * 3.6 - VarMinFSKV23_OneW
           Case 0
-            If AnalogConf(0).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += VarMin10_OneW * 3.6 - VarMinFSKV23_OneW
+            If AnalogConf(2).Interfaz = INT_PRESSURE Then ResourceUse.PresTranPower += VarMin10_OneW * 3.6 - VarMinFSKV23_OneW
         End Select
 
       ' These models add only a fixed communication figure, with no transducer term.

@@ -101,7 +101,7 @@ Public Class TestLC1
 
         ' RxBuf holds only the latest reply, so this check depends on the outputs-off command
         ' being the last one sent. If the reply doesn't match, every hardware check below is
-        ' skipped.
+        ' skipped and the test fails.
         If Mid$(fComms.RxBuf, 1, 4) = "#BE1" Then
             ReadTest()
             If Diag.Vin < 11.8 Or Diag.Vin > 12.2 Then
@@ -217,6 +217,9 @@ Public Class TestLC1
                     ErrorString = True
             End Select
             Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
+        Else
+            backgroundWorker.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            ErrorString = True
         End If
         Finally
         fComms.CommsSem.ReleaseMutex()

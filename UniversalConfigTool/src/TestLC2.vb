@@ -105,6 +105,7 @@ Public Class TestLC2
         ' Every WaitOne in this method is matched by a ReleaseMutex on the same worker thread,
         ' which a mutex requires.
         fComms.CommsSem.WaitOne()
+        Try
 
         'Configuramos hardware según LC2
         fComms.Delay(2000)
@@ -112,8 +113,8 @@ Public Class TestLC2
         fComms.TxSer("#41ONEWCONF0=,UNIT=,ONEWADD=000.000.000.000.000.000.000.000,1WTEMP", 1000)
         fComms.TxSer("#41OUT0=0;OUT1=0", 1000)
 
-        ' Only the reply to the last command is checked. Any other reply skips the charging, I/O,
-        ' probe and GSM checks and goes straight to the mains check.
+        ' Only the reply to the last command is checked. Any other reply fails the test, skips the
+        ' charging, I/O, probe and GSM checks and goes straight to the mains check.
         If Mid(fComms.RxBuf, 1, 4) = "#BE1" Then
 
             For i = 0 To 20
@@ -208,9 +209,13 @@ Public Class TestLC2
             End Select
 
             Me.Invoke(New MethodInvoker(Sub() ProgressBar1.Value = If(CurrentDevice.RSSI >= ProgressBar1.Minimum And CurrentDevice.RSSI <= ProgressBar1.Maximum, CurrentDevice.RSSI, ProgressBar1.Minimum)))
+        Else
+            Bw.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            TestError = True
         End If
 
-        Bw.ReportProgress(1, "Desconecte la tension de red")
+        ' The prompt is shown on the form's thread and the worker waits until it is closed.
+        Me.Invoke(New MethodInvoker(Sub() MsgBox("Desconecte la tension de red")))
         fComms.Delay(3000)
         Call ReadTest()
         ' Bit 256 of DIN must be set once mains power is removed. This check runs even when the
@@ -221,7 +226,9 @@ Public Class TestLC2
         End If
 
         'Liberamos puerto de comunica9ciones y comprobamos errores
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ErrorLog = TestErrorLogCheck()
 

@@ -136,8 +136,8 @@ Public Class TestLC2Plus
         '-------------------------------------------
         fComms.TxSer("#41OUT0=0;OUT1=0;OUT2=0;OUT3=0", 1000)
 
-        ' The hardware checks run only if the outputs-off command is answered with #BE1. The
-        ' mains-failure check below runs in either case.
+        ' The hardware checks run only if the outputs-off command is answered with #BE1; any other
+        ' reply fails the test. The mains-failure check below runs in either case.
         If Mid(fComms.RxBuf, 1, 4) = "#BE1" Then
 
             '+++++++++++++++++++++++++++++++++++++++++++++++++++
@@ -320,13 +320,17 @@ Public Class TestLC2Plus
                     Bw.ReportProgress(1, "Error, estado GSM inesperado")
                     Fail = True
             End Select
+        Else
+            Bw.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            Fail = True
         End If
 
         '-------------------------------------------
         ' Comprobacion baja tension de red
         '-------------------------------------------
-        Bw.ReportProgress(1, "Desconecte la tension de red")
-        ' Gives the operator 5 s to unplug mains. Bit 8 (256) of DIN must then be set.
+        ' The prompt is shown on the form's thread and the worker waits until it is closed. 5 s
+        ' later, bit 8 (256) of DIN must be set.
+        Me.Invoke(New MethodInvoker(Sub() MsgBox("Desconecte la tension de red")))
         fComms.Delay(5000)
         ReadTest(False)
         If (Diag.DIN And 256) = 0 Then

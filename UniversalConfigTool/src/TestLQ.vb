@@ -52,10 +52,12 @@ Public Class TestLQ
                 LabelTest.Text = "Comprobacion de IN0, pulse la tecla 0"
                 fComms.Delay(1000)
                 ' These loops only end when DIN equals exactly the expected single bit (IN0: 1,
-                ' 16, 4; IN1: 2, 32, 8); any other key combination keeps waiting.
+                ' 16, 4; IN1: 2, 32, 8), or when the device stops replying, which fails the test;
+                ' any other key combination keeps waiting.
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 1
+                Loop Until Diag.DIN = 1 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
 
@@ -63,7 +65,8 @@ Public Class TestLQ
                 fComms.Delay(1000)
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 16
+                Loop Until Diag.DIN = 16 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
 
@@ -71,7 +74,8 @@ Public Class TestLQ
                 fComms.Delay(1000)
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 4
+                Loop Until Diag.DIN = 4 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
 
@@ -79,7 +83,8 @@ Public Class TestLQ
                 fComms.Delay(1000)
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 2
+                Loop Until Diag.DIN = 2 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
 
@@ -87,7 +92,8 @@ Public Class TestLQ
                 fComms.Delay(1000)
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 32
+                Loop Until Diag.DIN = 32 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
 
@@ -95,7 +101,8 @@ Public Class TestLQ
                 fComms.Delay(1000)
                 Do
                     ReadTest()
-                Loop Until Diag.DIN = 8
+                Loop Until Diag.DIN = 8 Or fComms.RxBuf = ""
+                If fComms.RxBuf = "" Then FailFlag = True
                 LabelTest.Text = "Ok"
                 fComms.Delay(1000)
             End If

@@ -116,6 +116,7 @@ Public Class TestTCR210
         ' CommsSem is held for the whole hardware sequence so that no other traffic interleaves
         ' with these commands.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.Delay(2000)
 
@@ -123,7 +124,7 @@ Public Class TestTCR210
 
 
         ' All outputs are switched off first. The I/O, MODBUS and GSM checks run only if the reply
-        ' starts with "#BE1".
+        ' starts with "#BE1"; any other reply fails the test.
         fComms.TxSer("#41OUT0=0;OUT1=0;OUT2=0;OUT3=0", 1000)
         If Mid(fComms.RxBuf, 1, 4) = "#BE1" Then
             'Comprobar linea vIN 3.8v
@@ -251,6 +252,9 @@ Public Class TestTCR210
                     worker.ReportProgress(1, "Error MODBUS")
                     Fallo = True
                 End If
+            Else
+                worker.ReportProgress(1, "Error MODBUS, respuesta no valida")
+                Fallo = True
             End If
 
 
@@ -312,11 +316,15 @@ Public Class TestTCR210
                     Fallo = True
 
             End Select
+        Else
+            worker.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            Fallo = True
         End If
 ' This is reached from every GSM branch and also when the #BE1 reply is missing. The mains-failure
 ' check therefore always runs.
 fin:
-        worker.ReportProgress(1, "Desconecte la tension de red")
+        ' The prompt is shown on the form's thread and the worker waits until it is closed.
+        Me.Invoke(New MethodInvoker(Sub() MsgBox("Desconecte la tension de red")))
         fComms.Delay(5000)
         ReadTest()
         ' Bit &H100 (256) lies above the eight relay inputs. It must be set within the 5 s delay
@@ -326,7 +334,9 @@ fin:
             Fallo = True
 
         End If
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
         MsgBuilder = TestErrorLogCheck()
         ' Entries are split on LF. Empty entries are skipped, so a trailing newline does not count
         ' as an error.
