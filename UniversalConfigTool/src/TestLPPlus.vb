@@ -153,6 +153,7 @@ Public Class TestLPPlus
         ' with a ReleaseMutex on this same worker thread, and no other sender can use the link
         ' between them.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41DISPOF;MNOPROF=100;RAT=9;M1BANDMASK=80000;NB1BANDMASK=80000;SVCDOM=2", 5000)
@@ -489,7 +490,9 @@ Public Class TestLPPlus
             WithErrors = True
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ' Each line of the device error log is reported as its own failure.
         ErrorList = TestErrorLogCheck()

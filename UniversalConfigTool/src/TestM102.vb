@@ -134,6 +134,7 @@ Public Class TestM102
 
         'Inicio comprobaciones
         fComms.CommsSem.WaitOne()
+        Try
         fComms.TxSer("#651", 5000)
 
         fComms.TxSer("#41ONEWCONF0=,UNIT=,ONEWADD=000.000.000.000.000.000.000.000,1WTEMP", 1000)
@@ -220,8 +221,11 @@ Public Class TestM102
             ' checks. Every WaitOne here must be paired with a ReleaseMutex on this same worker
             ' thread.
             fComms.CommsSem.ReleaseMutex()
-            fComms.ReadRealTime()
-            fComms.CommsSem.WaitOne()
+            Try
+                fComms.ReadRealTime()
+            Finally
+                fComms.CommsSem.WaitOne()
+            End Try
 
             ' The probe must read from 10 to 40 inclusive.
             If (RealTime.OneWireInVal(0) > 40) Or (RealTime.OneWireInVal(0) < 10) Then
@@ -280,7 +284,9 @@ Public Class TestM102
         End If
 
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
         'Analize eventual error in log
         msg = TestErrorLogCheck()
         errorlog = msg.ToString

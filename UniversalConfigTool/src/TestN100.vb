@@ -99,6 +99,7 @@ Public Class TestN100
         End If
 
         fComms.CommsSem.WaitOne()
+        Try
 
         'Forzamos uso de dispositivo metrológico
         fComms.TxSer("#651")
@@ -210,7 +211,9 @@ Public Class TestN100
         End If
 
         'Comprobaciones de calibracion
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ErrorList = TestErrorLogCheck()
 

@@ -119,6 +119,7 @@ Public Class TestN100Plus
         ' CommsSem is released with ReleaseMutex, so every WaitOne must be matched on this same
         ' thread before the next acquire.
         fComms.CommsSem.WaitOne()
+        Try
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41DISPOF;MNOPROF=100;RAT=9;M1BANDMASK=80000;NB1BANDMASK=80000;SVCDOM=2", 5000)
         ' The battery, I/O and GSM checks run only when the reply starts with #BE1.
@@ -333,7 +334,9 @@ Public Class TestN100Plus
             End Select
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
 
         ' Every non-empty line of the log check, split on line feeds, counts as a separate error.

@@ -200,6 +200,7 @@ Public Class TestN200
         ' it. Each WaitOne here is paired with a ReleaseMutex on this same worker thread. Moving
         ' either call to another thread makes the release throw.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41DISPOF", 1000)
@@ -494,7 +495,9 @@ Public Class TestN200
             End Select
         End If
 
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         sb = TestErrorLogCheck()
 

@@ -416,6 +416,7 @@ Public Class TestN200Plus
         ElseIf TestPresion0 Or TestPresion1 Or TestMODBUS Then
 
             fComms.CommsSem.WaitOne()
+            Try
 
             ' ******** PRUEBA DE PRESION (SONDA 0) ********
 
@@ -560,7 +561,9 @@ Public Class TestN200Plus
             End If
 
             'Fin de seccion critica. Libera recursos para otro hilo
-            fComms.CommsSem.ReleaseMutex()
+            Finally
+                fComms.CommsSem.ReleaseMutex()
+            End Try
 
             'Terminar de testear. Parar el hilo.
             fGeneral.StartStopComRequest()
@@ -586,6 +589,7 @@ Public Class TestN200Plus
         End If
 
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         ' Later checks run only if the reply starts with #BE1.
@@ -941,7 +945,9 @@ Public Class TestN200Plus
 
 
         ' The lock is released here whether or not the #BE1 block ran.
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         'Chequea el logger de eventos por errores
 

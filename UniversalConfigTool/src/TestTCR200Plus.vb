@@ -159,6 +159,7 @@ Public Class TestTCR200Plus
         ' The worker holds this lock for the whole test so other serial traffic cannot interleave.
         ' Every WaitOne here is paired with a ReleaseMutex on the same thread.
         fComms.CommsSem.WaitOne()
+        Try
 
         fComms.TxSer("#651", 5000)
         ' All outputs are forced off before any check so each step starts from a known state.
@@ -385,7 +386,9 @@ Public Class TestTCR200Plus
             wkrWorker.ReportProgress(1, "Error, respuesta inesperada al iniciar la prueba")
             TestError = True
         End If
-        fComms.CommsSem.ReleaseMutex()
+        Finally
+            fComms.CommsSem.ReleaseMutex()
+        End Try
 
         ' Every non-empty line from the error log also marks the unit as failed.
         TestErrorList = TestErrorLogCheck()
