@@ -253,6 +253,9 @@ Public Class TestM102
                     wk.ReportProgress(1, "Error MODBUS")
                     errorfound = True
                 End If
+            Else
+                wk.ReportProgress(1, "Error MODBUS, respuesta no valida")
+                errorfound = True
             End If
 
 
@@ -281,6 +284,9 @@ Public Class TestM102
                 Case 8 : wk.ReportProgress(1, "Error, GSM PIN no valido") : errorfound = True
                 Case Else : wk.ReportProgress(1, "Error, estado GSM inesperado") : errorfound = True
             End Select
+        Else
+            wk.ReportProgress(1, "Error, respuesta inesperada al apagar las salidas")
+            errorfound = True
         End If
 
 

@@ -208,6 +208,9 @@ Public Class TestN100
                     MsgBox("Error desconocido en GSM")
                     ErrorTest = True
             End Select
+        Else
+            MsgBox("Error, respuesta inesperada al iniciar la prueba")
+            ErrorTest = True
         End If
 
         'Comprobaciones de calibracion

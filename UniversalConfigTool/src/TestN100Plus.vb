@@ -332,6 +332,9 @@ Public Class TestN100Plus
                     ErrorTest = True
 
             End Select
+        Else
+            MsgBox("Error, respuesta inesperada al iniciar la prueba")
+            ErrorTest = True
         End If
 
         Finally

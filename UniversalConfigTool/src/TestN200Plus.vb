@@ -941,6 +941,9 @@ Public Class TestN200Plus
 
             End Select
 
+        Else
+            worker.ReportProgress(1, "Error, respuesta inesperada al iniciar la prueba")
+            Error1 = True
         End If
 
 
