@@ -1090,17 +1090,17 @@ Partial Module Globales
             value = ErrorArrayVar(i)
             Select Case value
                 Case 3, 4, 5, 6, 7, 8, 9, 10, 23, 24, 25
-                    str.AppendLine("Error de comunicacion con procesador esclavo - " + Str(value))
+                    str.AppendLine("Error de comunicacion con procesador esclavo - " + Conversion.Str(value))
                 Case 12, 13, 14, 15, 16, 17, 18, 19, 20
-                    str.AppendLine("Error en memoria FLASH/FRAM - " + Str(value))
+                    str.AppendLine("Error en memoria FLASH/FRAM - " + Conversion.Str(value))
                 Case 21, 22
-                    str.AppendLine("Error en salida tension Nemos - " + Str(value))
+                    str.AppendLine("Error en salida tension Nemos - " + Conversion.Str(value))
                 Case 26, 27
-                    str.AppendLine("Error en RTC - " + Str(value))
+                    str.AppendLine("Error en RTC - " + Conversion.Str(value))
                 Case 31
-                    str.AppendLine("Error en lectura ADC - " + Str(value))
+                    str.AppendLine("Error en lectura ADC - " + Conversion.Str(value))
                 Case 33
-                    str.AppendLine("Lectura sonda de presion invalida - " + Str(value))
+                    str.AppendLine("Lectura sonda de presion invalida - " + Conversion.Str(value))
             End Select
         Next
 

@@ -204,7 +204,8 @@ Public Class TestN200
 
         fComms.TxSer("#651", 5000)
         fComms.TxSer("#41DISPOF", 1000)
-        ' All key, analog and GSM checks run only when the reply starts with "#BE1".
+        ' All key, analog and GSM checks run only when the reply starts with "#BE1"; any other
+        ' reply fails the test.
         If (Mid(fComms.RxBuf, 1, 4) = "#BE1") Then
             ' The battery passes between 6.4 and 7.2 V, both inclusive.
             If (CurrentDevice.VBat < 6.4 Or CurrentDevice.VBat > 7.2) Then
@@ -493,6 +494,9 @@ Public Class TestN200
                     bw.ReportProgress(1, "Error, estado GSM inesperado")
                     AbortComms = True
             End Select
+        Else
+            bw.ReportProgress(1, "Error, respuesta inesperada al iniciar la prueba")
+            AbortComms = True
         End If
 
         Finally
