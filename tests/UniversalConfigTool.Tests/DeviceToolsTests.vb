@@ -331,6 +331,8 @@ Namespace UniversalConfigTool.Tests
         <Fact>
         Public Sub ProductionTestWritesTheSerialOnlyWithAStationId()
             dev.Edit("gsm", "gsm=11813")
+            ' Twelve entries in the application log, one more than its first eleven places.
+            dev.Edit("errors", "errors=12 1 1 1 1 1 1 1 1 1 1 1")
             Dim sticker = Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory) & "\pegatina.txt"
             Directory.CreateDirectory(Environment.GetFolderPath(Environment.SpecialFolder.DesktopDirectory))
             File.Delete(sticker)
@@ -342,7 +344,9 @@ Namespace UniversalConfigTool.Tests
             test.Command1.PerformClick()
             Assert.True(StandIn.Wait(Function() Not fComms.OnLine, 120))
             Assert.Contains(messages, Function(m) m.Contains("no esta autorizado"))
+            Assert.Contains(messages, Function(m) m.Contains("Error en memoria FLASH/FRAM"))
             Assert.Contains("SERIAL,0", dev.Profile())
+            dev.Edit("errors", "errors=")
 
             fGeneral.NameBox.Text = "#SETSTATIONID#"
             fGeneral.NewTlf.Text = "7"

@@ -34,6 +34,18 @@ Public Class ModelTests
     End Sub
 
     <Fact>
+    Public Sub ModelDropDown_M103AfterAModbusModelSplitsItsModbusAndExpansionChannels()
+        Using p = StartTests.StartPrincipal("1", "")
+            p.BtnSeleccionModelo.PerformClick()
+            p.BtnModeloHermesM100Modbus.PerformClick()
+            p.BtnSeleccionModelo.PerformClick()
+            p.BtnModeloHermesM103.PerformClick()
+            Assert.Equal(AdvConf.MODBUS_EXP_Split - 1, CurrentDevice.MODBUSHiCh)
+            Assert.Equal(AdvConf.MODBUS_EXP_Split, CurrentDevice.EXPLoCh)
+        End Using
+    End Sub
+
+    <Fact>
     Public Sub EveryModelNameSelectsItsOwnModel_AnUnknownNameNone()
         Using p = StartTests.StartPrincipal("1", "")
             Dim models As New Dictionary(Of String, Short) From {
