@@ -465,7 +465,6 @@ Partial Module Globales
                 CurrentDevice.MicroPLCEn = True
                 CurrentDevice.MaxPlcPage = 8
                 CurrentDevice.SuppPlcPage = 4
-                formulario_Avanzada.UpdateMD_EXP_HiLoCh()
 
                 CurrentDevice.PressTransientLogSupport = False
                 CurrentDevice.PressTransientChannel = 0
@@ -508,7 +507,6 @@ Partial Module Globales
                 CurrentDevice.MicroPLCEn = True
                 CurrentDevice.MaxPlcPage = 8
                 CurrentDevice.SuppPlcPage = 4
-                formulario_Avanzada.UpdateMD_EXP_HiLoCh()
                 CurrentDevice.PressTransientLogSupport = False
                 CurrentDevice.PressTransientChannel = 0
                 CurrentDevice.DigitalInternalPSens = False
@@ -919,6 +917,7 @@ Partial Module Globales
 
         End Select
 
+        formulario_Avanzada.UpdateMD_EXP_HiLoCh()
         fPrincipal.LoadModelBtn()
         fGeneral.LoadMaskSelection()
         My.Settings.Target = CurrentDevice.ModelName
